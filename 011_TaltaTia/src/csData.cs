@@ -215,6 +215,61 @@ namespace TaltaTia
 
         }
 
+        /// <summary>
+        /// Starts a select that takes its values as parameters: a stored procedure call such as
+        /// "sp_Customers_Select @Customer_ID", or a query naming its values as @parameters. Add
+        /// them with the SetParameter methods, then call ExecuteSelectSQL, all on this instance.
+        /// </summary>
+        public void SetCommandSelect(string sSelect)
+        {
+            SetCommandUpdate(sSelect);
+            if (cmd != null)
+                cmd.CommandType = CommandType.Text;
+        }
+
+        /// <summary>
+        /// Runs the select begun by SetCommandSelect and keeps its rows in DataOut.
+        /// </summary>
+        public void ExecuteSelectSQL()
+        {
+            try
+            {
+                DataTable dtToFill = new DataTable("FillDate");
+                VistaDBDataAdapter odaVistaDB = new VistaDBDataAdapter();
+                odaVistaDB.SelectCommand = cmd;
+                odaVistaDB.Fill(dtToFill);
+                this.dtDataOut = dtToFill;
+                cmd.Connection.Close();
+                oConn = null;
+                cmd = null;
+            }
+            catch (Exception ErrorInfo)
+            {
+                this.sErrorReturn = ErrorInfo.Message;
+                ErrorInfo = null;
+            }
+        } //ExecuteSelectSQL
+
+        /// <summary>
+        /// The search operator templates (" Like '%&lt;value&gt;%'", " = '&lt;value&gt;'",
+        /// " &gt;= &lt;value&gt;", or a bare operator such as "=") with the parameter @SearchText
+        /// in place of the value; SearchValue gives what that parameter holds.
+        /// </summary>
+        public static string SearchOperatorSQL(string sSearchOperator)
+        {
+            if (!sSearchOperator.Contains("<value>"))
+                return " " + sSearchOperator.Trim() + " @SearchText";
+            return System.Text.RegularExpressions.Regex.Replace(sSearchOperator, "'?[^' ]*<value>[^' ]*'?", "@SearchText");
+        }
+
+        public static string SearchValue(string sSearchOperator, string sSearchText)
+        {
+            System.Text.RegularExpressions.Match mValue = System.Text.RegularExpressions.Regex.Match(sSearchOperator, "'([^']*)<value>([^']*)'");
+            if (!mValue.Success)
+                return sSearchText ?? "";
+            return mValue.Groups[1].Value + (sSearchText ?? "") + mValue.Groups[2].Value;
+        }
+
         public void SetParameterVarChar(string sParameter, string oValue)
         {
             try
