@@ -1,0 +1,84 @@
+' Test helpers: a fresh copy of the built database in the data folder that csGlobal.Conn names
+' (with its Data\ and Invoice Reports\ subfolders), and an SMTP listener on 127.0.0.1 that keeps
+' the messages it is sent.
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Module TestDatabase
+
+    Public ReadOnly Property Folder As String
+        Get
+            Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "EvraTix")
+        End Get
+    End Property
+
+    Public Sub Fresh()
+        Directory.CreateDirectory(Path.Combine(Folder, "Data"))
+        Directory.CreateDirectory(Path.Combine(Folder, "Invoice Reports"))
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "PCInvXE.vdb3"), Path.Combine(Folder, "PCInvXE.vdb3"), True)
+    End Sub
+
+End Module
+
+Public Class SmtpListener
+    Implements IDisposable
+
+    Private ReadOnly oListener As New TcpListener(IPAddress.Loopback, 0)
+    Public ReadOnly Messages As New List(Of String)
+
+    Public Sub New()
+        oListener.Start()
+        Dim t As New Threading.Thread(AddressOf Serve)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    Public ReadOnly Property Port As Integer
+        Get
+            Return CType(oListener.LocalEndpoint, IPEndPoint).Port
+        End Get
+    End Property
+
+    Private Sub Serve()
+        Try
+            Do
+                Using client = oListener.AcceptTcpClient(), stream = client.GetStream(), reader As New StreamReader(stream), writer As New StreamWriter(stream)
+                    writer.NewLine = vbCrLf
+                    writer.AutoFlush = True
+                    writer.WriteLine("220 localhost")
+                    Do
+                        Dim sLine = reader.ReadLine()
+                        If sLine Is Nothing Then Exit Do
+                        If sLine.StartsWith("DATA", StringComparison.OrdinalIgnoreCase) Then
+                            writer.WriteLine("354 go ahead")
+                            Dim sb As New Text.StringBuilder
+                            Do
+                                sLine = reader.ReadLine()
+                                If sLine Is Nothing OrElse sLine = "." Then Exit Do
+                                sb.AppendLine(sLine)
+                            Loop
+                            SyncLock Messages
+                                Messages.Add(sb.ToString())
+                            End SyncLock
+                            writer.WriteLine("250 queued")
+                        ElseIf sLine.StartsWith("QUIT", StringComparison.OrdinalIgnoreCase) Then
+                            writer.WriteLine("221 bye")
+                            Exit Do
+                        Else
+                            writer.WriteLine("250 ok")
+                        End If
+                    Loop
+                End Using
+            Loop
+        Catch
+        End Try
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        oListener.Stop()
+    End Sub
+
+End Class
