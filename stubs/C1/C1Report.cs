@@ -19,7 +19,7 @@ using System.Xml.Linq;
 namespace C1.Win.C1Report
 {
     /// <summary>Loads a named report from a definition file and renders its data source as a printable table.</summary>
-    public class C1Report : Component, ISupportInitialize
+    public partial class C1Report : Component, ISupportInitialize
     {
         private string title;
         private List<ReportColumn> columns;

@@ -141,6 +141,17 @@ namespace PureComponents.EntrySet.Controls
         public StickyLabel StickyLabel { get; set; }
         public DatePickerStyle Style { get; set; } = new DatePickerStyle();
 
+        /// <summary>The date; a date outside the picker's range (the designer's empty date) is ignored.</summary>
+        public new System.DateTime Value
+        {
+            get { return base.Value; }
+            set
+            {
+                if (value >= MinDate && value <= MaxDate)
+                    base.Value = value;
+            }
+        }
+
         public void BeginInit()
         {
         }
