@@ -158,7 +158,7 @@ Partial Public Class frmCompany
         LoadAllCustomers()
     End Sub
 
-    Private Sub cboCustomerSearchField_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboCustomerSearchField.InitializeLayout
+    Private Sub cboCustomerSearchField_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboCustomerSearchField.InitializeLayout, cboInvoiceSearchField.InitializeLayout, cboProductSearchField.InitializeLayout, cboQuoteSearchField.InitializeLayout
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
         e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
@@ -171,7 +171,7 @@ Partial Public Class frmCompany
 
     End Sub
 
-    Private Sub cboCustomerResults_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboCustomerResults.InitializeLayout
+    Private Sub cboCustomerResults_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboCustomerResults.InitializeLayout, cboCustomerSearchType.InitializeLayout, cboInvoiceSearchType.InitializeLayout, cboProductSearchType.InitializeLayout, cboQuoteSearchType.InitializeLayout
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
         e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
@@ -228,6 +228,162 @@ Partial Public Class frmCompany
         lbl120Days.Value = 0
         lblBalance.Value = 0
 
+    End Sub
+
+    ''' <summary>
+    ''' Same order as CustomerInitialize: the search combos are filled before LoadAllProducts reads
+    ''' their Text.
+    ''' </summary>
+    Public Sub ProductInitialize()
+        cSettings.SelectSettings()
+
+        cSearchField.SearchTable = "'tblProducts'"
+        cSearchField.SelectSearchSettingsAll()
+        cboProductSearchField.DataSource = cSearchField.SearchFields
+        cboProductSearchField.Text = cSettings.P_Search_Field
+        cboProductSearchType.DataSource = SearchTypes()
+        cboProductSearchType.Text = cSettings.P_Search_Type
+        cboProductResults.DataSource = SearchResults()
+        LoadProductCategories()
+        ResetProductFields()
+        LoadAllProducts()
+    End Sub
+
+    Public Sub LoadProductCategories()
+
+        cProdCats = New csProductCategories
+        cProdCats.SelectProductCategoriesAll()
+        ugProductCategories.DataSource = cProdCats.ProductCategories
+
+    End Sub
+
+    Public Sub LoadAllProducts()
+
+        cSearchField = New csSearchFields
+        cSearchField.SearchTable = "'tblProducts'"
+        cSearchField.DisplayAs = "'" & cboProductSearchField.Text & "'"
+        cSearchField.SelectSearchSettingsField()
+        cProdSearch = New csProductSearch
+        cProdSearch.Active = chkProductsActive.Checked
+        cProdSearch.Service = chkProductsService.Checked
+        cProdSearch.Product = chkProductsProduct.Checked
+        cProdSearch.SearchOperator = ReturnSearchTypesOperator(cboProductSearchType.Text)
+        cProdSearch.SearchBy = cSearchField.SearchField
+        cProdSearch.SearchText = txtProductSearchText.Text
+        cProdSearch.SearchOrderBy = ReturnProductSortOrder(cSettings.Product_Combo_Sort)
+        cProdSearch.Records = cboProductResults.Value.ToString
+
+        cProdSearch.SearchProducts()
+
+        If cProdSearch.ErrorReturn <> "" Then
+            MessageBox.Show(cProdSearch.ErrorReturn)
+            Exit Sub
+        End If
+        ugProductResults.DataSource = cProdSearch.PoductSearch
+
+    End Sub
+
+    Private Sub ResetProductFields()
+        lblProductNumber.Text = ""
+        lblProductName.Text = ""
+        lblProductSKU.Text = ""
+        lblProductCategory.Text = ""
+        lblProductStatus.Text = ""
+        lblProductType.Text = ""
+        lblProductStock.Text = ""
+        lblProductLow.Text = ""
+        lblProductLocation.Text = ""
+        lblProductCost.Value = 0
+        lblProductPrice.Value = 0
+    End Sub
+
+    Public Sub InvoiceInitialize()
+        cSettings.SelectSettings()
+
+        cSearchField.SearchTable = "'tblInvoices'"
+        cSearchField.SelectSearchSettingsAll()
+        cboInvoiceSearchField.DataSource = cSearchField.SearchFields
+        cboInvoiceSearchField.Text = cSettings.I_Search_Field
+        cboInvoiceSearchType.DataSource = SearchTypes()
+        cboInvoiceSearchType.Text = cSettings.I_Search_Type
+        cboInvoiceResults.DataSource = SearchResults()
+        ResetInvoiceFields()
+        LoadAllInvoices()
+    End Sub
+
+    Public Sub LoadAllInvoices()
+
+        cSearchField = New csSearchFields
+        cSearchField.SearchTable = "'tblInvoices'"
+        cSearchField.DisplayAs = "'" & cboInvoiceSearchField.Text & "'"
+        cSearchField.SelectSearchSettingsField()
+        cInvSearch = New csInvoiceSearch
+        cInvSearch.Paid = chkInvPaid.Checked
+        cInvSearch.Pending = chkInvPending.Checked
+        cInvSearch.Void = chkInvVoid.Checked
+        cInvSearch.SearchOperator = ReturnSearchTypesOperator(cboInvoiceSearchType.Text)
+        cInvSearch.SearchBy = cSearchField.SearchField
+        cInvSearch.SearchText = txtInvoiceSearchText.Text
+        cInvSearch.Records = cboInvoiceResults.Value.ToString
+
+        cInvSearch.SearchInvoices()
+
+        If cInvSearch.ErrorReturn <> "" Then
+            MessageBox.Show(cInvSearch.ErrorReturn)
+            Exit Sub
+        End If
+        ugInvoiceResults.DataSource = cInvSearch.DataOut
+
+    End Sub
+
+    Public Sub QuoteInitialize()
+        cSettings.SelectSettings()
+
+        cSearchField.SearchTable = "'tblQuotes'"
+        cSearchField.SelectSearchSettingsAll()
+        cboQuoteSearchField.DataSource = cSearchField.SearchFields
+        cboQuoteSearchField.Text = cSettings.Q_Search_Field
+        cboQuoteSearchType.DataSource = SearchTypes()
+        cboQuoteSearchType.Text = cSettings.Q_Search_Type
+        cboQuoteResults.DataSource = SearchResults()
+        ResetQuoteFields()
+        LoadAllQuotes()
+    End Sub
+
+    Public Sub LoadAllQuotes()
+
+        cSearchField = New csSearchFields
+        cSearchField.SearchTable = "'tblQuotes'"
+        cSearchField.DisplayAs = "'" & cboQuoteSearchField.Text & "'"
+        cSearchField.SelectSearchSettingsField()
+        cQuoteSearch = New csQuoteSearch
+        cQuoteSearch.Active = chkQuoteActive.Checked
+        cQuoteSearch.Posted = chkQuotePosted.Checked
+        cQuoteSearch.Voided = chkQuoteVoided.Checked
+        cQuoteSearch.SearchOperator = ReturnSearchTypesOperator(cboQuoteSearchType.Text)
+        cQuoteSearch.SearchBy = cSearchField.SearchField
+        cQuoteSearch.SearchText = txtQuoteSearchText.Text
+        cQuoteSearch.Records = cboQuoteResults.Value.ToString
+
+        cQuoteSearch.SearchQuotes()
+
+        If cQuoteSearch.ErrorReturn <> "" Then
+            MessageBox.Show(cQuoteSearch.ErrorReturn)
+            Exit Sub
+        End If
+        ugQuoteResults.DataSource = cQuoteSearch.DataOut
+
+    End Sub
+
+    Private Sub ResetQuoteFields()
+        lblQuoteDateCreated.Text = ""
+        lblQuoteStatus.Text = ""
+        lblQuoteCustomer.Text = ""
+        lblQuoteAddress1.Text = ""
+        lblQuoteAddress2.Text = ""
+        lblQuoteCSZ.Text = ""
+        lblQuoteTotal.Value = 0
+        ugQuoteItemsResults.DataSource = Nothing
     End Sub
 
 End Class

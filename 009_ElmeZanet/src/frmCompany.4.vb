@@ -95,7 +95,7 @@ Partial Public Class frmCompany
             LoadInvoice(CInt(ugInvoiceResults.Selected.Rows(0).Cells(0).Text.ToString))
         End If
     End Sub
-    Private Sub ugInvoiceItemsResults_InitializeLayout(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ugInvoiceItemsResults.InitializeLayout
+    Private Sub ugInvoiceItemsResults_InitializeLayout(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ugInvoiceItemsResults.InitializeLayout, ugQuoteItemsResults.InitializeLayout
         With e.Layout
             .Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
             .Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
@@ -333,7 +333,7 @@ Partial Public Class frmCompany
 
         ctl = Nothing
     End Sub
-    Private Function GetNewCompanyID() As String
+    Friend Shared Function GetNewCompanyID() As String
         Dim sHostName As String
         sHostName = System.Net.Dns.GetHostName()
         Dim client As New com.evratix.www.Service
@@ -343,7 +343,7 @@ Partial Public Class frmCompany
         ' first address and its host name.
         Return client.InstalledInvExp(User, GetIPAddress, sHostName).ToString
     End Function
-    Private Function GetIPAddress() As String
+    Private Shared Function GetIPAddress() As String
         'Return the first IP Address of the machine
 
         Dim strHostName As String
@@ -379,4 +379,311 @@ Partial Public Class frmCompany
     Private Sub cmdSearchQuotes_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearchQuotes.Click
         LoadAllQuotes()
     End Sub
+#Region "Customers"
+
+    Private Sub cmdSearchCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearchCustomers.Click
+        LoadAllCustomers()
+    End Sub
+
+    ''' <summary>
+    ''' Puts the search back to the settings' field and type with no text and lists again.
+    ''' </summary>
+    Private Sub cmdCustomerSearchReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomerSearchReset.Click
+        txtCustomerSearchText.Text = ""
+        cboCustomerSearchField.Text = cSettings.C_Search_Field
+        cboCustomerSearchType.Text = cSettings.C_Search_Type
+        ResetCustomerFields()
+        LoadAllCustomers()
+    End Sub
+
+    Private Sub ugCustomerSearch_InitializeLayout(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ugCustomerSearch.InitializeLayout
+        e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
+        e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
+        e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
+        ' Column 0 holds the customer ID that LoadCustomer and EditCustomer read.
+        e.Layout.Bands(0).Columns(0).Hidden = True
+    End Sub
+
+    Private Sub ugCustomerSearch_AfterSelectChange(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.AfterSelectChangeEventArgs) Handles ugCustomerSearch.AfterSelectChange
+        If ugCustomerSearch.Selected.Rows.Count <> 0 Then
+            LoadCustomer(CLng(ugCustomerSearch.Selected.Rows(0).Cells(0).Text.ToString))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the customer pane; the balance is the sum of the four past-due buckets.
+    ''' </summary>
+    Private Sub LoadCustomer(ByVal lCustomerID As Long)
+        cCust = New csCustomers
+        cCust.Customer_ID = lCustomerID
+        cCust.SelectCustomers()
+
+        ResetCustomerFields()
+
+        With cCust
+            lblCustomerName.Text = .Customer_Name
+            lblCustomerNumber.Text = .Customer_Number
+            lblCustomerAddress.Text = .Bill_Street1 & " " & .Bill_City & " " & .Bill_State & ", " & .Bill_Zip
+            lblCustomerStatus.Text = .Customer_Status
+            lblCustomerPhone.Text = .Contact_Phone1
+            lblCustomerFax.Text = .Contact_Fax
+            lbl30Days.Value = .Past_Due_30
+            lbl60Days.Value = .Past_Due_60
+            lbl90Days.Value = .Past_Due_90
+            lbl120Days.Value = .Past_Due_120
+            lblBalance.Value = .Past_Due_30 + .Past_Due_60 + .Past_Due_90 + .Past_Due_120
+        End With
+    End Sub
+
+    Private Sub EditCustomer()
+        If ugCustomerSearch.Selected.Rows.Count <> 0 Then
+            ' As for invoices, the window title is the duplicate check.
+            If SelectForms(ugCustomerSearch.Selected.Rows(0).Cells(3).Text.ToString & " - Customer Details") = True Then
+
+            Else
+                Dim fCustData As New frmCustomerDetail
+                fCustData.Company = Me
+                fCustData.Text = ugCustomerSearch.Selected.Rows(0).Cells(3).Text.ToString & " - Customer Details"
+                fCustData.hdrCustomer.Text = ugCustomerSearch.Selected.Rows(0).Cells(3).Text.ToString & " - Customer Details"
+                fCustData.CustomerID = CLng(ugCustomerSearch.Selected.Rows(0).Cells(0).Text.ToString)
+                fCustData.Show()
+                fMain.ChildFormsList()
+                fCustData = Nothing
+            End If
+        End If
+    End Sub
+
+    Public Sub AddNewCustomer()
+        Dim fCustData As New frmCustomerDetail
+        fCustData.Company = Me
+        ' CustomerID 0 is the value passed for a new customer.
+        fCustData.CustomerID = 0
+        fCustData.Show()
+        fMain.ChildFormsList()
+        fCustData = Nothing
+    End Sub
+
+    Private Sub tsbAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAdd.Click
+        AddNewCustomer()
+    End Sub
+
+    Private Sub tsbEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEdit.Click, ugCustomerSearch.DoubleClick
+        EditCustomer()
+    End Sub
+
+    Private Sub ugCustomerCategories_InitializeLayout(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ugCustomerCategories.InitializeLayout, ugProductCategories.InitializeLayout
+        e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
+        e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
+        e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
+        ' Column 0 holds the category ID that the rename reads.
+        e.Layout.Bands(0).Columns(0).Hidden = True
+    End Sub
+
+    Private Sub cmdCustomerCategoryNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomerCategoryNew.Click
+        Dim sName As String = InputBox("Name of the new customer category:", "New Category").Trim
+        If sName = "" Then Exit Sub
+        cCustCats = New CustomerCategories.csCustomerCategories
+        cCustCats.Category_Name = sName
+        cCustCats.InsertCustomerCategories()
+        If cCustCats.ErrorReturn <> "" Then MessageBox.Show(cCustCats.ErrorReturn)
+        LoadCustomerCategories()
+    End Sub
+
+    Private Sub cmdCustomerCategoryEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomerCategoryEdit.Click, ugCustomerCategories.DoubleClick
+        If ugCustomerCategories.Selected.Rows.Count = 0 Then Exit Sub
+        Dim sName As String = InputBox("New name of the customer category:", "Rename Category", ugCustomerCategories.Selected.Rows(0).Cells(1).Text.ToString).Trim
+        If sName = "" Then Exit Sub
+        cCustCats = New CustomerCategories.csCustomerCategories
+        cCustCats.Category_ID = CLng(ugCustomerCategories.Selected.Rows(0).Cells(0).Text.ToString)
+        cCustCats.Category_Name = sName
+        cCustCats.UpdateCustomerCategories()
+        If cCustCats.ErrorReturn <> "" Then MessageBox.Show(cCustCats.ErrorReturn)
+        LoadCustomerCategories()
+        LoadAllCustomers()
+    End Sub
+
+#End Region
+
+#Region "Products"
+
+    Private Sub cmdSearchProducts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSearchProducts.Click
+        LoadAllProducts()
+    End Sub
+
+    Private Sub cmdProductReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProductReset.Click
+        txtProductSearchText.Text = ""
+        cboProductSearchField.Text = cSettings.P_Search_Field
+        cboProductSearchType.Text = cSettings.P_Search_Type
+        ResetProductFields()
+        LoadAllProducts()
+    End Sub
+
+    Private Sub ugProductResults_InitializeLayout(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ugProductResults.InitializeLayout
+        e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
+        e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
+        e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
+        ' Column 0 holds the product ID; column 8 is the price.
+        e.Layout.Bands(0).Columns(0).Hidden = True
+        e.Layout.Bands(0).Columns(8).Style = Infragistics.Win.UltraWinGrid.ColumnStyle.Currency
+    End Sub
+
+    Private Sub ugProductResults_AfterSelectChange(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.AfterSelectChangeEventArgs) Handles ugProductResults.AfterSelectChange
+        If ugProductResults.Selected.Rows.Count <> 0 Then
+            LoadProduct(CLng(ugProductResults.Selected.Rows(0).Cells(0).Text.ToString), ugProductResults.Selected.Rows(0).Cells(6).Text.ToString)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the product pane; the category name comes from the search row, which joins it.
+    ''' </summary>
+    Private Sub LoadProduct(ByVal lProductID As Long, ByVal sCategory As String)
+        cProd = New csProducts
+        cProd.Product_ID = lProductID
+        cProd.SelectProducts()
+
+        ResetProductFields()
+
+        With cProd
+            lblProductNumber.Text = .Product_Number
+            lblProductName.Text = .Product_Name
+            lblProductSKU.Text = .SKU
+            lblProductCategory.Text = sCategory
+            lblProductStatus.Text = .Status
+            lblProductType.Text = If(.Service, "Service", "Product")
+            lblProductStock.Text = .Stock.ToString
+            lblProductLow.Text = .Low_Limit.ToString
+            lblProductLocation.Text = .Bin_Location
+            lblProductCost.Value = .Cost
+            lblProductPrice.Value = .Price
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' The product editor has no link back to this form, so the list is searched again when it
+    ''' closes.
+    ''' </summary>
+    Private Sub ShowProductEditor(ByVal fProduct As Products.frmProductDetails)
+        AddHandler fProduct.FormClosed, Sub() LoadAllProducts()
+        fProduct.Show()
+        fMain.ChildFormsList()
+    End Sub
+
+    Private Sub tsbAddProduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddProduct.Click
+        ShowProductEditor(New Products.frmProductDetails)
+    End Sub
+
+    Private Sub tsbEditProduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEditProduct.Click, ugProductResults.DoubleClick
+        If ugProductResults.Selected.Rows.Count = 0 Then Exit Sub
+        If SelectForms(ugProductResults.Selected.Rows(0).Cells(4).Text.ToString & " - Product Details") = True Then Exit Sub
+        Dim fProduct As New Products.frmProductDetails
+        fProduct.Text = ugProductResults.Selected.Rows(0).Cells(4).Text.ToString & " - Product Details"
+        fProduct.Product_ID = CLng(ugProductResults.Selected.Rows(0).Cells(0).Text.ToString)
+        ShowProductEditor(fProduct)
+    End Sub
+
+    Private Sub cmdProductAddCategory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProductAddCategory.Click
+        Dim sName As String = InputBox("Name of the new product category:", "New Category").Trim
+        If sName = "" Then Exit Sub
+        cProdCats = New ProductCategories.csProductCategories
+        cProdCats.Category_Name = sName
+        cProdCats.InsertProductCategories()
+        If cProdCats.ErrorReturn <> "" Then MessageBox.Show(cProdCats.ErrorReturn)
+        LoadProductCategories()
+    End Sub
+
+    Private Sub cmdProductEditCategory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProductEditCategory.Click, ugProductCategories.DoubleClick
+        If ugProductCategories.Selected.Rows.Count = 0 Then Exit Sub
+        Dim sName As String = InputBox("New name of the product category:", "Rename Category", ugProductCategories.Selected.Rows(0).Cells(1).Text.ToString).Trim
+        If sName = "" Then Exit Sub
+        cProdCats = New ProductCategories.csProductCategories
+        cProdCats.Category_ID = CLng(ugProductCategories.Selected.Rows(0).Cells(0).Text.ToString)
+        cProdCats.Category_Name = sName
+        cProdCats.UpdateProductCategories()
+        If cProdCats.ErrorReturn <> "" Then MessageBox.Show(cProdCats.ErrorReturn)
+        LoadProductCategories()
+        LoadAllProducts()
+    End Sub
+
+#End Region
+
+#Region "Quotes"
+
+    Private Sub ugQuoteResults_InitializeLayout(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ugQuoteResults.InitializeLayout
+        e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
+        e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
+        e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
+        ' Column 0 holds the quote ID and column 4 the text used in the title; column 6 is the total.
+        e.Layout.Bands(0).Columns(0).Hidden = True
+        e.Layout.Bands(0).Columns(6).Style = Infragistics.Win.UltraWinGrid.ColumnStyle.Currency
+    End Sub
+
+    Private Sub ugQuoteResults_AfterSelectChange(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinGrid.AfterSelectChangeEventArgs) Handles ugQuoteResults.AfterSelectChange
+        If ugQuoteResults.Selected.Rows.Count <> 0 Then
+            LoadQuote(CLng(ugQuoteResults.Selected.Rows(0).Cells(0).Text.ToString))
+        End If
+    End Sub
+
+    Private Sub LoadQuote(ByVal lQuoteID As Long)
+        cQuote = New csQuotes
+        cQuote.Quote_ID = lQuoteID
+        cQuote.SelectQuotes()
+
+        ResetQuoteFields()
+
+        With cQuote
+            lblQuoteDateCreated.Text = .Date_Created.ToShortDateString
+            lblQuoteStatus.Text = .Status
+            lblQuoteCustomer.Text = .Customer_Name
+            lblQuoteAddress1.Text = .Bill_Street1
+            lblQuoteAddress2.Text = .Bill_Street2
+            lblQuoteCSZ.Text = .Bill_City & " " & .Bill_State & ", " & .Bill_Zip
+            lblQuoteTotal.Value = .Total
+        End With
+
+        cQuoteItems = New csQuoteItemsList
+        cQuoteItems.Quote_ID = lQuoteID
+        cQuoteItems.SelectQuoteItems()
+        If cQuoteItems.ErrorReturn <> "" Then MessageBox.Show(cQuoteItems.ErrorReturn)
+        ugQuoteItemsResults.DataSource = cQuoteItems.QuoteItems
+    End Sub
+
+    Private Sub EditQuote()
+        If ugQuoteResults.Selected.Rows.Count <> 0 Then
+            If SelectForms(ugQuoteResults.Selected.Rows(0).Cells(4).Text.ToString & " - Quote Details") = True Then
+
+            Else
+                Dim fQuoteData As New frmQuote
+                fQuoteData.Company = Me
+                fQuoteData.SetDefaults()
+                fQuoteData.Text = ugQuoteResults.Selected.Rows(0).Cells(4).Text.ToString & " - Quote Details"
+                fQuoteData.hdrQuote.Text = ugQuoteResults.Selected.Rows(0).Cells(4).Text.ToString & " - Quote Details"
+                fQuoteData.QuoteID = CInt(ugQuoteResults.Selected.Rows(0).Cells(0).Text.ToString)
+                fQuoteData.Show()
+                fMain.ChildFormsList()
+                fQuoteData = Nothing
+            End If
+        End If
+    End Sub
+
+    Public Sub AddNewQuote()
+        Dim fQuoteData As New frmQuote
+        fQuoteData.Company = Me
+        fQuoteData.QuoteID = 0
+        fQuoteData.lblStatus.Text = "Pending"
+        fQuoteData.SetDefaults()
+        fQuoteData.Show()
+        fMain.ChildFormsList()
+        fQuoteData = Nothing
+    End Sub
+
+    Private Sub tsbAddQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddQuote.Click
+        AddNewQuote()
+    End Sub
+
+    Private Sub tsbEditQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEditQuote.Click, ugQuoteResults.DoubleClick
+        EditQuote()
+    End Sub
+
+#End Region
+
 End Class

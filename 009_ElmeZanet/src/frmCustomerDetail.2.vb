@@ -20,6 +20,24 @@ Partial Public Class frmCustomerDetail
     Private WithEvents cboCustomerCategory As Infragistics.Win.UltraWinGrid.UltraCombo
     Private WithEvents cboCustomerStatus As Infragistics.Win.UltraWinGrid.UltraCombo
 
+    ''' <summary>
+    ''' The customer to show: 0 for a new one. Set it after Company and before Show.
+    ''' </summary>
+    Public WriteOnly Property CustomerID() As Long
+        Set(ByVal value As Long)
+            lCustomerID = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The dashboard that opened this form; its customer list is searched again after a save.
+    ''' </summary>
+    Public WriteOnly Property Company() As frmCompany
+        Set(ByVal value As frmCompany)
+            fComp = value
+        End Set
+    End Property
+
     Private Sub txtTax1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         ' Digits, control keys such as backspace, and the decimal point pass. Every other key is
         ' dropped.
@@ -293,7 +311,7 @@ Partial Public Class frmCustomerDetail
             'update invoice
             cInvoice.UpdateInvoices()
             'update list
-            LoadGrids()
+            LoadCustomerInvoices() : LoadCustomerPayments() : LoadCustomerQuotes()
             'destroy all objects
             frmPayment = Nothing
             cInvoice = Nothing
