@@ -21,6 +21,22 @@ Public Module TestDatabase
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "PCInvXE.vdb3"), Path.Combine(Folder, "PCInvXE.vdb3"), True)
     End Sub
 
+    ''' <summary>Runs the message loop until the condition holds (at most 30 seconds).</summary>
+    Public Sub Pump(ByVal bDone As Func(Of Boolean))
+        Dim dtEnd = Date.Now.AddSeconds(30)
+        While Not bDone() AndAlso Date.Now < dtEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>The licence service stand-in on 127.0.0.1, as start.sh runs it.</summary>
+    Public Function StartLicenceService() As Process
+        Dim p = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LicenceService.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        p.StandardOutput.ReadLine()
+        Return p
+    End Function
+
 End Module
 
 Public Class SmtpListener

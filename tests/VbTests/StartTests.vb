@@ -1,0 +1,32 @@
+Imports ElmeZa.net
+
+Public Class StartTests
+
+    <Fact>
+    Public Sub StartShowsTheDashboardWithTheSeededCustomersAndCompanyZero()
+        TestDatabase.Fresh()
+        Dim licence = TestDatabase.StartLicenceService()
+        Try
+            Dim fMain As New frmMain
+            fMain.Show()
+            ' frmCompany's Shown runs the loading steps in frmLoading, then CheckReg sets the title.
+            TestDatabase.Pump(Function() fMain.Text.StartsWith("EvraTix XE Lite"))
+            ' The maximized MDI child adds its own title after this.
+            Assert.StartsWith("EvraTix XE Lite 0 - 2.93", fMain.Text)
+            Assert.Equal(2, fMain.fmComp.utpDashBoard.Tiles.Count)
+
+            Dim dtCustomers = CType(fMain.fmComp.ugCustomerSearch.DataSource, DataTable)
+            Assert.Equal({"Acme Supplies", "Blue Sky Traders"}, dtCustomers.Rows.Cast(Of DataRow).Select(Function(r) r("Customer Name").ToString).ToArray)
+
+            fMain.tsbInvoices.PerformClick()
+            Assert.Equal("Invoices", fMain.fmComp.utcDashboard.SelectedTab.Text)
+            fMain.tsbCustomers.PerformClick()
+            Assert.Equal("Customers", fMain.fmComp.hdrHeader.Text)
+            ' Closing would show frmShowAds and End the process, so the window is only hidden.
+            fMain.Hide()
+        Finally
+            licence.Kill()
+        End Try
+    End Sub
+
+End Class
