@@ -188,4 +188,30 @@ Module modTools
         SystemPrinters = dt
 
     End Function
+    ''' <summary>
+    ''' The number for a new invoice: the settings' prefix and next number, which then advances.
+    ''' </summary>
+    Public Function NewInvoiceNumber() As String
+        Dim cSettings As New Settings.csSettings
+        cSettings.SelectSettings()
+        NewInvoiceNumber = cSettings.Invoice_Prefix & cSettings.Next_Invoice_Number.ToString
+        cSettings.Next_Invoice_Number += 1
+        cSettings.UpdateSettings()
+    End Function
+
+    Public Function NewCustomerNumber() As String
+        Dim cSettings As New Settings.csSettings
+        cSettings.SelectSettings()
+        NewCustomerNumber = cSettings.Customer_Prefix & cSettings.Next_Customer_Number.ToString
+        cSettings.Next_Customer_Number += 1
+        cSettings.UpdateSettings()
+    End Function
+
+    Public Function NewQuoteNumber() As String
+        Dim cSettings As New Settings.csSettings
+        cSettings.SelectSettings()
+        NewQuoteNumber = cSettings.Quote_Prefix & cSettings.Next_Quote_Number.ToString
+        cSettings.Next_Quote_Number += 1
+        cSettings.UpdateSettings()
+    End Function
 End Module
