@@ -481,7 +481,10 @@ Partial Public Class frmCompany
 
     Private Sub cmdCustomerCategoryNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomerCategoryNew.Click
         Dim sName As String = InputBox("Name of the new customer category:", "New Category").Trim
-        If sName = "" Then Exit Sub
+        If sName <> "" Then AddCustomerCategory(sName)
+    End Sub
+
+    Friend Sub AddCustomerCategory(ByVal sName As String)
         cCustCats = New CustomerCategories.csCustomerCategories
         cCustCats.Category_Name = sName
         cCustCats.InsertCustomerCategories()
@@ -492,7 +495,13 @@ Partial Public Class frmCompany
     Private Sub cmdCustomerCategoryEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomerCategoryEdit.Click, ugCustomerCategories.DoubleClick
         If ugCustomerCategories.Selected.Rows.Count = 0 Then Exit Sub
         Dim sName As String = InputBox("New name of the customer category:", "Rename Category", ugCustomerCategories.Selected.Rows(0).Cells(1).Text.ToString).Trim
-        If sName = "" Then Exit Sub
+        If sName <> "" Then RenameCustomerCategory(sName)
+    End Sub
+
+    ''' <summary>
+    ''' Renames the category selected in the grid; the customer list shows the new name.
+    ''' </summary>
+    Friend Sub RenameCustomerCategory(ByVal sName As String)
         cCustCats = New CustomerCategories.csCustomerCategories
         cCustCats.Category_ID = CLng(ugCustomerCategories.Selected.Rows(0).Cells(0).Text.ToString)
         cCustCats.Category_Name = sName
@@ -574,16 +583,19 @@ Partial Public Class frmCompany
 
     Private Sub tsbEditProduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEditProduct.Click, ugProductResults.DoubleClick
         If ugProductResults.Selected.Rows.Count = 0 Then Exit Sub
-        If SelectForms(ugProductResults.Selected.Rows(0).Cells(4).Text.ToString & " - Product Details") = True Then Exit Sub
+        ' The product editor titles itself "Edit" and the product's name when it loads one.
+        If SelectForms("Edit " & ugProductResults.Selected.Rows(0).Cells(4).Text.ToString) = True Then Exit Sub
         Dim fProduct As New Products.frmProductDetails
-        fProduct.Text = ugProductResults.Selected.Rows(0).Cells(4).Text.ToString & " - Product Details"
         fProduct.Product_ID = CLng(ugProductResults.Selected.Rows(0).Cells(0).Text.ToString)
         ShowProductEditor(fProduct)
     End Sub
 
     Private Sub cmdProductAddCategory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProductAddCategory.Click
         Dim sName As String = InputBox("Name of the new product category:", "New Category").Trim
-        If sName = "" Then Exit Sub
+        If sName <> "" Then AddProductCategory(sName)
+    End Sub
+
+    Friend Sub AddProductCategory(ByVal sName As String)
         cProdCats = New ProductCategories.csProductCategories
         cProdCats.Category_Name = sName
         cProdCats.InsertProductCategories()
@@ -594,7 +606,13 @@ Partial Public Class frmCompany
     Private Sub cmdProductEditCategory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProductEditCategory.Click, ugProductCategories.DoubleClick
         If ugProductCategories.Selected.Rows.Count = 0 Then Exit Sub
         Dim sName As String = InputBox("New name of the product category:", "Rename Category", ugProductCategories.Selected.Rows(0).Cells(1).Text.ToString).Trim
-        If sName = "" Then Exit Sub
+        If sName <> "" Then RenameProductCategory(sName)
+    End Sub
+
+    ''' <summary>
+    ''' Renames the category selected in the grid; the product list shows the new name.
+    ''' </summary>
+    Friend Sub RenameProductCategory(ByVal sName As String)
         cProdCats = New ProductCategories.csProductCategories
         cProdCats.Category_ID = CLng(ugProductCategories.Selected.Rows(0).Cells(0).Text.ToString)
         cProdCats.Category_Name = sName

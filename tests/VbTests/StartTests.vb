@@ -7,10 +7,8 @@ Public Class StartTests
         TestDatabase.Fresh()
         Dim licence = TestDatabase.StartLicenceService()
         Try
-            Dim fMain As New frmMain
-            fMain.Show()
             ' frmCompany's Shown runs the loading steps in frmLoading, then CheckReg sets the title.
-            TestDatabase.Pump(Function() fMain.Text.StartsWith("EvraTix XE Lite"))
+            Dim fMain = TestDatabase.StartDashboard()
             ' The maximized MDI child adds its own title after this.
             Assert.StartsWith("EvraTix XE Lite 0 - 2.93", fMain.Text)
             Assert.Equal(2, fMain.fmComp.utpDashBoard.Tiles.Count)

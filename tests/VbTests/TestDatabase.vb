@@ -30,6 +30,26 @@ Public Module TestDatabase
         End While
     End Sub
 
+    ''' <summary>The main window as the program starts it, once its loading steps have run.</summary>
+    Public Function StartDashboard() As ElmeZa.net.frmMain
+        Dim fMain As New ElmeZa.net.frmMain
+        fMain.Show()
+        Pump(Function() fMain.Text.StartsWith("EvraTix XE Lite"))
+        Return fMain
+    End Function
+
+    ''' <summary>Closes every message box the code under test shows, while the timer runs.</summary>
+    Public Function CloseMessageBoxes() As Timer
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray
+                                     If f.GetType.Name = "MessageBoxForm" Then f.Close()
+                                 Next
+                             End Sub
+        tmr.Start()
+        Return tmr
+    End Function
+
     ''' <summary>The licence service stand-in on 127.0.0.1, as start.sh runs it.</summary>
     Public Function StartLicenceService() As Process
         Dim p = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "LicenceService.exe") & """") With {.UseShellExecute = False, .RedirectStandardOutput = True})

@@ -1,0 +1,44 @@
+using System.Linq;
+using System.Windows.Forms;
+using Products;
+using Xunit;
+
+namespace CSharpTests
+{
+    public class ProductDetailsTests
+    {
+        public ProductDetailsTests() { TestDatabase.Fresh(); }
+
+        [Fact]
+        public void EditorShowsTheStoredProductWithItsCategoryAndSavesAnEdit()
+        {
+            csProducts product = new csProducts { Category_ID = 2, Product_Number = "P-9", Product_Name = "Hammer", Price = 12.5m, Stock = 4 };
+            product.InsertProducts();
+
+            frmProductDetails form = new frmProductDetails();
+            form.Product_ID = product.Product_ID;
+            form.Show();
+            Assert.Equal("Edit Hammer", form.Text);
+            Assert.Equal("P-9", form.txtProductNumber.Text);
+            Assert.Equal("4", form.txtProductStock.Text);
+
+            form.txtProductDescription.Text = "Claw hammer";
+            Timer closer = new Timer { Interval = 100 };
+            closer.Tick += (s, e) =>
+            {
+                foreach (Form f in Application.OpenForms.Cast<Form>().ToArray())
+                    if (f.GetType().Name == "MessageBoxForm") f.Close();
+            };
+            closer.Start();
+            form.tsbEdit.PerformClick();
+            closer.Stop();
+
+            csProducts saved = new csProducts { Product_ID = product.Product_ID };
+            saved.SelectProducts();
+            Assert.Equal("Claw hammer", saved.Description);
+            // The category combo showed the stored category, so the save kept it.
+            Assert.Equal(2, saved.Category_ID);
+            Assert.Equal(12.5m, saved.Price);
+        }
+    }
+}
