@@ -19,6 +19,10 @@ Public Module TestDatabase
         Directory.CreateDirectory(Path.Combine(Folder, "Data"))
         Directory.CreateDirectory(Path.Combine(Folder, "Invoice Reports"))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "PCInvXE.vdb3"), Path.Combine(Folder, "PCInvXE.vdb3"), True)
+        ' The report definitions, as start.sh installs them.
+        For Each sReport In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Invoice Reports"), "*.xml")
+            File.Copy(sReport, Path.Combine(Folder, "Invoice Reports", Path.GetFileName(sReport)), True)
+        Next
     End Sub
 
     ''' <summary>Runs the message loop until the condition holds (at most 30 seconds).</summary>
