@@ -317,5 +317,14 @@ Partial Public Class frmInvoice
     Private cShip As Settings.csShipping
     Private cTotals As Invoices.csCalcInvoice
     Private cCustInv As Invoices.csInvCustomers
+    ''' <summary>
+    ''' True once SetDefaults has made the objects above, so that InvoiceID and CustomerID can load
+    ''' at once when they are set after it, or be loaded by SetDefaults when they are set before.
+    ''' </summary>
+    Private bDefaultsSet As Boolean
+    ''' <summary>
+    ''' True while code fills the controls, so that their change events do not act as a user's pick.
+    ''' </summary>
+    Private bLoading As Boolean
 
 End Class
