@@ -38,7 +38,200 @@ Partial Public Class frmCustomerDetail
         End Set
     End Property
 
-    Private Sub txtTax1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub frmCustomerDetail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        cCust = New csCustomers
+        cTemplate = New csTemplates
+        cSettings = New csSettings
+        cCustPay = New csInvoicePayments
+        cCustCats = New csCustomerCategories
+
+        LoadDropDowns()
+
+        If lCustomerID = 0 Then
+            SetDefaults()
+        Else
+            LoadCustomer()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows customer lCustomerID with its aged balances, invoices, payments and quotes. A fresh
+    ''' csCustomers is read each time, so nothing of an earlier read stays.
+    ''' </summary>
+    Private Sub LoadCustomer()
+        cCust = New csCustomers
+        cCust.Customer_ID = lCustomerID
+        cCust.SelectCustomers()
+        If cCust.ErrorReturn <> "" Then MessageBox.Show(cCust.ErrorReturn)
+
+        With cCust
+            txtCustNumber.Text = .Customer_Number
+            txtCustConName.Text = .Customer_Name
+            cboCustomerStatus.Value = .Customer_Status
+            cboCustomerCategory.Value = .Category_ID
+            txtCustConPhone.Text = .Contact_Phone1
+            txtCustConEmail.Text = .Contact_Email
+
+            txtCustBillName.Text = .Bill_Name
+            txtCustBillAddr1.Text = .Bill_Street1
+            txtCustBillAddr2.Text = .Bill_Street2
+            txtCustBillCity.Text = .Bill_City
+            txtCustBillState.Text = .Bill_State
+            txtCustBillPostal.Text = .Bill_Zip
+
+            chkShipSameBill.Checked = .Ship_Same_Bill
+            txtCustShipToName.Text = .Ship_Name
+            txtCustShipToAddress1.Text = .Ship_Street1
+            txtCustShipToAddress2.Text = .Ship_Street2
+            txtCustShipToCity.Text = .Ship_City
+            txtCustShipToState.Text = .Ship_State
+            txtCustShipToPostal.Text = .Ship_Zip
+
+            txtCustContactName.Text = .Contact_Name
+            txtCustContactTitle.Text = .Contact_Title
+            txtCustContactPhone2.Text = .Contact_Phone2
+            txtCustContactFax.Text = .Contact_Fax
+
+            txtTax1.Text = .Tax_Rate.ToString
+            txtTax2.Text = .Tax_Rate2.ToString
+            If .Tax_Exempt Then
+                cboExempt.Value = "Yes"
+            Else
+                cboExempt.Value = "No"
+            End If
+            cboPaymentType.Value = .Payment_Type
+            cboPaymentTerms.Value = .Payment_Terms
+            cboInvoiceTemplate.Value = .Invoice_Template
+            cboQuoteTemplate.Value = .Quote_Template
+            chkCustomerMailingList.Checked = .Mailing_List
+            chkCustomerEmailInvoice.Checked = .Email_Invoice
+            chkCustomerPaperInvoice.Checked = .Paper_Invoice
+            chkCustomerAlwaysForwardBalances.Checked = .Always_Forward
+            chkCustomerPenalizeBalanceForward.Checked = .Penalize_Forward
+
+            txtCustCCNameOnCard.Text = .CC_Name
+            txtCustCCCardNumber.Text = .CC_Number
+            txtCustCCExpMonth.Text = .CC_Exp_Month
+            txtCustCCExpYear.Text = .CC_Exp_Year
+            txtCustCCCVV.Text = .CC_CVV
+            txtCustCHKAccountNum.Text = .CHK_Account_Num
+            txtCustCHKRouting.Text = .CHK_Routing
+
+            txtNotes.Text = .Customer_Notes
+
+            lbl30Days.Value = .Past_Due_30
+            lbl60Days.Value = .Past_Due_60
+            lbl90Days.Value = .Past_Due_90
+            lbl120Days.Value = .Past_Due_120
+            lblBalance.Value = .Past_Due_30 + .Past_Due_60 + .Past_Due_90 + .Past_Due_120
+        End With
+
+        LoadCustomerInvoices() : LoadCustomerPayments() : LoadCustomerQuotes()
+    End Sub
+
+    ''' <summary>
+    ''' Saves the fields into cCust, so values the form does not show (the countries) keep what was
+    ''' read. A new customer is inserted and takes the next customer number unless one was typed.
+    ''' </summary>
+    Private Sub SaveCustomer()
+        If lCustomerID = 0 AndAlso txtCustNumber.Text = "" Then txtCustNumber.Text = NewCustomerNumber()
+
+        If chkShipSameBill.Checked Then
+            txtCustShipToName.Text = txtCustBillName.Text
+            txtCustShipToAddress1.Text = txtCustBillAddr1.Text
+            txtCustShipToAddress2.Text = txtCustBillAddr2.Text
+            txtCustShipToCity.Text = txtCustBillCity.Text
+            txtCustShipToState.Text = txtCustBillState.Text
+            txtCustShipToPostal.Text = txtCustBillPostal.Text
+        End If
+
+        With cCust
+            .Customer_ID = lCustomerID
+            .Customer_Number = txtCustNumber.Text
+            .Customer_Name = txtCustConName.Text
+            .Customer_Status = cboCustomerStatus.Text
+            .Category_ID = CLng(cboCustomerCategory.Value)
+            .Contact_Phone1 = txtCustConPhone.Text
+            .Contact_Email = txtCustConEmail.Text
+
+            .Bill_Name = txtCustBillName.Text
+            .Bill_Street1 = txtCustBillAddr1.Text
+            .Bill_Street2 = txtCustBillAddr2.Text
+            .Bill_City = txtCustBillCity.Text
+            .Bill_State = txtCustBillState.Text
+            .Bill_Zip = txtCustBillPostal.Text
+
+            .Ship_Same_Bill = chkShipSameBill.Checked
+            .Ship_Name = txtCustShipToName.Text
+            .Ship_Street1 = txtCustShipToAddress1.Text
+            .Ship_Street2 = txtCustShipToAddress2.Text
+            .Ship_City = txtCustShipToCity.Text
+            .Ship_State = txtCustShipToState.Text
+            .Ship_Zip = txtCustShipToPostal.Text
+
+            .Contact_Name = txtCustContactName.Text
+            .Contact_Title = txtCustContactTitle.Text
+            .Contact_Phone2 = txtCustContactPhone2.Text
+            .Contact_Fax = txtCustContactFax.Text
+
+            ' The key filter lets only digits and the decimal point into the rates; Val reads an
+            ' empty box as 0.
+            .Tax_Rate = Val(txtTax1.Text)
+            .Tax_Rate2 = Val(txtTax2.Text)
+            .Tax_Exempt = (cboExempt.Text = "Yes")
+            .Payment_Type = cboPaymentType.Text
+            .Payment_Terms = cboPaymentTerms.Text
+            .Invoice_Template = cboInvoiceTemplate.Text
+            .Quote_Template = cboQuoteTemplate.Text
+            .Mailing_List = chkCustomerMailingList.Checked
+            .Email_Invoice = chkCustomerEmailInvoice.Checked
+            .Paper_Invoice = chkCustomerPaperInvoice.Checked
+            .Always_Forward = chkCustomerAlwaysForwardBalances.Checked
+            .Penalize_Forward = chkCustomerPenalizeBalanceForward.Checked
+
+            .CC_Name = txtCustCCNameOnCard.Text
+            .CC_Number = txtCustCCCardNumber.Text
+            .CC_Exp_Month = txtCustCCExpMonth.Text
+            .CC_Exp_Year = txtCustCCExpYear.Text
+            .CC_CVV = txtCustCCCVV.Text
+            .CHK_Account_Num = txtCustCHKAccountNum.Text
+            .CHK_Routing = txtCustCHKRouting.Text
+
+            .Customer_Notes = txtNotes.Text
+
+            If lCustomerID = 0 Then
+                .InsertCustomers()
+                lCustomerID = .Customer_ID
+            Else
+                .UpdateCustomers()
+            End If
+
+            If .ErrorReturn <> "" Then
+                MessageBox.Show(.ErrorReturn)
+                Exit Sub
+            End If
+        End With
+
+        ' The same title the dashboard gives an opened customer, so it finds this window.
+        Me.Text = txtCustConName.Text & " - Customer Details"
+        hdrCustomer.Text = txtCustConName.Text & " - Customer Details"
+
+        If fComp IsNot Nothing Then fComp.LoadAllCustomers()
+    End Sub
+
+    Private Sub tsbEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEdit.Click
+        SaveCustomer()
+    End Sub
+
+    Private Sub tsbReload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbReload.Click
+        If lCustomerID <> 0 Then LoadCustomer()
+    End Sub
+
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
+        Me.Close()
+    End Sub
+
+    Private Sub txtTax1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTax1.KeyPress
         ' Digits, control keys such as backspace, and the decimal point pass. Every other key is
         ' dropped.
         If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) And Not e.KeyChar = "." Then
@@ -46,7 +239,7 @@ Partial Public Class frmCustomerDetail
         End If
     End Sub
 
-    Private Sub txtTax2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtTax2_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTax2.KeyPress
         ' Same key filter as the first tax rate box.
         If Not Char.IsDigit(e.KeyChar) And Not Char.IsControl(e.KeyChar) And Not e.KeyChar = "." Then
             e.Handled = True
@@ -112,7 +305,7 @@ Partial Public Class frmCustomerDetail
         cboCustomerCategory.DataSource = cCustCats.CustomerCategories
     End Sub
 
-    Private Sub cboInvoiceTemplate_InitializeLayout_1(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboInvoiceTemplate_InitializeLayout_1(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboInvoiceTemplate.InitializeLayout
         'hide the column headers
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
@@ -127,7 +320,7 @@ Partial Public Class frmCustomerDetail
         e.Layout.Bands(0).Columns(5).Hidden = True
     End Sub
 
-    Private Sub cboQuoteTemplate_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboQuoteTemplate_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboQuoteTemplate.InitializeLayout
         'hide the column headers
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
@@ -140,7 +333,7 @@ Partial Public Class frmCustomerDetail
         e.Layout.Bands(0).Columns(5).Hidden = True
     End Sub
 
-    Private Sub cboPaymentTerms_InitializeLayout_1(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboPaymentTerms_InitializeLayout_1(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboPaymentTerms.InitializeLayout
         'hide the column headers
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
@@ -148,7 +341,7 @@ Partial Public Class frmCustomerDetail
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboPaymentType_InitializeLayout_1(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboPaymentType_InitializeLayout_1(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboPaymentType.InitializeLayout
         'hide the column headers
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
@@ -156,7 +349,7 @@ Partial Public Class frmCustomerDetail
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboExempt_InitializeLayout_1(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboExempt_InitializeLayout_1(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboExempt.InitializeLayout
         'hide the column headers
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
@@ -164,7 +357,7 @@ Partial Public Class frmCustomerDetail
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboCustomerStatus_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboCustomerStatus_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboCustomerStatus.InitializeLayout
         'hide the column headers
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
@@ -172,7 +365,7 @@ Partial Public Class frmCustomerDetail
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboCustomerCategory_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboCustomerCategory_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboCustomerCategory.InitializeLayout
         'hide the column headers
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
@@ -182,7 +375,7 @@ Partial Public Class frmCustomerDetail
         e.Layout.Bands(0).Columns(0).Hidden = True
     End Sub
 
-    Private Sub chkShipSameBill_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub chkShipSameBill_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkShipSameBill.CheckedChanged
         ' When shipping matches billing, the ship-to fields are disabled rather than cleared.
         If chkShipSameBill.Checked Then
             ugbShipToInformation.Enabled = False
@@ -202,11 +395,11 @@ Partial Public Class frmCustomerDetail
         If cCustInv.ErrorReturn <> "" Then MessageBox.Show(cCustInv.ErrorReturn)
     End Sub
 
-    Private Sub ugInvoices_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ugInvoices_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ugInvoices.DoubleClick
         EditInvoice()
     End Sub
 
-    Private Sub ugInvoices_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub ugInvoices_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ugInvoices.InitializeLayout
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
         e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
@@ -259,15 +452,15 @@ Partial Public Class frmCustomerDetail
         LoadCustomerInvoices()
     End Sub
 
-    Private Sub tsbEditInvoiceTab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbEditInvoiceTab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEditInvoiceTab.Click
         EditInvoice()
     End Sub
 
-    Private Sub tsbAddInvoiceTab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbAddInvoiceTab_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddInvoiceTab.Click
         AddNewInvoice()
     End Sub
 
-    Private Sub tsbAddInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbAddInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddInvoice.Click
         AddNewInvoice()
     End Sub
 
@@ -299,6 +492,9 @@ Partial Public Class frmCustomerDetail
             frmPayment.AmountDue = cInvoice.BalanceDue
             frmPayment.Payment_ID = CInt(ugPayments.Selected.Rows(0).Cells(0).Text.ToString)
             frmPayment.ShowDialog()
+            ' The payment form has saved the invoice's payments, balance and status; read them
+            ' again so the update below does not put back the ones read before it opened.
+            cInvoice.SelectInvoices()
             'put invoice information in invoice calc form
             cInvCalc.Tax_Rate = cInvoice.Tax_Rate
             cInvCalc.Tax_Rate2 = cInvoice.Tax_Rate2
@@ -336,11 +532,11 @@ Partial Public Class frmCustomerDetail
         frmPayment = Nothing
     End Sub
 
-    Private Sub ugPayments_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ugPayments_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ugPayments.DoubleClick
         LoadPaymentEditForm()
     End Sub
 
-    Private Sub ugPayments_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub ugPayments_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ugPayments.InitializeLayout
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
         e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
@@ -354,8 +550,30 @@ Partial Public Class frmCustomerDetail
         e.Layout.Bands(0).Columns(7).Style = Infragistics.Win.UltraWinGrid.ColumnStyle.Date
     End Sub
 
-    Private Sub tsbEditPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbEditPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEditPayment.Click
         LoadPaymentEditForm()
+    End Sub
+
+    Private Sub tsbAddPayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddPayment.Click
+        LoadPaymentAddForm()
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the selected payment; its invoice's payments, balance and status are worked out
+    ''' again without it.
+    ''' </summary>
+    Private Sub tsbDeletePayment_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDeletePayment.Click
+        If ugPayments.Selected.Rows.Count = 0 Then Exit Sub
+
+        Dim cPayment As New csInvoicePayments
+        ' Hidden column 0 holds the payment ID and column 1 its invoice ID.
+        cPayment.Payment_ID = CInt(ugPayments.Selected.Rows(0).Cells(0).Text.ToString)
+        cPayment.Invoice_ID = CInt(ugPayments.Selected.Rows(0).Cells(1).Text.ToString)
+        cPayment.DeletePayments()
+        If cPayment.ErrorReturn <> "" Then MessageBox.Show(cPayment.ErrorReturn)
+
+        frmInvoicePayment.UpdateInvoiceBalance(cPayment.Invoice_ID)
+        LoadCustomerInvoices() : LoadCustomerPayments()
     End Sub
 
     Private Sub LoadCustomerQuotes()
@@ -368,11 +586,11 @@ Partial Public Class frmCustomerDetail
         If cCustQuotes.ErrorReturn <> "" Then MessageBox.Show(cCustQuotes.ErrorReturn)
     End Sub
 
-    Private Sub tsbAddQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbAddQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddQuote.Click
         AddNewQuote()
     End Sub
 
-    Private Sub tsbEditQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbEditQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEditQuote.Click
         EditQuote()
     End Sub
 
@@ -403,11 +621,11 @@ Partial Public Class frmCustomerDetail
         frmQuote = Nothing
     End Sub
 
-    Private Sub ugQuoteResults_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ugQuoteResults_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ugQuoteResults.DoubleClick
         EditQuote()
     End Sub
 
-    Private Sub ugQuoteResults_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub ugQuoteResults_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles ugQuoteResults.InitializeLayout
         e.Layout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
         e.Layout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
         e.Layout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
@@ -423,7 +641,7 @@ Partial Public Class frmCustomerDetail
 
     End Sub
 
-    Private Sub tsmiPrintCustomerStatement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsmiPrintCustomerStatement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiPrintCustomerStatement.Click
         Dim lcCustomer As New csCustomerStatement
         Dim lfrmPrintPreview As New frmPrintPreview
 
@@ -436,7 +654,7 @@ Partial Public Class frmCustomerDetail
         lfrmPrintPreview = Nothing
         lcCustomer = Nothing
     End Sub
-    Private Sub tsmiPrintCustomerInvoiceHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsmiPrintCustomerInvoiceHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiPrintCustomerInvoiceHistory.Click
         Dim lcCustomer As New csCustomerStatement
         Dim lfrmPrintPreview As New frmPrintPreview
 
@@ -448,7 +666,7 @@ Partial Public Class frmCustomerDetail
         lcCustomer = Nothing
     End Sub
 
-    Private Sub tsbEmailCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbEmailCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEmailCustomer.Click, cmdEmailCustomer.Click
         Dim lfrmEmail As New frmEmailStatement
         Dim lstr As String
         Dim l As Integer
@@ -490,7 +708,7 @@ Partial Public Class frmCustomerDetail
         lCustomer = Nothing
     End Sub
 
-    Private Sub tsbAddQuote1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbAddQuote1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddQuote1.Click
         AddNewQuote()
     End Sub
 End Class
