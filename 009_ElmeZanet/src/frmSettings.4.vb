@@ -17,7 +17,7 @@ Partial Public Class frmSettings
     ''' Columns 0 and 2 to 5 are hidden, so only column 1 shows. Band 0 must have at least six
     ''' columns, or this throws.
     ''' </summary>
-    Private Sub cboDefaultInvoiceTemplate_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboDefaultInvoiceTemplate_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultInvoiceTemplate.InitializeLayout
         ' One row at a time is selectable, and a click anywhere selects the whole row.
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
@@ -30,42 +30,42 @@ Partial Public Class frmSettings
         e.Layout.Bands(0).Columns(5).Hidden = True
     End Sub
 
-    Private Sub cboDefaultPaymentType_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboDefaultPaymentType_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultPaymentType.InitializeLayout
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboDefaultPaymentTerms_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboDefaultPaymentTerms_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultPaymentTerms.InitializeLayout
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboDefaultInvoicePrinter_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboDefaultInvoicePrinter_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultInvoicePrinter.InitializeLayout
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboDefaultStatementPrinter_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboDefaultStatementPrinter_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultStatementPrinter.InitializeLayout
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboDefaultEnvelopePrinter_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboDefaultEnvelopePrinter_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultEnvelopePrinter.InitializeLayout
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboDefaultEnveloeAddress_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboDefaultEnveloeAddress_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultEnveloeAddress.InitializeLayout
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
@@ -79,7 +79,7 @@ Partial Public Class frmSettings
     ''' <summary>
     ''' The layout matches the invoice template combo, so it needs the same six-column band.
     ''' </summary>
-    Private Sub cboDefaultQuoteTemplate_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboDefaultQuoteTemplate_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultQuoteTemplate.InitializeLayout
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
@@ -91,7 +91,7 @@ Partial Public Class frmSettings
         e.Layout.Bands(0).Columns(5).Hidden = True
     End Sub
 
-    Private Sub cboDefaultQuotePrinter_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs)
+    Private Sub cboDefaultQuotePrinter_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultQuotePrinter.InitializeLayout
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns
@@ -99,7 +99,7 @@ Partial Public Class frmSettings
     End Sub
 #End Region
 
-    Private Sub cboEmailPresets_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cboEmailPresets_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboEmailPresets.ValueChanged
         Try
             ' Cells(2) holds the server and Cells(3) the port. A preset with a blank server leaves
             ' both text boxes unchanged.
@@ -112,7 +112,7 @@ Partial Public Class frmSettings
         End Try
     End Sub
 
-    Private Sub cmdSelectImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdSelectImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSelectImage.Click
         If FileOpenDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Dim fileName = FileOpenDlg.FileName
 
@@ -123,12 +123,12 @@ Partial Public Class frmSettings
         End If
     End Sub
 
-    Private Sub tsbHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbHelp.Click
         Process.Start("http://help.example")
     End Sub
 
 
-    Private Sub cmdTestEmail_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cmdTestEmail_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTestEmail.Click
         ' The test message is sent from and to the invoice-from address, so success shows up in
         ' that inbox. All fields are trimmed before use.
         Dim newEmail As New Email.csEmail With {.sHost = txtEmailSMTPServer.Text.Trim, .sUserName = txtEmailUserName.Text.Trim, .sPassword = txtEmailPassword.Text.Trim, .sEmailFrom = txtEmailInvoiceFrom.Text.Trim, .sEmailTo = txtEmailInvoiceFrom.Text.Trim, .sSubject = "Test Email from EvraTix XE", .sBody = "If you are reading this the email system is working."}
@@ -146,12 +146,11 @@ Partial Public Class frmSettings
         newEmail = Nothing
     End Sub
 
-    Private Sub tsbReload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-
+    Private Sub tsbReload_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbReload.Click
+        LoadSettings()
     End Sub
 
-    Private Sub tsbBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbBackup.Click
 
 
         Dim backupFile As String = BackupDatabase()
@@ -159,7 +158,7 @@ Partial Public Class frmSettings
         MessageBox.Show("Backup complete - The backup file can be located here: " & backupFile)
     End Sub
 
-    Private Sub tsbRestoreBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsbRestoreBackup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbRestoreBackup.Click
 
 
         Dim mydate As Date = Date.Now
