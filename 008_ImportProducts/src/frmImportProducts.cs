@@ -11,7 +11,7 @@ namespace ImportProducts
 {
 	/// <summary>
 	/// Previews a product file in the grid, checks the numeric and bool columns, and adds every row
-	/// to the catalogue only when no checked cell failed.
+	/// to the catalogue, skipping product numbers it already has, only when no checked cell failed.
 	/// </summary>
 	public class frmImportProducts : System.Windows.Forms.Form
 	{
@@ -104,6 +104,7 @@ namespace ImportProducts
                 // match Products.
                 for (int i=0; i<cImportProd.Products.Columns.Count; i++)
                 {
+                    ugProductsSearch.Rows[iCount].Cells[i].Appearance.BackColor = Color.LightGreen;
 
                     // Captions are matched with Contains, so any caption holding "Cost" is
                     // checked, not only an exact match.
@@ -116,6 +117,7 @@ namespace ImportProducts
                             // One bad cell fails the whole file, and red marks are never cleared
                             // within a pass.
                             bFileVerified = false;
+                            bBadLine = true;
                         }
                     }
 
@@ -125,6 +127,7 @@ namespace ImportProducts
                         {
                             ugProductsSearch.Rows[iCount].Cells[i].Appearance.BackColor = Color.Red;
                             bFileVerified = false;
+                            bBadLine = true;
                         }
                     }
 
@@ -134,6 +137,7 @@ namespace ImportProducts
                         {
                             ugProductsSearch.Rows[iCount].Cells[i].Appearance.BackColor = Color.Red;
                             bFileVerified = false;
+                            bBadLine = true;
                         }
                     }
 
@@ -143,6 +147,7 @@ namespace ImportProducts
                         {
                             ugProductsSearch.Rows[iCount].Cells[i].Appearance.BackColor = Color.Red;
                             bFileVerified = false;
+                            bBadLine = true;
                         }
                     }
 
@@ -152,6 +157,7 @@ namespace ImportProducts
                         {
                             ugProductsSearch.Rows[iCount].Cells[i].Appearance.BackColor = Color.Red;
                             bFileVerified = false;
+                            bBadLine = true;
                         }
                     }
 
@@ -163,6 +169,7 @@ namespace ImportProducts
                         {
                             ugProductsSearch.Rows[iCount].Cells[i].Appearance.BackColor = Color.Red;
                             bFileVerified = false;
+                            bBadLine = true;
                         }
                     }
                 }
@@ -217,6 +224,10 @@ namespace ImportProducts
 
             for (int iLoop = 0; iLoop < cImportProd.Products.Columns.Count; iLoop++)
             {
+                if (cImportProd.Products.Columns[iLoop].Caption.Trim() == "ProductNumber" && cProducts.ProductExists(ugProductsSearch.Rows[i].Cells[iLoop].Value.ToString()))
+                {
+                    return;
+                }
                 // The column caption is passed as the field name and every value is passed as
                 // text.
                 cProducts.SetField(cImportProd.Products.Columns[iLoop].Caption.ToString(), ugProductsSearch.Rows[i].Cells[iLoop].Value.ToString());
