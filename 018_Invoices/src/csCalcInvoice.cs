@@ -3,7 +3,8 @@
 //
 // Component Description:
 // Works out the totals of one invoice from its lines (tblInvoiceItems) and payments
-// (tblInvoicePayments) by the tax rules in the settings. Nothing is stored: each total is
+// (tblInvoicePayments) by the tax rules in the settings; given a Quote_ID, those of one quote
+// from its lines (tblQuoteItems), which has no payments. Nothing is stored: each total is
 // worked out again when it is read, so it follows the lines and payments as they are then.
 //**********************************************************************
 using System;
@@ -18,6 +19,7 @@ namespace Invoices
         #region Local Variables
         string sErrorReturn = "";
         long lngInvoice_ID = 0;
+        long lngQuote_ID = 0;
         double dblTax_Rate = 0;
         double dblTax_Rate2 = 0;
         decimal decShipping = 0;
@@ -41,6 +43,13 @@ namespace Invoices
         {
             get { return lngInvoice_ID; }
             set { lngInvoice_ID = value; }
+        }
+
+        /// <summary>When set, the lines are those of this quote and there are no payments.</summary>
+        public long Quote_ID
+        {
+            get { return lngQuote_ID; }
+            set { lngQuote_ID = value; }
         }
 
         /// <summary>Tax rates are percents, e.g. 7.25.</summary>
@@ -123,8 +132,18 @@ namespace Invoices
             blUse_Taxable_Total = settings.Use_Taxable_Total;
             blApply_Tax2_Tax1 = settings.Apply_Tax2_Tax1;
 
-            DataTable dtLines = SelectList("sp_InvoiceItems_Select_List @Invoice_ID");
-            DataTable dtPayments = SelectList("sp_InvoicePayments_Select_Invoice @Invoice_ID");
+            DataTable dtLines;
+            DataTable dtPayments;
+            if (lngQuote_ID != 0)
+            {
+                dtLines = SelectList("sp_QuoteItems_Select_List @Quote_ID", "@Quote_ID", lngQuote_ID);
+                dtPayments = new DataTable();
+            }
+            else
+            {
+                dtLines = SelectList("sp_InvoiceItems_Select_List @Invoice_ID", "@Invoice_ID", lngInvoice_ID);
+                dtPayments = SelectList("sp_InvoicePayments_Select_Invoice @Invoice_ID", "@Invoice_ID", lngInvoice_ID);
+            }
             if (sErrorReturn != "")
             {
                 return;
@@ -215,8 +234,8 @@ namespace Invoices
             return oValue.ToString() != "" && Convert.ToBoolean(oValue);
         }
 
-        /// <summary>Runs a list procedure for Invoice_ID; on an error keeps it in ErrorReturn.</summary>
-        private DataTable SelectList(string sSelect)
+        /// <summary>Runs a list procedure for the id given; on an error keeps it in ErrorReturn.</summary>
+        private DataTable SelectList(string sSelect, string sParameter, long lngID)
         {
             csGlobal globalfunctions = new csGlobal();
             csData data = new csData();
@@ -224,7 +243,7 @@ namespace Invoices
 
             data.ConnVistaDB = globalfunctions.Conn.ToString();
             data.SetCommandSelect(sSelect);
-            data.SetParameterInt("@Invoice_ID", Convert.ToInt32(lngInvoice_ID));
+            data.SetParameterInt(sParameter, Convert.ToInt32(lngID));
             data.ExecuteSelectSQL();
             if (data.ErrorReturn == "")
             {

@@ -58,7 +58,8 @@ namespace Quotes
 
                     // Check for status //
                     string sStatus = "";
-                    if (bActive) { sStatus = sStatus + " Or Status = 'Active'"; }
+                    // A new quote is Pending until it is posted or voided, so it counts as active.
+                    if (bActive) { sStatus = sStatus + " Or Status = 'Active' Or Status = 'Pending'"; }
                     if (bPosted) { sStatus = sStatus + " Or Status = 'Posted'"; }
                     if (bVoided) { sStatus = sStatus + " Or Status = 'Voided'"; }
                     if (sStatus != "") { sSearch = sSearch + " And (" + sStatus.Substring(4) + ")"; }

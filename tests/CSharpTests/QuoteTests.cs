@@ -99,9 +99,9 @@ namespace CSharpTests
             Assert.Equal(new[] { "Quote_ID", "Selected", "Status", "Quote Date", "Quote Number", "Customer", "Total" }, ColumnNames(dtAll));
             Assert.Equal(typeof(DateTime), dtAll.Columns["Quote Date"].DataType);
             Assert.Equal(new[] { "Q-4", "Q-3", "Q-2", "Q-1" }, Column(dtAll, "Quote Number"));
-            Assert.Equal(new[] { "Q-2" }, Column(search(true, false, false), "Quote Number"));
+            Assert.Equal(new[] { "Q-2", "Q-1" }, Column(search(true, false, false), "Quote Number"));
             Assert.Equal(new[] { "Q-4", "Q-3" }, Column(search(false, true, true), "Quote Number"));
-            Assert.Equal(new[] { "Q-4", "Q-3", "Q-2" }, Column(search(true, true, true), "Quote Number"));
+            Assert.Equal(new[] { "Q-4", "Q-3", "Q-2", "Q-1" }, Column(search(true, true, true), "Quote Number"));
         }
 
         [Fact]
