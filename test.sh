@@ -11,6 +11,7 @@ mkdir -p TestResults
 status=0
 for dll in tests/*/bin/Debug/net48/*Tests.dll; do
     name=$(basename "$dll" .dll)
-    xvfb-run -a mono "$RUNNER" "$dll" -noshadow -parallel none -xml "TestResults/$name.xml" || status=1
+    # A form left waiting on a dialog must not hold the run: each test project gets 15 minutes.
+    timeout 900 xvfb-run -a mono "$RUNNER" "$dll" -noshadow -parallel none -xml "TestResults/$name.xml" || status=1
 done
 exit $status
