@@ -13,6 +13,8 @@ mkdir -p "$DATA/Data" "$DATA/Invoice Reports"
 cp "$BIN/Invoice Reports/"*.xml "$DATA/Invoice Reports/"
 [ -f "$DATA/PCInvXE.vdb3" ] || cp "$BIN/Data/PCInvXE.vdb3" "$DATA/"
 export MONO_IOMAP=all
+# The program is written for US English (dates, "$" amounts); a bare C locale would show "¤".
+case "${LANG:-C}" in C|C.*|POSIX) export LANG=en_US.UTF-8 ;; esac
 mono stubs/LicenceService/bin/Debug/net48/LicenceService.exe &
 LICENCE=$!
 trap 'kill $LICENCE 2>/dev/null' EXIT
