@@ -432,17 +432,8 @@ Partial Public Class frmInvoice
             Return Nothing
         End If
 
-        cTemplate = New csTemplates
-        cTemplate.Template_Name = cboInvoiceTemplate.Text
-        cTemplate.Template_Category = "Invoice"
-        cTemplate.SelectTemplates()
-        If cTemplate.ErrorReturn <> "" Then
-            MessageBox.Show(cTemplate.ErrorReturn)
-            Return Nothing
-        End If
-
         Dim lfrmPrintPreview As New frmPrintPreview
-        lfrmPrintPreview.LoadReport(cTemplate.Template_File_Name, cTemplate.Template_Contents, cReport.ReportOut, "", txtInvoiceNumber.Text & ".pdf")
+        If Not lfrmPrintPreview.LoadTemplate(cboInvoiceTemplate.Text, "Invoice", cReport.ReportOut, txtInvoiceNumber.Text & ".pdf") Then Return Nothing
         Return lfrmPrintPreview
     End Function
 

@@ -32,4 +32,21 @@ Public Class frmPrintPreview
         Text = sReportName
     End Sub
 
+    ''' <summary>
+    ''' Loads the report that the template row of this name and category names, as LoadReport
+    ''' does; False, after showing why, when there is no such row.
+    ''' </summary>
+    Public Function LoadTemplate(ByVal sTemplateName As String, ByVal sCategory As String, ByVal dtData As DataTable, ByVal sPdfFile As String) As Boolean
+        Dim cTemplate As New Templates.csTemplates
+        cTemplate.Template_Name = sTemplateName
+        cTemplate.Template_Category = sCategory
+        cTemplate.SelectTemplates()
+        If cTemplate.ErrorReturn <> "" Then
+            MessageBox.Show(cTemplate.ErrorReturn)
+            Return False
+        End If
+        LoadReport(cTemplate.Template_File_Name, cTemplate.Template_Contents, dtData, "", sPdfFile)
+        Return True
+    End Function
+
 End Class

@@ -409,7 +409,6 @@ Partial Public Class frmQuote
     ''' </summary>
     Private Function CreateQuoteReport() As frmPrintPreview
         Dim cReport As New csQuoteDataSet
-        Dim cTemplate As New csTemplates
 
         cReport.Quote_ID = lQuoteID
         cReport.SelectQuoteReport()
@@ -418,16 +417,8 @@ Partial Public Class frmQuote
             Return Nothing
         End If
 
-        cTemplate.Template_Name = cboQuoteTemplate.Text
-        cTemplate.Template_Category = "Quote"
-        cTemplate.SelectTemplates()
-        If cTemplate.ErrorReturn <> "" Then
-            MessageBox.Show(cTemplate.ErrorReturn)
-            Return Nothing
-        End If
-
         Dim lfrmPrintPreview As New frmPrintPreview
-        lfrmPrintPreview.LoadReport(cTemplate.Template_File_Name, cTemplate.Template_Contents, cReport.ReportOut, "", txtQuoteNumber.Text & ".pdf")
+        If Not lfrmPrintPreview.LoadTemplate(cboQuoteTemplate.Text, "Quote", cReport.ReportOut, txtQuoteNumber.Text & ".pdf") Then Return Nothing
         Return lfrmPrintPreview
     End Function
 
