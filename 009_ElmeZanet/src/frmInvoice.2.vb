@@ -370,9 +370,7 @@ Partial Public Class frmInvoice
             .Total = lblTotal.Value
             .Payments = lblPayments.Value
             .BalanceDue = lblBalance.Value
-            ' As frmInvoicePayment.UpdateInvoiceBalance: an invoice that is not voided is Paid
-            ' once payments leave nothing to pay, else Pending.
-            .Status = If(lblStatus.Text = "Voided", "Voided", If(.Payments > 0 AndAlso .BalanceDue <= 0, "Paid", "Pending"))
+            .Status = frmInvoicePayment.InvoiceStatus(lblStatus.Text, .Payments, .BalanceDue)
             .UpdateInvoices()
             If .ErrorReturn <> "" Then
                 MessageBox.Show(.ErrorReturn)

@@ -137,8 +137,8 @@ Public Class frmInvoicePayment
     End Sub
 
     ''' <summary>
-    ''' Works out the invoice's payments and balance from its lines and payments and saves them; an
-    ''' invoice that is not voided is Paid when nothing is left to pay, else Pending.
+    ''' Works out the invoice's payments and balance from its lines and payments and saves them, with
+    ''' the status InvoiceStatus gives.
     ''' </summary>
     Friend Shared Sub UpdateInvoiceBalance(ByVal lInvoiceID As Long)
         Dim cInvoice As New csInvoice
@@ -151,8 +151,16 @@ Public Class frmInvoicePayment
         cInvCalc.Invoice_ID = lInvoiceID
         cInvoice.Payments = cInvCalc.Payments
         cInvoice.BalanceDue = cInvCalc.BalanceDue
-        If cInvoice.Status <> "Voided" Then cInvoice.Status = If(cInvoice.BalanceDue <= 0, "Paid", "Pending")
+        cInvoice.Status = InvoiceStatus(cInvoice.Status, cInvoice.Payments, cInvoice.BalanceDue)
         cInvoice.UpdateInvoices()
     End Sub
+
+    ''' <summary>
+    ''' An invoice that is not voided is Paid once payments leave nothing to pay, else Pending.
+    ''' </summary>
+    Friend Shared Function InvoiceStatus(ByVal sStatus As String, ByVal decPayments As Decimal, ByVal decBalanceDue As Decimal) As String
+        If sStatus = "Voided" Then Return sStatus
+        Return If(decPayments > 0 AndAlso decBalanceDue <= 0, "Paid", "Pending")
+    End Function
 
 End Class
