@@ -2,8 +2,8 @@ Imports System.Net.Mail
 
 ''' <summary>
 ''' An HTML e-mail sent over SMTP to sHost, on the port and with the SSL choice the settings
-''' give. Set the fields, then NewEmail, AddAttachment and SendEmail. A failure is kept in sError
-''' and never thrown; "" means the message went.
+''' give. Set the fields, then NewEmail, AddAttachment and SendEmail. The first failure is kept in
+''' sError and never thrown; "" means the message went.
 ''' </summary>
 Public Class csEmail
 
@@ -28,6 +28,7 @@ Public Class csEmail
     End Sub
 
     Public Sub AddAttachment(ByVal sFile As String)
+        If sError <> "" Then Exit Sub
         Try
             mMessage.Attachments.Add(New Attachment(sFile))
         Catch ex As Exception
@@ -45,9 +46,14 @@ Public Class csEmail
             client.EnableSsl = cSettings.SMTP_SSL
             If sUserName <> "" Then client.Credentials = New System.Net.NetworkCredential(sUserName, sPassword)
             client.Send(mMessage)
-            mMessage.Dispose()
         Catch ex As Exception
             sError = ex.Message
+        Finally
+            ' Mono's MailMessage.Dispose leaves the attachment files open, so each is closed here.
+            For Each aAttachment As Attachment In mMessage.Attachments
+                aAttachment.Dispose()
+            Next
+            mMessage.Dispose()
         End Try
     End Sub
 

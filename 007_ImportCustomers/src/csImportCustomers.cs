@@ -111,6 +111,7 @@ namespace ImportCustomers
 		{
 			cCustSearch = new csCustomerSearch();
 			cCustSearch.SearchBy = "Customer_Number";
+			cCustSearch.SearchOperator = " = '<value>'";
 			cCustSearch.SearchText = sCustID;
 			cCustSearch.SearchBuyers();
 			// A match on one or more rows counts as existing; the search object is rebuilt on

@@ -111,6 +111,7 @@ namespace ImportProducts
         {
             cProdSearch = new Products.csProductSearch();
             cProdSearch.SearchBy = "Product_Number";
+            cProdSearch.SearchOperator = " = '<value>'";
             cProdSearch.SearchText = sProdID;
             cProdSearch.SearchProducts();
 

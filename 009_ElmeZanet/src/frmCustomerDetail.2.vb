@@ -641,6 +641,10 @@ Partial Public Class frmCustomerDetail
 
     End Sub
 
+    Private Sub tssbCustomerPrint_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tssbCustomerPrint.ButtonClick
+        tssbCustomerPrint.ShowDropDown()
+    End Sub
+
     Private Sub tsmiPrintCustomerStatement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiPrintCustomerStatement.Click
         Dim lcCustomer As New csCustomerStatement
         Dim lfrmPrintPreview As New frmPrintPreview

@@ -435,6 +435,10 @@ Partial Public Class frmInvoice
         Return lfrmPrintPreview
     End Function
 
+    Private Sub tssbCustomerPrint_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tssbCustomerPrint.ButtonClick
+        tssbCustomerPrint.ShowDropDown()
+    End Sub
+
     ''' <summary>
     ''' Saves, then shows the invoice's report and notes the day it was printed.
     ''' </summary>

@@ -422,6 +422,10 @@ Partial Public Class frmQuote
         Return lfrmPrintPreview
     End Function
 
+    Private Sub tssbCustomerPrint_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tssbCustomerPrint.ButtonClick
+        tssbCustomerPrint.ShowDropDown()
+    End Sub
+
     Private Sub tsmiPrintQuote_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiPrintQuote.Click
         Dim lfrmPrintPreview As frmPrintPreview = CreateQuoteReport()
         If lfrmPrintPreview IsNot Nothing Then lfrmPrintPreview.Show()

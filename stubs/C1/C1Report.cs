@@ -6,7 +6,8 @@
 //       <Column Field="Balance" />
 //     </Report>
 //   </Reports>
-// Title defaults to Name and Header to Field.
+// Title defaults to Name and Header to Field. A Report may also have a Filter, a DataView RowFilter expression
+// (e.g. Filter="Stock &lt;= [Low Limit]") that leaves out the data source's rows it does not match.
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
@@ -22,6 +23,7 @@ namespace C1.Win.C1Report
     public partial class C1Report : Component, ISupportInitialize
     {
         private string title;
+        private string filter;
         private List<ReportColumn> columns;
 
         public C1Report()
@@ -86,6 +88,7 @@ namespace C1.Win.C1Report
 
             columns = loaded;
             title = (string)report.Attribute("Title") ?? (string)report.Attribute("Name");
+            filter = (string)report.Attribute("Filter");
             ReportName = (string)report.Attribute("Name");
             ReportDefinition = report.ToString();
             DataSource = new ReportDataSource();
@@ -100,7 +103,7 @@ namespace C1.Win.C1Report
                 {
                     throw new InvalidOperationException("No report is loaded.");
                 }
-                var table = (DataTable)DataSource.Recordset;
+                DataTable table = PrintedRows();
                 if (table != null)
                 {
                     foreach (ReportColumn column in columns)
@@ -113,6 +116,17 @@ namespace C1.Win.C1Report
                 }
                 return new ReportDocument(title, columns, table);
             }
+        }
+
+        /// <summary>The data source's table narrowed by the report's filter, if it has one (null for no table).</summary>
+        private DataTable PrintedRows()
+        {
+            var table = (DataTable)DataSource.Recordset;
+            if (table == null || string.IsNullOrEmpty(filter))
+            {
+                return table;
+            }
+            return new DataView(table, filter, "", DataViewRowState.CurrentRows).ToTable();
         }
 
         public void BeginInit()

@@ -23,7 +23,7 @@ namespace C1.Win.C1Report
         {
             // Document checks that a report is loaded and that the data source has its fields.
             Document.Dispose();
-            var table = (DataTable)DataSource.Recordset;
+            DataTable table = PrintedRows();
             var lines = new List<string> { title, "" };
             var widths = new int[columns.Count];
             var rows = new List<string[]>();
