@@ -1,29 +1,20 @@
-Imports Microsoft.Win32
-
 ''' <summary>
-''' The company id that the licence service issued, kept in the user's registry. When none is
-''' kept yet, the service is asked for one (frmCompany.GetNewCompanyID); when it refuses, the id
-''' is 0, nothing is kept and the next start asks again.
+''' The company id that the licence service issues (frmCompany.GetNewCompanyID), asked for on
+''' every start and kept nowhere. When the service refuses, the id is 0.
 ''' </summary>
 Public Class csRegistration
 
-    Private Const sRegistryKey As String = "Software\EvraTix"
     Private bNew As Boolean = False
 
     Public ReadOnly Property GetCompanyID() As Long
         Get
-            Dim oKey As RegistryKey = Registry.CurrentUser.CreateSubKey(sRegistryKey)
-            Dim sCompanyID As String = CStr(oKey.GetValue("CompanyID", ""))
-            If sCompanyID = "" Then
-                Try
-                    sCompanyID = frmCompany.GetNewCompanyID()
-                    oKey.SetValue("CompanyID", sCompanyID)
-                    bNew = True
-                Catch
-                    sCompanyID = "0"
-                End Try
-            End If
-            oKey.Close()
+            Dim sCompanyID As String = "0"
+            Try
+                sCompanyID = frmCompany.GetNewCompanyID()
+                bNew = True
+            Catch
+                sCompanyID = "0"
+            End Try
             Return CLng(Val(sCompanyID))
         End Get
     End Property

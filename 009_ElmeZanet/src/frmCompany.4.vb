@@ -481,10 +481,7 @@ Partial Public Class frmCompany
 
     Private Sub cmdCustomerCategoryNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomerCategoryNew.Click
         Dim sName As String = InputBox("Name of the new customer category:", "New Category").Trim
-        If sName <> "" Then AddCustomerCategory(sName)
-    End Sub
-
-    Friend Sub AddCustomerCategory(ByVal sName As String)
+        If sName = "" Then Exit Sub
         cCustCats = New CustomerCategories.csCustomerCategories
         cCustCats.Category_Name = sName
         cCustCats.InsertCustomerCategories()
@@ -495,13 +492,8 @@ Partial Public Class frmCompany
     Private Sub cmdCustomerCategoryEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCustomerCategoryEdit.Click, ugCustomerCategories.DoubleClick
         If ugCustomerCategories.Selected.Rows.Count = 0 Then Exit Sub
         Dim sName As String = InputBox("New name of the customer category:", "Rename Category", ugCustomerCategories.Selected.Rows(0).Cells(1).Text.ToString).Trim
-        If sName <> "" Then RenameCustomerCategory(sName)
-    End Sub
-
-    ''' <summary>
-    ''' Renames the category selected in the grid; the customer list shows the new name.
-    ''' </summary>
-    Friend Sub RenameCustomerCategory(ByVal sName As String)
+        If sName = "" Then Exit Sub
+        ' The customer list shows the new name.
         cCustCats = New CustomerCategories.csCustomerCategories
         cCustCats.Category_ID = CLng(ugCustomerCategories.Selected.Rows(0).Cells(0).Text.ToString)
         cCustCats.Category_Name = sName
@@ -558,7 +550,11 @@ Partial Public Class frmCompany
             lblProductSKU.Text = .SKU
             lblProductCategory.Text = sCategory
             lblProductStatus.Text = .Status
-            lblProductType.Text = If(.Service, "Service", "Product")
+            If .Service Then
+                lblProductType.Text = "Service"
+            Else
+                lblProductType.Text = "Product"
+            End If
             lblProductStock.Text = .Stock.ToString
             lblProductLow.Text = .Low_Limit.ToString
             lblProductLocation.Text = .Bin_Location
@@ -572,9 +568,13 @@ Partial Public Class frmCompany
     ''' closes.
     ''' </summary>
     Private Sub ShowProductEditor(ByVal fProduct As Products.frmProductDetails)
-        AddHandler fProduct.FormClosed, Sub() LoadAllProducts()
+        AddHandler fProduct.FormClosed, AddressOf ProductEditor_FormClosed
         fProduct.Show()
         fMain.ChildFormsList()
+    End Sub
+
+    Private Sub ProductEditor_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        LoadAllProducts()
     End Sub
 
     Private Sub tsbAddProduct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddProduct.Click
@@ -592,10 +592,7 @@ Partial Public Class frmCompany
 
     Private Sub cmdProductAddCategory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProductAddCategory.Click
         Dim sName As String = InputBox("Name of the new product category:", "New Category").Trim
-        If sName <> "" Then AddProductCategory(sName)
-    End Sub
-
-    Friend Sub AddProductCategory(ByVal sName As String)
+        If sName = "" Then Exit Sub
         cProdCats = New ProductCategories.csProductCategories
         cProdCats.Category_Name = sName
         cProdCats.InsertProductCategories()
@@ -606,13 +603,8 @@ Partial Public Class frmCompany
     Private Sub cmdProductEditCategory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdProductEditCategory.Click, ugProductCategories.DoubleClick
         If ugProductCategories.Selected.Rows.Count = 0 Then Exit Sub
         Dim sName As String = InputBox("New name of the product category:", "Rename Category", ugProductCategories.Selected.Rows(0).Cells(1).Text.ToString).Trim
-        If sName <> "" Then RenameProductCategory(sName)
-    End Sub
-
-    ''' <summary>
-    ''' Renames the category selected in the grid; the product list shows the new name.
-    ''' </summary>
-    Friend Sub RenameProductCategory(ByVal sName As String)
+        If sName = "" Then Exit Sub
+        ' The product list shows the new name.
         cProdCats = New ProductCategories.csProductCategories
         cProdCats.Category_ID = CLng(ugProductCategories.Selected.Rows(0).Cells(0).Text.ToString)
         cProdCats.Category_Name = sName

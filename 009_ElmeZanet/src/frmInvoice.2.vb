@@ -173,8 +173,16 @@ Partial Public Class frmInvoice
             txtTax1.Text = .Tax_Rate.ToString
             txtTax2.Text = .Tax_Rate2.ToString
             txtNotes.Text = .Notes
-            txtPrintedOn.Text = If(.Printed_On.HasValue, .Printed_On.Value.ToShortDateString, "")
-            txtEmailedOn.Text = If(.Emailed_On.HasValue, .Emailed_On.Value.ToShortDateString, "")
+            If .Printed_On.HasValue Then
+                txtPrintedOn.Text = .Printed_On.Value.ToShortDateString
+            Else
+                txtPrintedOn.Text = ""
+            End If
+            If .Emailed_On.HasValue Then
+                txtEmailedOn.Text = .Emailed_On.Value.ToShortDateString
+            Else
+                txtEmailedOn.Text = ""
+            End If
             ' The invoice keeps no flag of its own: ship-to is the same when it reads the same.
             chkShipSameBill.Checked = .Ship_Name = .Bill_Name AndAlso .Ship_Street1 = .Bill_Street1 AndAlso .Ship_Street2 = .Bill_Street2 _
                 AndAlso .Ship_City = .Bill_City AndAlso .Ship_State = .Bill_State AndAlso .Ship_Zip = .Bill_Zip
@@ -222,8 +230,13 @@ Partial Public Class frmInvoice
             txtCustShipToPostal.Text = .Ship_Zip
             chkShipSameBill.Checked = .Ship_Same_Bill
             bTaxExempt = .Tax_Exempt
-            txtTax1.Text = If(bTaxExempt, "0", .Tax_Rate.ToString)
-            txtTax2.Text = If(bTaxExempt, "0", .Tax_Rate2.ToString)
+            If bTaxExempt Then
+                txtTax1.Text = "0"
+                txtTax2.Text = "0"
+            Else
+                txtTax1.Text = .Tax_Rate.ToString
+                txtTax2.Text = .Tax_Rate2.ToString
+            End If
             If .Payment_Terms <> "" Then cboPaymentTerms.Value = .Payment_Terms
             If .Invoice_Template <> "" Then cboInvoiceTemplate.Value = .Invoice_Template
         End With
@@ -333,7 +346,11 @@ Partial Public Class frmInvoice
             .PO_Number = txtPONumber.Text
             .Payment_Terms = cboPaymentTerms.Text
             .Template = cboInvoiceTemplate.Text
-            .Ship_ID = If(cboShipBy.Value Is Nothing OrElse IsDBNull(cboShipBy.Value), 0, CLng(cboShipBy.Value))
+            If cboShipBy.Value Is Nothing OrElse IsDBNull(cboShipBy.Value) Then
+                .Ship_ID = 0
+            Else
+                .Ship_ID = CLng(cboShipBy.Value)
+            End If
             .Ship_Other = txtShipOther.Text
             .Bill_Name = txtCustBillName.Text
             .Bill_Street1 = txtCustBillAddr1.Text

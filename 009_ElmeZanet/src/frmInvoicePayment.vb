@@ -81,7 +81,11 @@ Public Class frmInvoicePayment
     ''' </summary>
     Public WriteOnly Property AmountDue() As Decimal
         Set(ByVal value As Decimal)
-            txtAmount.Value = If(cPayment.Payment_ID = 0, value, cPayment.Amount)
+            If cPayment.Payment_ID = 0 Then
+                txtAmount.Value = value
+            Else
+                txtAmount.Value = cPayment.Amount
+            End If
         End Set
     End Property
 
@@ -160,7 +164,11 @@ Public Class frmInvoicePayment
     ''' </summary>
     Friend Shared Function InvoiceStatus(ByVal sStatus As String, ByVal decPayments As Decimal, ByVal decBalanceDue As Decimal) As String
         If sStatus = "Voided" Then Return sStatus
-        Return If(decPayments > 0 AndAlso decBalanceDue <= 0, "Paid", "Pending")
+        If decPayments > 0 AndAlso decBalanceDue <= 0 Then
+            Return "Paid"
+        Else
+            Return "Pending"
+        End If
     End Function
 
 End Class

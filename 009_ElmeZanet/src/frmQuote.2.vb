@@ -375,7 +375,7 @@ Partial Public Class frmQuote
     ''' Saves the line the item form holds (a new one when lItemID is 0) to this quote, then the
     ''' quote with its new totals.
     ''' </summary>
-    Friend Sub SaveQuoteItem(ByVal lItemID As Long, ByVal fItem As frmInvoiceItem)
+    Private Sub SaveQuoteItem(ByVal lItemID As Long, ByVal fItem As frmInvoiceItem)
         Dim cItem As New csQuoteItemsList
         With cItem
             .Quote_ID = lQuoteID

@@ -12,6 +12,7 @@ namespace CSharpTests
         public CustomerStatementTests()
         {
             TestDatabase.Fresh();
+            TestDatabase.Customers();
             DateTime dtDate = new DateTime(2026, 3, 10);
             TestDatabase.Invoice("INV-1", 1, dtDate, "Pending", 1, 100m, 1);
             TestDatabase.Insert("tblInvoices", "Invoice_Number", "INV-2", "Customer_ID", 1, "Status", "Paid", "Invoice_Date", dtDate.AddDays(1), "Total", 50m, "BalanceDue", 0m);

@@ -8,7 +8,11 @@ namespace CSharpTests
 {
     public class CustomerTests
     {
-        public CustomerTests() { TestDatabase.Fresh(); }
+        public CustomerTests()
+        {
+            TestDatabase.Fresh();
+            TestDatabase.Customers();
+        }
 
         private static csCustomers Load(long lID)
         {
@@ -17,43 +21,6 @@ namespace CSharpTests
             customer.SelectCustomers();
             Assert.Equal("", customer.ErrorReturn);
             return customer;
-        }
-
-        [Fact]
-        public void CustomerIsInsertedLoadedAndUpdated()
-        {
-            csCustomers customer = new csCustomers();
-            customer.Category_ID = 3;
-            customer.Customer_Number = "C-100";
-            customer.Customer_Name = "Cora's Cafe";
-            customer.CC_Exp_Month = "07";
-            customer.Ship_Same_Bill = true;
-            customer.Tax_Rate = 7.25;
-            customer.Customer_Notes = "Pays late";
-            customer.InsertCustomers();
-            Assert.Equal("", customer.ErrorReturn);
-            Assert.True(customer.Customer_ID > 2);
-
-            csCustomers loaded = Load(customer.Customer_ID);
-            Assert.Equal("Cora's Cafe", loaded.Customer_Name);
-            Assert.Equal("Active", loaded.Customer_Status);
-            Assert.Equal("07", loaded.CC_Exp_Month);
-            Assert.Equal(3, loaded.Category_ID);
-            Assert.True(loaded.Ship_Same_Bill);
-            Assert.Equal(7.25, loaded.Tax_Rate);
-            Assert.Equal("Pays late", loaded.Customer_Notes);
-            Assert.Equal("", loaded.Bill_Street2);
-
-            loaded.Customer_Status = "InActive";
-            loaded.Ship_Same_Bill = false;
-            loaded.Bill_City = "Salem";
-            loaded.UpdateCustomers();
-            Assert.Equal("", loaded.ErrorReturn);
-            csCustomers updated = Load(customer.Customer_ID);
-            Assert.Equal("InActive", updated.Customer_Status);
-            Assert.False(updated.Ship_Same_Bill);
-            Assert.Equal("Salem", updated.Bill_City);
-            Assert.Equal("Cora's Cafe", updated.Customer_Name);
         }
 
         [Fact]

@@ -2,7 +2,6 @@ using System.Data;
 using System.Drawing;
 using System.IO;
 using System.Linq;
-using System.Reflection;
 using System.Windows.Forms;
 using Customers;
 using ImportCustomers;
@@ -28,12 +27,11 @@ namespace CSharpTests
             return sFile;
         }
 
-        /// <summary>What the Finalize Import button does, without its message box.</summary>
+        /// <summary>Clicks Finalize Import and closes the message box it shows.</summary>
         private static void FinalizeImport(Form f)
         {
-            const BindingFlags flags = BindingFlags.NonPublic | BindingFlags.Instance;
-            if ((bool)f.GetType().GetField("bFileVerified", flags).GetValue(f))
-                f.GetType().GetMethod("CompleteImport", flags).Invoke(f, null);
+            using (TestDatabase.CloseMessageBoxes())
+                ((ToolStrip)f.Controls.Find("tsFormMenu", true)[0]).Items["tsbEdit"].PerformClick();
         }
 
         private static string Notice(Form f)
@@ -97,8 +95,9 @@ namespace CSharpTests
             Assert.Equal(new[] { "Hammer", "Saw" }, SavedProducts("Product Name"));
             Assert.Equal(new[] { "12.5", "20" }, SavedProducts("Price"));
 
-            ImportProductFile(ProductHeader + sLines + "P-503\tDrill\t45\t30\t1\t1\tTrue\n");
-            Assert.Equal(new[] { "P-501", "P-502", "P-503" }, SavedProducts("Product Number"));
+            // A new number that is part of an existing one (P-50 of P-501) is not taken for it.
+            ImportProductFile(ProductHeader + sLines + "P-503\tDrill\t45\t30\t1\t1\tTrue\nP-50\tFile\t3\t1\t1\t1\tTrue\n");
+            Assert.Equal(new[] { "P-50", "P-501", "P-502", "P-503" }, SavedProducts("Product Number"));
         }
 
         [Fact]
@@ -124,8 +123,8 @@ namespace CSharpTests
             ImportCustomerFile(CustomerHeader + sLines);
             Assert.Equal(new[] { "C-502 Harbour Cafe", "C-501 North Mill" }, SavedCustomers());
 
-            ImportCustomerFile(CustomerHeader + sLines + "C-503\tOak Joinery\tYork\n");
-            Assert.Equal(new[] { "C-502 Harbour Cafe", "C-501 North Mill", "C-503 Oak Joinery" }, SavedCustomers());
+            ImportCustomerFile(CustomerHeader + sLines + "C-503\tOak Joinery\tYork\nC-50\tAsh Farm\tRipon\n");
+            Assert.Equal(new[] { "C-50 Ash Farm", "C-502 Harbour Cafe", "C-501 North Mill", "C-503 Oak Joinery" }, SavedCustomers());
         }
 
         [Fact]

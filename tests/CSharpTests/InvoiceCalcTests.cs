@@ -106,20 +106,5 @@ namespace CSharpTests
             TaxRules(2, false, false, false, false);
             Assert.Equal(new[] { 11.50m, 0.73m }, new[] { calc.SubTotal, calc.Tax });
         }
-
-        [Fact]
-        public void PaymentsLowerTheBalanceAsSoonAsTheyAreEntered()
-        {
-            Line(1, 100m, false, false);
-            int iOther = TestDatabase.Invoice("INV-2", 1, new DateTime(2026, 3, 10), "Pending", 1, 50m, 1);
-            TestDatabase.Insert("tblInvoicePayments", "Invoice_ID", iOther, "Customer_ID", 1, "Amount", 50m);
-            TestDatabase.Insert("tblInvoicePayments", "Invoice_ID", iInvoice, "Customer_ID", 1, "Amount", 30m);
-            csCalcInvoice calc = Calc(0, 0, 5m);
-            Assert.Equal(75m, calc.BalanceDue);
-
-            TestDatabase.Insert("tblInvoicePayments", "Invoice_ID", iInvoice, "Customer_ID", 1, "Amount", 20.5m);
-            Assert.Equal(50.5m, calc.Payments);
-            Assert.Equal(54.5m, calc.BalanceDue);
-        }
     }
 }

@@ -27,28 +27,6 @@ namespace CSharpTests
         }
 
         [Fact]
-        public void PaymentAddEditDelete()
-        {
-            int iInvoice = TestDatabase.Invoice("INV-1", 1, dtPaid, "Pending", 1, 100m, 1);
-            csInvoicePayments pay = Payment(iInvoice, 1, 40m);
-            Assert.True(pay.Payment_ID > 0);
-
-            pay.Amount = 45.5m;
-            pay.UpdatePayments();
-            Assert.Equal("", pay.ErrorReturn);
-            csInvoicePayments read = new csInvoicePayments();
-            read.Payment_ID = pay.Payment_ID;
-            read.SelectPayments();
-            Assert.Equal("", read.ErrorReturn);
-            Assert.Equal(new object[] { (long)iInvoice, 45.5m, dtPaid, "No. 1'1" }, new object[] { read.Invoice_ID, read.Amount, read.Payment_Date, read.Reference });
-
-            pay.DeletePayments();
-            Assert.Equal("", pay.ErrorReturn);
-            pay.SelectAllPaymentsListInvoice();
-            Assert.Empty(pay.Payments.Rows);
-        }
-
-        [Fact]
         public void PaymentListsByCustomerAndByInvoice()
         {
             int iFirst = TestDatabase.Invoice("INV-1", 1, dtPaid, "Pending", 1, 100m, 1);

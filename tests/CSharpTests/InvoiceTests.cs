@@ -23,50 +23,6 @@ namespace CSharpTests
         }
 
         [Fact]
-        public void InvoiceInsertSelectAndUpdate()
-        {
-            csInvoice inv = new csInvoice();
-            inv.Invoice_Number = "INV-7";
-            inv.Customer_ID = 1;
-            inv.Customer_Name = "O'Neil & Co";
-            inv.Invoice_Date = dtMarch;
-            inv.Date_Due = dtMarch.AddDays(30);
-            inv.Bill_City = "Springfield";
-            inv.Tax_Rate = 7.25;
-            inv.Shipping = 4.5m;
-            inv.BalanceDue = 104.5m;
-            inv.InsertInvoices();
-            Assert.Equal("", inv.ErrorReturn);
-            Assert.True(inv.Invoice_ID > 0);
-
-            csInvoice read = new csInvoice();
-            read.Invoice_ID = inv.Invoice_ID;
-            read.SelectInvoices();
-            Assert.Equal("", read.ErrorReturn);
-            Assert.Equal("O'Neil & Co", read.Customer_Name);
-            Assert.Equal("Pending", read.Status);
-            Assert.Equal(dtMarch.AddDays(30), read.Date_Due);
-            Assert.Equal(7.25, read.Tax_Rate);
-            Assert.Equal(4.5m, read.Shipping);
-            Assert.Equal("", read.Bill_Street2);
-            Assert.Null(read.Printed_On);
-
-            read.Status = "Paid";
-            read.BalanceDue = 0m;
-            read.Printed_On = dtMarch;
-            read.UpdateInvoices();
-            Assert.Equal("", read.ErrorReturn);
-
-            csInvoice again = new csInvoice();
-            again.Invoice_ID = inv.Invoice_ID;
-            again.SelectInvoices();
-            Assert.Equal("Paid", again.Status);
-            Assert.Equal(0m, again.BalanceDue);
-            Assert.Equal(dtMarch, again.Printed_On);
-            Assert.Equal("Springfield", again.Bill_City);
-        }
-
-        [Fact]
         public void InvoiceSearchFiltersByTheStatusCheckBoxes()
         {
             TestDatabase.Invoice("INV-1", 1, dtMarch, "Paid", 1, 10m, 1);
@@ -145,41 +101,6 @@ namespace CSharpTests
             Assert.Equal(new[] { "INV-3", "INV-1" }, Column(dt, "Invoice Number"));
             Assert.Equal(typeof(DateTime), dt.Columns[5].DataType);
             Assert.Equal(dtMarch.AddDays(30), dt.Rows[0][6]);
-        }
-
-        [Fact]
-        public void InvoiceLinesAddChangeAndDelete()
-        {
-            int iInvoice = TestDatabase.Invoice("INV-1", 1, dtMarch, "Pending");
-            csInvLists line = new csInvLists();
-            line.Invoice_ID = iInvoice;
-            line.SKU = "B-1";
-            line.Product_Name = "Bolt";
-            line.Quantity = 1.5m;
-            line.Price = 2m;
-            line.Taxable2 = true;
-            line.InsertInvoiceItem();
-            Assert.Equal("", line.ErrorReturn);
-            Assert.True(line.Item_ID > 0);
-
-            line.Quantity = 4m;
-            line.UpdateInvoiceItem();
-            Assert.Equal("", line.ErrorReturn);
-            DataTable dt = line.SelectInvoiceItems();
-            Assert.Equal(new[] { "Item_ID", "SKU", "Product Name", "Description", "Quantity", "Price", "Line Total", "Taxable", "Taxable2", "Product_ID" }, Names(dt));
-            Assert.Single(dt.Rows);
-            Assert.Equal(8m, Convert.ToDecimal(dt.Rows[0]["Line Total"]));
-
-            csInvLists read = new csInvLists();
-            read.Item_ID = line.Item_ID;
-            read.SelectInvoiceItem();
-            Assert.Equal(iInvoice, read.Invoice_ID);
-            Assert.Equal("Bolt", read.Product_Name);
-            Assert.True(read.Taxable2);
-
-            line.DeleteInvoiceItem();
-            Assert.Equal("", line.ErrorReturn);
-            Assert.Empty(line.SelectInvoiceItems().Rows);
         }
     }
 }

@@ -1,5 +1,3 @@
-using System.Linq;
-using System.Windows.Forms;
 using Products;
 using Xunit;
 
@@ -12,6 +10,7 @@ namespace CSharpTests
         [Fact]
         public void EditorShowsTheStoredProductWithItsCategoryAndSavesAnEdit()
         {
+            TestDatabase.Insert("tblProductCategories", "Category_Name", "Hardware");
             csProducts product = new csProducts { Category_ID = 2, Product_Number = "P-9", Product_Name = "Hammer", Price = 12.5m, Stock = 4 };
             product.InsertProducts();
 
@@ -23,15 +22,8 @@ namespace CSharpTests
             Assert.Equal("4", form.txtProductStock.Text);
 
             form.txtProductDescription.Text = "Claw hammer";
-            Timer closer = new Timer { Interval = 100 };
-            closer.Tick += (s, e) =>
-            {
-                foreach (Form f in Application.OpenForms.Cast<Form>().ToArray())
-                    if (f.GetType().Name == "MessageBoxForm") f.Close();
-            };
-            closer.Start();
-            form.tsbEdit.PerformClick();
-            closer.Stop();
+            using (TestDatabase.CloseMessageBoxes())
+                form.tsbEdit.PerformClick();
 
             csProducts saved = new csProducts { Product_ID = product.Product_ID };
             saved.SelectProducts();

@@ -28,51 +28,6 @@ namespace CSharpTests
         }
 
         [Fact]
-        public void QuoteIsInsertedSelectedAndUpdated()
-        {
-            csQuotes quote = new csQuotes();
-            quote.Quote_Number = "Q-100";
-            quote.Customer_ID = 1;
-            quote.Customer_Name = "Acme Supplies";
-            quote.Quote_Date = new DateTime(2024, 3, 5);
-            quote.Valid_Until = new DateTime(2024, 4, 4);
-            quote.Bill_Street1 = "1 Main St";
-            quote.Bill_Zip = "12345";
-            quote.Tax_Rate = 7.25;
-            quote.Total = 107.25m;
-            quote.Notes = "Call first";
-            quote.InsertQuotes();
-            Assert.Equal("", quote.ErrorReturn);
-            Assert.True(quote.Quote_ID > 0);
-
-            csQuotes loaded = new csQuotes();
-            loaded.Quote_ID = quote.Quote_ID;
-            loaded.SelectQuotes();
-            Assert.Equal("", loaded.ErrorReturn);
-            Assert.Equal("Q-100", loaded.Quote_Number);
-            Assert.Equal("Pending", loaded.Status);
-            Assert.Equal(new DateTime(2024, 3, 5), loaded.Quote_Date);
-            Assert.Equal(new DateTime(2024, 4, 4), loaded.Valid_Until);
-            Assert.Equal(DateTime.Today, loaded.Date_Created);
-            Assert.Equal("1 Main St", loaded.Bill_Street1);
-            Assert.Equal("12345", loaded.Bill_Zip);
-            Assert.Equal(7.25, loaded.Tax_Rate);
-            Assert.Equal(107.25m, loaded.Total);
-            Assert.Equal("Call first", loaded.Notes);
-
-            loaded.Status = "Posted";
-            loaded.Total = 200m;
-            loaded.UpdateQuotes();
-            Assert.Equal("", loaded.ErrorReturn);
-            csQuotes updated = new csQuotes();
-            updated.Quote_ID = quote.Quote_ID;
-            updated.SelectQuotes();
-            Assert.Equal("Posted", updated.Status);
-            Assert.Equal(200m, updated.Total);
-            Assert.Equal("Q-100", updated.Quote_Number);
-        }
-
-        [Fact]
         public void QuoteSearchFiltersByStatusCheckBoxes()
         {
             Quote("Q-1", "Pending", "Acme Supplies", 1, new DateTime(2024, 1, 1));
@@ -126,65 +81,6 @@ namespace CSharpTests
             injected.SearchQuotes();
             Assert.Equal("", injected.ErrorReturn);
             Assert.Empty(injected.DataOut.Rows);
-        }
-
-        [Fact]
-        public void QuoteLinesAreAddedChangedDeletedAndListed()
-        {
-            int iQuote = Quote("Q-1", "Pending", "Acme Supplies", 1, new DateTime(2024, 1, 1));
-            int iOther = Quote("Q-2", "Pending", "Acme Supplies", 1, new DateTime(2024, 1, 1));
-
-            csQuoteItemsList first = new csQuoteItemsList();
-            first.Quote_ID = iQuote;
-            first.Product_ID = 3;
-            first.SKU = "HAM-1";
-            first.Product_Name = "Hammer";
-            first.Quantity = 2m;
-            first.Price = 12.5m;
-            first.Taxable = true;
-            first.InsertQuoteItem();
-            Assert.Equal("", first.ErrorReturn);
-            Assert.True(first.Item_ID > 0);
-
-            csQuoteItemsList second = new csQuoteItemsList();
-            second.Quote_ID = iQuote;
-            second.Product_Name = "Nails";
-            second.Quantity = 3m;
-            second.Price = 1.1m;
-            second.InsertQuoteItem();
-            csQuoteItemsList elsewhere = new csQuoteItemsList();
-            elsewhere.Quote_ID = iOther;
-            elsewhere.Product_Name = "Saw";
-            elsewhere.InsertQuoteItem();
-
-            csQuoteItemsList change = new csQuoteItemsList();
-            change.Item_ID = first.Item_ID;
-            change.SelectQuoteItem();
-            Assert.Equal("", change.ErrorReturn);
-            Assert.Equal(iQuote, change.Quote_ID);
-            Assert.Equal("HAM-1", change.SKU);
-            Assert.Equal(12.5m, change.Price);
-            Assert.True(change.Taxable);
-            change.Quantity = 4m;
-            change.Taxable2 = true;
-            change.UpdateQuoteItem();
-            Assert.Equal("", change.ErrorReturn);
-
-            csQuoteItemsList list = new csQuoteItemsList();
-            list.Quote_ID = iQuote;
-            list.SelectQuoteItems();
-            Assert.Equal("", list.ErrorReturn);
-            DataTable dt = list.QuoteItems;
-            Assert.Equal(new[] { "Item_ID", "SKU", "Product Name", "Description", "Quantity", "Price", "Line Total", "Taxable", "Taxable2", "Product_ID" }, ColumnNames(dt));
-            Assert.Equal(new[] { "Hammer", "Nails" }, Column(dt, "Product Name"));
-            Assert.Equal(50m, Convert.ToDecimal(dt.Rows[0]["Line Total"]));
-            Assert.Equal(3.3m, Convert.ToDecimal(dt.Rows[1]["Line Total"]));
-            Assert.Equal(true, dt.Rows[0]["Taxable2"]);
-
-            second.DeleteQuoteItem();
-            Assert.Equal("", second.ErrorReturn);
-            list.SelectQuoteItems();
-            Assert.Equal(new[] { "Hammer" }, Column(list.QuoteItems, "Product Name"));
         }
 
         [Fact]

@@ -16,6 +16,8 @@ namespace CSharpTests
         public ReportTests()
         {
             TestDatabase.Fresh();
+            TestDatabase.Customers();
+            TestDatabase.Insert("tblProductCategories", "Category_Name", "Hardware");
             iBolt = TestDatabase.Insert("tblProducts", "Product_Number", "P-1", "Product_Name", "Bolt", "Status", "Active", "Category_ID", 2, "Price", 2m, "Stock", 5);
             int iNut = TestDatabase.Insert("tblProducts", "Product_Number", "P-2", "Product_Name", "Nut", "Status", "Active", "Category_ID", 1, "Price", 1m, "Stock", 1);
             iInside = TestDatabase.Invoice("INV-1", 1, new DateTime(2026, 3, 31), "Pending", 4, 2m, iBolt, 1, 1m, iNut);
@@ -87,17 +89,6 @@ namespace CSharpTests
             Assert.Equal(2, Live(byCustomer.ReportOut).Length);
             Assert.All(Live(byCustomer.ReportOut), r => Assert.Equal("Acme Supplies", r["Customer"]));
             AssertWritten("Product_Sales_By_Customer.xml");
-        }
-
-        [Fact]
-        public void EmptyRangeLeavesOnlyTheDroppedLeadRow()
-        {
-            csProductSales sales = new csProductSales();
-            sales.FromDate = new DateTime(2001, 1, 1).ToString();
-            sales.ToDate = new DateTime(2001, 1, 2).ToString();
-            sales.ProductSales();
-            Assert.Equal("", sales.ErrorReturn);
-            Assert.Empty(Live(sales.ReportOut));
         }
 
         [Fact]

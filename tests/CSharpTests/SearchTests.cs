@@ -11,7 +11,10 @@ namespace CSharpTests
         public SearchTests()
         {
             TestDatabase.Fresh();
-            TestDatabase.Insert("tblCustomers", "Customer_Number", "C-500", "Customer_Name", "Sky O'Brien", "Customer_Status", "InActive", "Category_ID", 3);
+            TestDatabase.Customers();
+            TestDatabase.Insert("tblCustomerCategories", "Category_Name", "Retail");
+            TestDatabase.Insert("tblProductCategories", "Category_Name", "Hardware");
+            TestDatabase.Insert("tblCustomers", "Customer_Number", "C-500", "Customer_Name", "Sky O'Brien", "Customer_Status", "InActive", "Category_ID", 2);
         }
 
         private static string[] Names(DataTable dt, string sColumn)

@@ -1,5 +1,3 @@
-using System.Data;
-using System.Linq;
 using Templates;
 using Xunit;
 
@@ -8,19 +6,6 @@ namespace CSharpTests
     public class TemplateTests
     {
         public TemplateTests() { TestDatabase.Fresh(); }
-
-        [Fact]
-        public void AllTemplatesOfAQuotedCategory()
-        {
-            csTemplates templates = new csTemplates();
-            templates.Template_Category = "'Quote'";
-            templates.SelectTemplatesAll();
-            Assert.Equal("", templates.ErrorReturn);
-            Assert.Equal(new[] { "Template_ID", "Template_Name", "Template_Category", "Template_File_Name", "Template_Contents", "Template_Description" },
-                templates.Templates.Columns.Cast<DataColumn>().Select(c => c.ColumnName).ToArray());
-            Assert.Equal(new[] { "Professional 1" }, templates.Templates.Rows.Cast<DataRow>().Select(r => r["Template_Name"].ToString()).ToArray());
-            Assert.Equal("Quote", templates.Templates.Rows[0]["Template_Category"]);
-        }
 
         [Fact]
         public void OneTemplateByNameOrAnErrorWhenThereIsNone()

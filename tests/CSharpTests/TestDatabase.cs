@@ -1,10 +1,12 @@
 // Test helper: a fresh copy of the built database in the data folder that csGlobal.Conn names,
-// with the Data\ and Invoice Reports\ subfolders the report code writes to, and a way to enter
-// rows the data classes do not write yet.
+// with the Data\ and Invoice Reports\ subfolders the report code writes to, a way to enter the
+// rows a test uses, and a closer for the message boxes the forms show.
 using System;
 using System.Collections.Generic;
 using System.Data;
 using System.IO;
+using System.Linq;
+using System.Windows.Forms;
 using VistaDB.Provider;
 using Xunit;
 
@@ -51,6 +53,26 @@ namespace CSharpTests
             new VistaDBDataAdapter("SELECT @@IDENTITY", oConn).Fill(dt);
             oConn.Close();
             return Convert.ToInt32(dt.Rows[0][0]);
+        }
+
+        /// <summary>Customer 1, Acme Supplies (C-998), and customer 2, Blue Sky Traders (C-999), both Active.</summary>
+        public static void Customers()
+        {
+            Insert("tblCustomers", "Customer_Number", "C-998", "Customer_Name", "Acme Supplies", "Customer_Status", "Active", "Category_ID", 1, "Contact_Name", "Ann Smith", "Bill_Street1", "12 Main Street");
+            Insert("tblCustomers", "Customer_Number", "C-999", "Customer_Name", "Blue Sky Traders", "Customer_Status", "Active", "Category_ID", 1, "Contact_Name", "Bob Jones");
+        }
+
+        /// <summary>Closes every message box (under Mono a MessageBoxForm) while the timer runs.</summary>
+        public static Timer CloseMessageBoxes()
+        {
+            Timer closer = new Timer { Interval = 100 };
+            closer.Tick += (s, e) =>
+            {
+                foreach (Form f in Application.OpenForms.Cast<Form>().ToArray())
+                    if (f.GetType().Name == "MessageBoxForm") f.Close();
+            };
+            closer.Start();
+            return closer;
         }
 
         /// <summary>An invoice with its lines (quantity, price, product id) and no payments.</summary>

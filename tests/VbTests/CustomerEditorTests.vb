@@ -5,6 +5,7 @@ Public Class CustomerEditorTests
 
     Public Sub New()
         TestDatabase.Fresh()
+        TestDatabase.Customers()
     End Sub
 
     Private Shared Function Open(ByVal lCustomerID As Long) As frmCustomerDetail
@@ -178,6 +179,8 @@ Public Class CustomerEditorTests
     Public Sub PrintedStatementWritesItsPdf()
         NewInvoice()
         Dim frm = Open(1)
+        frm.tssbCustomerPrint.PerformButtonClick()
+        Assert.True(frm.tssbCustomerPrint.DropDown.Visible)
         frm.tsmiPrintCustomerStatement.PerformClick()
 
         Dim fPreview = Application.OpenForms.OfType(Of frmPrintPreview).Single()
@@ -190,7 +193,7 @@ Public Class CustomerEditorTests
     End Sub
 
     <Fact>
-    Public Sub EmailedStatementGoesOutWithThePdfOfTheCustomerNumber()
+    Public Sub EmailedStatementGoesOutWithThePdfOfTheCustomerNumberEachTime()
         Using smtp As New SmtpListener
             Dim cSettings As New Settings.csSettings
             cSettings.SelectSettings()
@@ -200,18 +203,20 @@ Public Class CustomerEditorTests
             cSettings.UpdateSettings()
             NewInvoice()
             Dim frm = Open(1)
-            frm.tsbEmailCustomer.PerformClick()
-
-            Dim fEmail = Application.OpenForms.OfType(Of Email.frmEmailStatement).Single()
-            Assert.Equal("Email Statement to ann@acme.example", fEmail.Text)
-            Assert.Contains("INV-1", File.ReadAllText(Path.Combine(TestDatabase.Folder, "Invoice Reports", "C-998.pdf")))
-            Using TestDatabase.CloseMessageBoxes()
-                CType(fEmail.Controls.Find("tsFormMenu", True).Single, ToolStrip).Items("tsbEdit").PerformClick()
-            End Using
-            Assert.Single(smtp.Messages)
-            Assert.Contains("Subject: Your statement", smtp.Messages(0))
-            Assert.Contains("C-998.pdf", smtp.Messages(0))
-            fEmail.Close()
+            ' The second time, the statement's PDF is written again over the one just sent.
+            For iSent = 1 To 2
+                frm.tsbEmailCustomer.PerformClick()
+                Dim fEmail = Application.OpenForms.OfType(Of Email.frmEmailStatement).Single()
+                Assert.Equal("Email Statement to ann@acme.example", fEmail.Text)
+                Assert.Contains("INV-1", File.ReadAllText(Path.Combine(TestDatabase.Folder, "Invoice Reports", "C-998.pdf")))
+                Using TestDatabase.CloseMessageBoxes()
+                    CType(fEmail.Controls.Find("tsFormMenu", True).Single, ToolStrip).Items("tsbEdit").PerformClick()
+                End Using
+                Assert.Equal(iSent, smtp.Messages.Count)
+                Assert.Contains("Subject: Your statement", smtp.Messages(iSent - 1))
+                Assert.Contains("C-998.pdf", smtp.Messages(iSent - 1))
+                fEmail.Close()
+            Next
             frm.Close()
         End Using
     End Sub

@@ -7,6 +7,7 @@ Public Class DashboardTests
 
     Public Sub New()
         TestDatabase.Fresh()
+        TestDatabase.Customers()
         Dim cCust As New Customers.csCustomers With {.Customer_Number = "C-500", .Customer_Name = "Sky Diving Club", .Customer_Status = "InActive", .Category_ID = 1}
         cCust.InsertCustomers()
         Dim cInv As New Invoices.csInvoice With {.Invoice_Number = "INV-9", .Customer_ID = 2, .Customer_Name = "Blue Sky Traders", .Invoice_Date = Today.AddDays(-45), .Total = 80, .BalanceDue = 80}
@@ -72,21 +73,29 @@ Public Class DashboardTests
         fMain.Hide()
     End Sub
 
+    ''' <summary>Clicks the button, answering the InputBox it shows with sName.</summary>
+    Private Shared Sub ClickAndName(ByVal cmdButton As Button, ByVal sTitle As String, ByVal sName As String)
+        TestDatabase.AnswerInputBox(sTitle, sName)
+        cmdButton.PerformClick()
+        TestDatabase.Rethrow()
+    End Sub
+
     <Fact>
     Public Sub CategoriesAreAddedAndRenamed()
         fMain.tsbCustomers.PerformClick()
-        fComp.AddCustomerCategory("Schools")
+        ClickAndName(fComp.cmdCustomerCategoryNew, "New Category", "Schools")
         Assert.Contains("Schools", Column(fComp.ugCustomerCategories, "Category Name"))
         fComp.ugCustomerCategories.Rows(0).Selected = True
         Dim sOld = fComp.ugCustomerCategories.Rows(0).Cells(1).Text
-        fComp.RenameCustomerCategory("Colleges")
+        ClickAndName(fComp.cmdCustomerCategoryEdit, "Rename Category", "Colleges")
         Assert.Contains("Colleges", Column(fComp.ugCustomerCategories, "Category Name"))
         Assert.DoesNotContain(sOld, Column(fComp.ugCustomerCategories, "Category Name"))
 
-        fComp.AddProductCategory("Garden")
+        fMain.tsbInventory.PerformClick()
+        ClickAndName(fComp.cmdProductAddCategory, "New Category", "Garden")
         Assert.Contains("Garden", Column(fComp.ugProductCategories, "Category Name"))
         fComp.ugProductCategories.Rows(0).Selected = True
-        fComp.RenameProductCategory("Outdoor")
+        ClickAndName(fComp.cmdProductEditCategory, "Rename Category", "Outdoor")
         Assert.Contains("Outdoor", Column(fComp.ugProductCategories, "Category Name"))
         fMain.Hide()
     End Sub

@@ -9,10 +9,10 @@ Public Class InvoiceEditorTests
 
     Private ReadOnly fComp As New frmCompany
     Private ReadOnly lstForms As New List(Of Form)
-    Private oFailure As Exception
 
     Public Sub New()
         TestDatabase.Fresh()
+        TestDatabase.Customers()
         ' The dashboard's invoice list, as the loading steps fill it.
         fComp.InvoiceInitialize()
     End Sub
@@ -36,44 +36,9 @@ Public Class InvoiceEditorTests
         Return finvData
     End Function
 
-    ''' <summary>
-    ''' Answers the next dialog of type T shown within 30 seconds with fill; a failure closes the
-    ''' dialog and is thrown again by Rethrow, after the dialog's ShowDialog has returned.
-    ''' </summary>
-    Private Sub Answer(Of T As Form)(ByVal fill As Action(Of T))
-        Dim timer As New Timer With {.Interval = 20}
-        Dim dtEnd = Date.Now.AddSeconds(30)
-        AddHandler timer.Tick,
-            Sub()
-                Dim dlg = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                If dlg Is Nothing AndAlso Date.Now < dtEnd Then Exit Sub
-                timer.Stop()
-                timer.Dispose()
-                If dlg Is Nothing Then Exit Sub
-                Try
-                    fill(dlg)
-                Catch ex As Exception
-                    oFailure = ex
-                    dlg.Close()
-                End Try
-            End Sub
-        timer.Start()
-    End Sub
-
-    Private Sub Rethrow()
-        If oFailure IsNot Nothing Then Throw New Exception("Answering the dialog failed", oFailure)
-    End Sub
-
     ''' <summary>Adds a line through Add New Item, filling the item form as a user would.</summary>
     Private Sub AddItem(ByVal f As frmInvoice, ByVal sName As String, ByVal decQuantity As Decimal, ByVal decPrice As Decimal, ByVal bTaxable As Boolean)
-        Answer(Of InvoiceItems.frmInvoiceItem)(
-            Sub(dlg)
-                dlg.Product_Name = sName
-                dlg.Quantity = decQuantity
-                dlg.Price = decPrice
-                dlg.Taxable = bTaxable
-                dlg.DialogResult = DialogResult.OK
-            End Sub)
+        AnswerItem(sName, decQuantity, decPrice, bTaxable)
         f.tsbAddInvoiceItem.PerformClick()
         Rethrow()
     End Sub
@@ -254,6 +219,9 @@ Public Class InvoiceEditorTests
         File.Delete(sPdf)
 
         Dim f = InvoiceWithTwoLines()
+        ' Print opens its menu, whose Print Invoice shows the preview.
+        f.tssbCustomerPrint.PerformButtonClick()
+        Assert.True(f.tssbCustomerPrint.DropDown.Visible)
         f.tsmiPrintInvoice.PerformClick()
         Assert.True(File.Exists(sPdf))
         Assert.Equal(Today.ToShortDateString, f.txtPrintedOn.Text)

@@ -21,9 +21,17 @@ Public Class QuoteEditorTests
         Return Application.OpenForms.OfType(Of frmQuote).Single(Function(f) f.Text = sNumber & " - Quote Details")
     End Function
 
+    ''' <summary>Adds a line through Add New Item, filling the item form as a user would.</summary>
+    Private Shared Sub AddItem(ByVal fQuote As frmQuote, ByVal sName As String, ByVal decQuantity As Decimal, ByVal decPrice As Decimal, ByVal bTaxable As Boolean)
+        TestDatabase.AnswerItem(sName, decQuantity, decPrice, bTaxable)
+        fQuote.ToolStripButton2.PerformClick()
+        TestDatabase.Rethrow()
+    End Sub
+
     <Fact>
     Public Sub AQuoteWithTwoLinesSavesAndReloadsWithItsTotal()
         TestDatabase.Fresh()
+        TestDatabase.Customers()
         Dim licence = TestDatabase.StartLicenceService()
         Try
             Dim fMain = OpenDashboard()
@@ -39,9 +47,8 @@ Public Class QuoteEditorTests
             fQuote.tsbEdit.PerformClick()
             Assert.Equal("Q-1000", fQuote.txtQuoteNumber.Text)
 
-            ' What Add New Item does once its dialog is closed with OK.
-            fQuote.SaveQuoteItem(0, New InvoiceItems.frmInvoiceItem With {.Product_Name = "Widget", .Quantity = 2, .Price = 12.5D, .Taxable = True})
-            fQuote.SaveQuoteItem(0, New InvoiceItems.frmInvoiceItem With {.Product_Name = "Fitting", .Quantity = 1, .Price = 40D})
+            AddItem(fQuote, "Widget", 2D, 12.5D, True)
+            AddItem(fQuote, "Fitting", 1D, 40D, False)
             Assert.Equal(67.5D, fQuote.lblTotal.Value)
             fQuote.Close()
 
@@ -62,6 +69,7 @@ Public Class QuoteEditorTests
     <Fact>
     Public Sub ConvertingAQuoteMakesAnInvoiceWithTheSameLinesAndPostsTheQuote()
         TestDatabase.Fresh()
+        TestDatabase.Customers()
         Dim licence = TestDatabase.StartLicenceService()
         Try
             Dim cQuote As New Quotes.csQuotes With {.Quote_Number = "Q-7", .Customer_ID = 2, .Customer_Name = "Blue Sky Traders", .Status = "Active",
@@ -107,6 +115,7 @@ Public Class QuoteEditorTests
     <Fact>
     Public Sub ANewQuoteFromACustomerIsForThatCustomer()
         TestDatabase.Fresh()
+        TestDatabase.Customers()
         Dim fCustomer As New frmCustomerDetail
         fCustomer.CustomerID = 2
         fCustomer.Show()

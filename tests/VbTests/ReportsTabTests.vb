@@ -1,3 +1,4 @@
+Imports System.IO
 Imports ElmeZa.net
 
 Public Class ReportsTabTests
@@ -9,6 +10,10 @@ Public Class ReportsTabTests
         cInv.InsertInvoices()
         Dim cLine As New Invoices.csInvLists With {.Invoice_ID = cInv.Invoice_ID, .Product_Name = "Bolt", .Quantity = 4, .Price = 5}
         cLine.InsertInvoiceItem()
+        For Each oProduct In {New With {.Number = "P-1", .Stock = 5, .Service = False}, New With {.Number = "P-2", .Stock = 2, .Service = False}, New With {.Number = "P-3", .Stock = 0, .Service = True}}
+            Dim cProduct As New Products.csProducts With {.Product_Number = oProduct.Number, .Product_Name = "Product " & oProduct.Number, .Stock = oProduct.Stock, .Low_Limit = 2, .Service = oProduct.Service}
+            cProduct.InsertProducts()
+        Next
         Dim fMain = TestDatabase.StartDashboard()
         Dim fComp = fMain.fmComp
         fMain.tsbReporting.PerformClick()
@@ -38,6 +43,16 @@ Public Class ReportsTabTests
         fComp.cmdRunReport.PerformClick()
         dtShown = CType(fComp.c1r.DataSource.Recordset, DataTable)
         Assert.Empty(dtShown.Rows.Cast(Of DataRow).Where(Function(r) r.RowState <> DataRowState.Deleted))
+
+        ' Stock Low Alerts prints only the products (not services) at or below their low limit.
+        cboReport.Text = "Stock Low Alerts"
+        fComp.cmdRunReport.PerformClick()
+        Dim sPdf = Path.Combine(TestDatabase.Folder, "Invoice Reports", "low.pdf")
+        fComp.c1r.RenderToFile(sPdf, C1.Win.C1Report.FileFormatEnum.PDF)
+        Dim sPrinted = File.ReadAllText(sPdf)
+        Assert.Contains("P-2", sPrinted)
+        Assert.DoesNotContain("P-1", sPrinted)
+        Assert.DoesNotContain("P-3", sPrinted)
         fMain.Hide()
     End Sub
 

@@ -3,7 +3,7 @@ Imports ElmeZa.net
 Public Class StartTests
 
     <Fact>
-    Public Sub StartShowsTheDashboardWithTheSeededCustomersAndCompanyZero()
+    Public Sub StartShowsTheDashboardForCompanyZero()
         TestDatabase.Fresh()
         Dim licence = TestDatabase.StartLicenceService()
         Try
@@ -12,9 +12,6 @@ Public Class StartTests
             ' The maximized MDI child adds its own title after this.
             Assert.StartsWith("EvraTix XE Lite 0 - 2.93", fMain.Text)
             Assert.Equal(2, fMain.fmComp.utpDashBoard.Tiles.Count)
-
-            Dim dtCustomers = CType(fMain.fmComp.ugCustomerSearch.DataSource, DataTable)
-            Assert.Equal({"Acme Supplies", "Blue Sky Traders"}, dtCustomers.Rows.Cast(Of DataRow).Select(Function(r) r("Customer Name").ToString).ToArray)
 
             fMain.tsbInvoices.PerformClick()
             Assert.Equal("Invoices", fMain.fmComp.utcDashboard.SelectedTab.Text)

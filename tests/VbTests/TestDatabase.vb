@@ -1,6 +1,6 @@
 ' Test helpers: a fresh copy of the built database in the data folder that csGlobal.Conn names
-' (with its Data\ and Invoice Reports\ subfolders), and an SMTP listener on 127.0.0.1 that keeps
-' the messages it is sent.
+' (with its Data\ and Invoice Reports\ subfolders), the customers the tests use, answers to the
+' dialogs the forms show, and an SMTP listener on 127.0.0.1 that keeps the messages it is sent.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -8,6 +8,8 @@ Imports System.Net.Sockets
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Module TestDatabase
+
+    Private oFailure As Exception
 
     Public ReadOnly Property Folder As String
         Get
@@ -23,6 +25,78 @@ Public Module TestDatabase
         For Each sReport In Directory.GetFiles(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Invoice Reports"), "*.xml")
             File.Copy(sReport, Path.Combine(Folder, "Invoice Reports", Path.GetFileName(sReport)), True)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Customer 1, Acme Supplies (C-998, Check, Net - 30, category 1) and customer 2, Blue Sky
+    ''' Traders (C-999, Cash, On Receipt, in category 2, Trade).
+    ''' </summary>
+    Public Sub Customers()
+        Dim cCategory As New CustomerCategories.csCustomerCategories With {.Category_Name = "Trade"}
+        cCategory.InsertCustomerCategories()
+        Customer(1, "C-998", "Acme Supplies", "12 Main Street", "Springfield", "ann@acme.example", "Check", "Net - 30")
+        Customer(2, "C-999", "Blue Sky Traders", "4 Harbour Road", "Portland", "bob@bluesky.example", "Cash", "On Receipt")
+    End Sub
+
+    Private Sub Customer(ByVal lCategoryID As Long, ByVal sNumber As String, ByVal sName As String, ByVal sStreet As String, ByVal sCity As String, ByVal sEmail As String, ByVal sPaymentType As String, ByVal sTerms As String)
+        Dim cCust As New Customers.csCustomers With {.Category_ID = lCategoryID, .Customer_Number = sNumber, .Customer_Name = sName, .Customer_Status = "Active",
+            .Bill_Name = sName, .Bill_Street1 = sStreet, .Bill_City = sCity, .Bill_Country = "United States", .Ship_Same_Bill = True,
+            .Ship_Name = sName, .Ship_Street1 = sStreet, .Ship_City = sCity, .Ship_Country = "United States", .Contact_Email = sEmail,
+            .Payment_Type = sPaymentType, .Payment_Terms = sTerms, .Invoice_Template = "Professional 1", .Quote_Template = "Professional 1",
+            .Email_Invoice = True, .Paper_Invoice = True}
+        cCust.InsertCustomers()
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next dialog of type T (and title sTitle, when given) shown within 30 seconds
+    ''' with fill; a failure closes the dialog and is thrown again by Rethrow, after the dialog's
+    ''' ShowDialog has returned.
+    ''' </summary>
+    Public Sub Answer(Of T As Form)(ByVal fill As Action(Of T), Optional ByVal sTitle As String = Nothing)
+        Dim timer As New Timer With {.Interval = 20}
+        Dim dtEnd = Date.Now.AddSeconds(30)
+        AddHandler timer.Tick,
+            Sub()
+                Dim dlg = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso (sTitle Is Nothing OrElse x.Text = sTitle))
+                If dlg Is Nothing AndAlso Date.Now < dtEnd Then Exit Sub
+                timer.Stop()
+                timer.Dispose()
+                If dlg Is Nothing Then Exit Sub
+                Try
+                    fill(dlg)
+                Catch ex As Exception
+                    oFailure = ex
+                    dlg.Close()
+                End Try
+            End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Fills the next item form shown as a user would and closes it with OK.</summary>
+    Public Sub AnswerItem(ByVal sName As String, ByVal decQuantity As Decimal, ByVal decPrice As Decimal, ByVal bTaxable As Boolean)
+        Answer(Of InvoiceItems.frmInvoiceItem)(
+            Sub(dlg)
+                dlg.Product_Name = sName
+                dlg.Quantity = decQuantity
+                dlg.Price = decPrice
+                dlg.Taxable = bTaxable
+                dlg.DialogResult = DialogResult.OK
+            End Sub)
+    End Sub
+
+    ''' <summary>Types sText into the next InputBox titled sTitle and presses its OK.</summary>
+    Public Sub AnswerInputBox(ByVal sTitle As String, ByVal sText As String)
+        Answer(Of Form)(
+            Sub(dlg)
+                dlg.Controls.OfType(Of TextBox).Single.Text = sText
+                dlg.Controls.OfType(Of Button).Single(Function(b) b.Text = "OK").PerformClick()
+            End Sub, sTitle)
+    End Sub
+
+    Public Sub Rethrow()
+        Dim oLast = oFailure
+        oFailure = Nothing
+        If oLast IsNot Nothing Then Throw New Exception("Answering the dialog failed", oLast)
     End Sub
 
     ''' <summary>Runs the message loop until the condition holds (at most 30 seconds).</summary>
