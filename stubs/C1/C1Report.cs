@@ -97,32 +97,32 @@ namespace C1.Win.C1Report
         /// <summary>A printable document of the data source's rows (rows marked Deleted are left out), as they are now.</summary>
         public PrintDocument Document
         {
-            get
-            {
-                if (columns == null)
-                {
-                    throw new InvalidOperationException("No report is loaded.");
-                }
-                DataTable table = PrintedRows();
-                if (table != null)
-                {
-                    foreach (ReportColumn column in columns)
-                    {
-                        if (!table.Columns.Contains(column.Field))
-                        {
-                            throw new InvalidOperationException("Report '" + ReportName + "' prints field '" + column.Field + "', which the data source does not have.");
-                        }
-                    }
-                }
-                return new ReportDocument(title, columns, table);
-            }
+            get { return new ReportDocument(title, columns, PrintedRows()); }
         }
 
-        /// <summary>The data source's table narrowed by the report's filter, if it has one (null for no table).</summary>
+        /// <summary>
+        /// The data source's table narrowed by the report's filter, if it has one (null for no table); throws when no
+        /// report is loaded or the data source lacks a field the report prints.
+        /// </summary>
         private DataTable PrintedRows()
         {
+            if (columns == null)
+            {
+                throw new InvalidOperationException("No report is loaded.");
+            }
             var table = (DataTable)DataSource.Recordset;
-            if (table == null || string.IsNullOrEmpty(filter))
+            if (table == null)
+            {
+                return null;
+            }
+            foreach (ReportColumn column in columns)
+            {
+                if (!table.Columns.Contains(column.Field))
+                {
+                    throw new InvalidOperationException("Report '" + ReportName + "' prints field '" + column.Field + "', which the data source does not have.");
+                }
+            }
+            if (string.IsNullOrEmpty(filter))
             {
                 return table;
             }

@@ -21,8 +21,6 @@ namespace C1.Win.C1Report
         /// <summary>Writes the loaded report with its current data source to a PDF file.</summary>
         public void RenderToFile(string fileName, FileFormatEnum format)
         {
-            // Document checks that a report is loaded and that the data source has its fields.
-            Document.Dispose();
             DataTable table = PrintedRows();
             var lines = new List<string> { title, "" };
             var widths = new int[columns.Count];
