@@ -51,18 +51,14 @@ Public Class CustomerEditorTests
 
     ''' <summary>Runs the button; the payment dialog it opens gets the amount (and invoice) and is saved.</summary>
     Private Shared Sub PayThroughDialog(ByVal tsbButton As ToolStripButton, ByVal lInvoiceID As Long, ByVal decAmount As Decimal)
-        Using t As New Timer With {.Interval = 50}
-            AddHandler t.Tick, Sub()
-                                   Dim fPay = Application.OpenForms.OfType(Of frmInvoicePayment).FirstOrDefault()
-                                   If fPay Is Nothing Then Exit Sub
-                                   t.Stop()
-                                   fPay.cboInvoice.Value = lInvoiceID
-                                   fPay.txtAmount.Value = decAmount
-                                   fPay.cmdSave.PerformClick()
-                               End Sub
-            t.Start()
-            tsbButton.PerformClick()
-        End Using
+        TestDatabase.Answer(Of frmInvoicePayment)(
+            Sub(fPay)
+                fPay.cboInvoice.Value = lInvoiceID
+                fPay.txtAmount.Value = decAmount
+                fPay.cmdSave.PerformClick()
+            End Sub)
+        tsbButton.PerformClick()
+        TestDatabase.Rethrow()
     End Sub
 
     <Fact>
