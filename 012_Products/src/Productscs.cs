@@ -103,6 +103,12 @@ namespace Products {
                 if (bActive) {
                     strSQL = strSQL + " And Status = 'Active'";
                 }
+                if (bProduct && !bService) {
+                    strSQL = strSQL + " And Service = False";
+                }
+                if (bService && !bProduct) {
+                    strSQL = strSQL + " And Service = True";
+                }
                 strSQL = strSQL + " ORDER BY " + sSearchOrderBy;
                 return strSQL;
             }

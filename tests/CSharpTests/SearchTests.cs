@@ -65,9 +65,10 @@ namespace CSharpTests
         }
 
         [Fact]
-        public void ProductSearchFiltersActiveAndSorts()
+        public void ProductSearchFiltersActiveKindAndSorts()
         {
-            TestDatabase.Insert("tblProducts", "Product_Number", "P-2", "Product_Name", "Bolt", "Status", "Active", "Category_ID", 2, "Price", 2.5m);
+            TestDatabase.Insert("tblProducts", "Product_Number", "P-2", "Product_Name", "Bolt", "Status", "Active", "Category_ID", 2, "Price", 2.5m, "Service", false);
+            TestDatabase.Insert("tblProducts", "Product_Number", "P-3", "Product_Name", "Fitting a Bolt", "Status", "Active", "Category_ID", 2, "Price", 40m, "Service", true);
             TestDatabase.Insert("tblProducts", "Product_Number", "P-1", "Product_Name", "Anchor Bolt", "Status", "InActive", "Category_ID", 2, "Price", 9m);
             csProductSearch search = new csProductSearch();
             search.SearchBy = "Product_Name";
@@ -76,12 +77,23 @@ namespace CSharpTests
             search.SearchOrderBy = "Product_Number";
             search.SearchProducts();
             Assert.Equal("", search.ErrorReturn);
-            Assert.Equal(new[] { "P-1", "P-2" }, Names(search.PoductSearch, "Product Number"));
+            Assert.Equal(new[] { "P-1", "P-2", "P-3" }, Names(search.PoductSearch, "Product Number"));
             Assert.Equal("Hardware", search.PoductSearch.Rows[0]["Category"]);
 
             search.Active = true;
             search.SearchProducts();
+            Assert.Equal(new[] { "Bolt", "Fitting a Bolt" }, Names(search.PoductSearch, "Product Name"));
+
+            // One kind's box alone narrows to that kind; both boxes leave every kind.
+            search.Product = true;
+            search.SearchProducts();
             Assert.Equal(new[] { "Bolt" }, Names(search.PoductSearch, "Product Name"));
+            search.Service = true;
+            search.SearchProducts();
+            Assert.Equal(new[] { "Bolt", "Fitting a Bolt" }, Names(search.PoductSearch, "Product Name"));
+            search.Product = false;
+            search.SearchProducts();
+            Assert.Equal(new[] { "Fitting a Bolt" }, Names(search.PoductSearch, "Product Name"));
         }
     }
 }
