@@ -99,8 +99,8 @@ Partial Public Class frmQuote
         End If
 
         With cQuote
-            ' Picking the customer fills the addresses from the customer, so the quote's own
-            ' addresses are put in after it.
+            ' Picking the customer fills the addresses and tax rates from the customer, so the
+            ' quote's own are put in after it.
             ugAllCustomers.Value = .Customer_ID
             txtQuoteNumber.Text = .Quote_Number
             lblStatus.Text = .Status
@@ -191,6 +191,14 @@ Partial Public Class frmQuote
             txtCustShipToCity.Text = .Ship_City
             txtCustShipToState.Text = .Ship_State
             txtCustShipToPostal.Text = .Ship_Zip
+            ' As in the invoice editor: the customer's rates, none when the customer is tax exempt.
+            If .Tax_Exempt Then
+                txtTax1.Text = "0"
+                txtTax2.Text = "0"
+            Else
+                txtTax1.Text = .Tax_Rate.ToString
+                txtTax2.Text = .Tax_Rate2.ToString
+            End If
         End With
     End Sub
 

@@ -113,9 +113,18 @@ Public Class QuoteEditorTests
     End Sub
 
     <Fact>
-    Public Sub ANewQuoteFromACustomerIsForThatCustomer()
+    Public Sub ANewQuoteFromACustomerIsForThatCustomerAndItsTaxRates()
         TestDatabase.Fresh()
         TestDatabase.Customers()
+        Dim cSettings As New Settings.csSettings
+        cSettings.SelectSettings()
+        cSettings.Tax_Rate = 7
+        cSettings.UpdateSettings()
+        Dim cCust As New Customers.csCustomers With {.Customer_ID = 2}
+        cCust.SelectCustomers()
+        cCust.Tax_Rate = 8
+        cCust.Tax_Exempt = True
+        cCust.UpdateCustomers()
         Dim fCustomer As New frmCustomerDetail
         fCustomer.CustomerID = 2
         fCustomer.Show()
@@ -124,6 +133,16 @@ Public Class QuoteEditorTests
         Dim fQuote = Application.OpenForms.OfType(Of frmQuote).Single()
         Assert.Equal("Blue Sky Traders (C-999)", fQuote.ugAllCustomers.Text)
         Assert.Equal("Portland", fQuote.txtCustBillCity.Text)
+        ' The customer is tax exempt: neither the quote nor the invoice made of it is taxed.
+        Assert.Equal("0", fQuote.txtTax1.Text)
+        fQuote.tsbEdit.PerformClick()
+        AddItem(fQuote, "Widget", 2D, 12.5D, True)
+        Assert.Equal(0D, fQuote.lblTax.Value)
+        fQuote.tsbConvert.PerformClick()
+        Dim fInvoice = Application.OpenForms.OfType(Of frmInvoice).Single()
+        Assert.Equal(0D, fInvoice.lblTax.Value)
+        Assert.Equal(25D, fInvoice.lblTotal.Value)
+        fInvoice.Close()
         fQuote.Close()
         fCustomer.Close()
     End Sub
