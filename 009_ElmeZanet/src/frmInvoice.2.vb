@@ -435,10 +435,10 @@ Partial Public Class frmInvoice
     End Sub
 
     ''' <summary>
-    ''' The invoice's report with the template picked on the form, written as number.pdf into the
-    ''' data folder's Invoice Reports\. Nothing when the data or the template can't be had.
+    ''' The invoice's report with the template of this name and category, written as sPdfFile into
+    ''' the data folder's Invoice Reports\. Nothing when the data or the template can't be had.
     ''' </summary>
-    Private Function CreateInvoiceReport() As frmPrintPreview
+    Private Function CreateInvoiceReport(ByVal sTemplateName As String, ByVal sCategory As String, ByVal sPdfFile As String) As frmPrintPreview
         Dim cReport As New csInvoiceDataSet
         cReport.Invoice_ID = lInvoiceID
         cReport.SelectInvoiceReport()
@@ -448,7 +448,7 @@ Partial Public Class frmInvoice
         End If
 
         Dim lfrmPrintPreview As New frmPrintPreview
-        If Not lfrmPrintPreview.LoadTemplate(cboInvoiceTemplate.Text, "Invoice", cReport.ReportOut, txtInvoiceNumber.Text & ".pdf") Then Return Nothing
+        If Not lfrmPrintPreview.LoadTemplate(sTemplateName, sCategory, cReport.ReportOut, sPdfFile) Then Return Nothing
         Return lfrmPrintPreview
     End Function
 
@@ -461,7 +461,7 @@ Partial Public Class frmInvoice
     ''' </summary>
     Private Sub tsmiPrintInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiPrintInvoice.Click
         If Not SaveInvoice() Then Exit Sub
-        Dim lfrmPrintPreview As frmPrintPreview = CreateInvoiceReport()
+        Dim lfrmPrintPreview As frmPrintPreview = CreateInvoiceReport(cboInvoiceTemplate.Text, "Invoice", txtInvoiceNumber.Text & ".pdf")
         If lfrmPrintPreview Is Nothing Then Exit Sub
         lfrmPrintPreview.Show()
 
@@ -471,12 +471,21 @@ Partial Public Class frmInvoice
     End Sub
 
     ''' <summary>
+    ''' Saves, then shows the invoice's packing slip: what is shipped, without prices.
+    ''' </summary>
+    Private Sub tsmiPrintPackingSlip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiPrintPackingSlip.Click
+        If Not SaveInvoice() Then Exit Sub
+        Dim lfrmPrintPreview As frmPrintPreview = CreateInvoiceReport("Packing Slip", "Packing Slip", txtInvoiceNumber.Text & " Packing Slip.pdf")
+        If lfrmPrintPreview IsNot Nothing Then lfrmPrintPreview.Show()
+    End Sub
+
+    ''' <summary>
     ''' Saves, makes the invoice's PDF and opens the e-mail form with it attached, addressed to
     ''' the invoice's customer e-mail.
     ''' </summary>
     Private Sub tsbEmailCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEmailCustomer.Click
         If Not SaveInvoice() Then Exit Sub
-        If CreateInvoiceReport() Is Nothing Then Exit Sub
+        If CreateInvoiceReport(cboInvoiceTemplate.Text, "Invoice", txtInvoiceNumber.Text & ".pdf") Is Nothing Then Exit Sub
 
         Dim lfrmEmail As New frmEmailInvoice
         lfrmEmail.Attachment = System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\Invoice Reports\" & txtInvoiceNumber.Text & ".pdf"

@@ -213,15 +213,25 @@ Public Class InvoiceEditorTests
     End Sub
 
     <Fact>
-    Public Sub PrintWritesTheInvoicePdfWithItsTemplate()
+    Public Sub PrintWritesTheInvoicePdfWithItsTemplateAndThePackingSlipWithoutPrices()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Invoice Reports", "Invoice.xml"), Path.Combine(TestDatabase.Folder, "Invoice Reports", "Invoice.xml"), True)
         Dim sPdf = Path.Combine(TestDatabase.Folder, "Invoice Reports", "INV-1000.pdf")
+        Dim sSlipPdf = Path.Combine(TestDatabase.Folder, "Invoice Reports", "INV-1000 Packing Slip.pdf")
         File.Delete(sPdf)
+        File.Delete(sSlipPdf)
 
         Dim f = InvoiceWithTwoLines()
-        ' Print opens its menu, whose Print Invoice shows the preview.
+        ' Print opens its menu, whose Print Packing Slip shows the lines to ship, without prices,
+        ' and leaves Printed On to the invoice's own print.
         f.tssbCustomerPrint.PerformButtonClick()
         Assert.True(f.tssbCustomerPrint.DropDown.Visible)
+        f.tsmiPrintPackingSlip.PerformClick()
+        Dim sSlip = File.ReadAllText(sSlipPdf)
+        Assert.Matches("12 Main Street .* Widget +2\)", sSlip)
+        Assert.Matches("Fitting +1\)", sSlip)
+        Assert.DoesNotContain("Price", sSlip)
+        Assert.DoesNotContain("12.5", sSlip)
+        Assert.Equal("", f.txtPrintedOn.Text)
         f.tsmiPrintInvoice.PerformClick()
         Assert.True(File.Exists(sPdf))
         Assert.Equal(Today.ToShortDateString, f.txtPrintedOn.Text)
