@@ -53,8 +53,8 @@ namespace ImportCustomers
 			char[] delimiterChars = {'\t'};
 			string input = "";
 			
-			// Any error while reading the file is written to the console and the
-			// table is returned with whatever was read up to that point.
+			// Any error while reading the file is written to the console and then
+			// passed on to the caller.
 			try
 			{
 				using (StreamReader sr = new StreamReader(sFileLocation))
@@ -62,8 +62,8 @@ namespace ImportCustomers
 					string[] fieldsIn = null;
 					if ((input = sr.ReadLine()) == null)
 					{
-						// An empty file counts as invalid; the catch below reports this and the
-						// returned table has no columns.
+						// An empty file counts as invalid; the catch below reports this and
+						// passes it on to the caller.
 						throw new ApplicationException("The data provided is not in a valid format.");
 					}
 
@@ -98,6 +98,7 @@ namespace ImportCustomers
 			catch (Exception e)
 			{
 				Console.WriteLine(e.Message);
+				throw;
 			}
 			return dtCustomers;			
 		}

@@ -81,7 +81,16 @@ namespace ImportCustomers
             lblNotify.Text = "Importing File";
             bFileVerified = true;
             cImportCust = new csImportCustomers();
-            cImportCust.FileLocation = sFile;
+            try
+            {
+                cImportCust.FileLocation = sFile;
+            }
+            catch (Exception ex)
+            {
+                // A file that cannot be read whole is refused.
+                bFileVerified = false;
+                MessageBox.Show(ex.Message);
+            }
             ugCustomersSearch.DataSource = cImportCust.Customers;
             lblNotify.Text = "Import Complete Starting Validation";
             this.Refresh();

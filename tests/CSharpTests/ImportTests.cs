@@ -139,6 +139,12 @@ namespace CSharpTests
                 Assert.Equal(Color.Yellow, CellColour(f, "ugCustomersSearch", 1, 1));
                 Assert.Equal(Color.LightGreen, CellColour(f, "ugCustomersSearch", 0, 0));
                 FinalizeImport(f);
+
+                // A line with more fields than the header stops the read: the file is refused.
+                using (TestDatabase.CloseMessageBoxes())
+                    f.FileLoc = ImportFile(CustomerHeader + "C-501\tNorth Mill\tLeeds\nC-502\tHarbour Cafe\tHull\tQuay 4\n");
+                Assert.Equal("Verification FAILED please check the fields in RED", Notice(f));
+                FinalizeImport(f);
             }
             Assert.Empty(SavedCustomers());
         }
