@@ -373,6 +373,7 @@ namespace TaltaTia
             try
             {
                 cmd.ExecuteNonQuery();
+                cmd.Connection.Close();
                 // The procedure must return an int; any other return type makes the cast throw and
                 // InsertID stays at its previous value, 0 on a fresh instance.
                 iInsertID = (int)cmd.Parameters["RETURN_VALUE"].Value;
@@ -384,6 +385,8 @@ namespace TaltaTia
                 // Unlike the other methods this appends, so a message left by an earlier step in
                 // the insert sequence is kept ahead of this one.
                 this.sErrorReturn += ErrorInfo.Message;
+                if (cmd != null && cmd.Connection != null)
+                    cmd.Connection.Close();
                 ErrorInfo = null;
             }
         } //ExecuteInsertSQL
@@ -394,6 +397,7 @@ namespace TaltaTia
             {
                 // Runs the prepared procedure; no rows or return value are read back.
                 cmd.ExecuteNonQuery();
+                cmd.Connection.Close();
                 oConn = null;
                 cmd = null;
             }
@@ -421,6 +425,7 @@ namespace TaltaTia
                 VistaDBDataAdapter odaVistaDB = new VistaDBDataAdapter("SELECT @@IDENTITY", oConn);
                 odaVistaDB.Fill(dtToFill);
                 this.dtDataOut = dtToFill;
+                oConn.Close();
                 cmdVistaDB = null;
                 oConn = null;
             }
