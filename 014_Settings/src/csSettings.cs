@@ -1,6 +1,7 @@
 using System;
 using System.Text;
 using System.Data;
+using System.Globalization;
 
 namespace Settings
 {
@@ -1373,7 +1374,8 @@ namespace Settings
                 sSQL = sSQL + "Insert Into ";
                 sSQL = sSQL + "tblSettings ";
                 sSQL = sSQL + "( ";
-                sSQL = sSQL + "Company_Address1 ";
+                sSQL = sSQL + "Company_Name ";
+                sSQL = sSQL + ",Company_Address1 ";
                 sSQL = sSQL + ",Company_Address2 ";
                 sSQL = sSQL + ",Company_City ";
                 sSQL = sSQL + ",Company_State ";
@@ -1565,7 +1567,8 @@ namespace Settings
                 // column added, removed or moved in one list must be changed at the same place in
                 // the other. If it is not, values land in the wrong columns, or the counts differ
                 // and the database rejects the statement.
-                sSQL = sSQL + "'" + EscapeSql(Company_Address1) + "' ";
+                sSQL = sSQL + "'" + EscapeSql(Company_Name) + "' ";
+                sSQL = sSQL + ", '" + EscapeSql(Company_Address1) + "' ";
                 sSQL = sSQL + ", '" + EscapeSql(Company_Address2) + "' ";
                 sSQL = sSQL + ", '" + EscapeSql(Company_City) + "' ";
                 sSQL = sSQL + ", '" + EscapeSql(Company_State) + "' ";
@@ -1601,9 +1604,9 @@ namespace Settings
                 sSQL = sSQL + ", '" + EscapeSql(CC_AVS_Match) + "' ";
                 sSQL = sSQL + ", '" + EscapeSql(CC_CVV2_Match) + "' ";
                 sSQL = sSQL + ", '" + EscapeSql(CC_Auto_Void_Mismatch) + "' ";
-                // A double is appended through its default ToString(), which follows the current
-                // thread culture.
-                sSQL = sSQL + ", " + dTax_Rate;
+                // A double is appended through ToString with the invariant culture, so the
+                // decimal separator is always a point.
+                sSQL = sSQL + ", " + dTax_Rate.ToString(CultureInfo.InvariantCulture);
                 sSQL = sSQL + ", '" + EscapeSql(Invoice_Email_Body) + "' ";
                 // A bool is appended as its .NET text, "True" or "False", with no quotes around
                 // it. The table's column type has to accept that literal for the insert to run.
@@ -1638,7 +1641,7 @@ namespace Settings
                 sSQL = sSQL + ", " + bInc_Phone;
                 sSQL = sSQL + ", " + bInc_Fax;
                 sSQL = sSQL + ", " + bInvoice_Save_Customer;
-                sSQL = sSQL + ", " + dTax_Rate2;
+                sSQL = sSQL + ", " + dTax_Rate2.ToString(CultureInfo.InvariantCulture);
                 sSQL = sSQL + ", '" + EscapeSql(Tax_Text2) + "' ";
                 sSQL = sSQL + ", " + bAlways_Show_Tax2;
                 sSQL = sSQL + ", " + bApply_Tax2_Tax1;
@@ -1652,7 +1655,7 @@ namespace Settings
                 sSQL = sSQL + ", '" + EscapeSql(BillTo_Format) + "' ";
                 sSQL = sSQL + ", '" + EscapeSql(ShipTo_Format) + "' ";
                 sSQL = sSQL + ", '" + EscapeSql(Currency_Symbol) + "' ";
-                sSQL = sSQL + ", " + dDefault_Ship_Rate;
+                sSQL = sSQL + ", " + dDefault_Ship_Rate.ToString(CultureInfo.InvariantCulture);
                 sSQL = sSQL + ", '" + EscapeSql(Default_Ship_Option) + "' ";
                 sSQL = sSQL + ", '" + EscapeSql(SKU_Header) + "' ";
                 sSQL = sSQL + ", '" + EscapeSql(Description_Header) + "' ";
