@@ -75,7 +75,7 @@ namespace ImportProducts
                     else
                     {
                         // A file with no lines at all ends the read here, and the catch below
-                        // leaves the table empty.
+                        // passes it on to the caller.
                         throw new ApplicationException("The data provided is not in a valid format.");
                     }
 
@@ -89,7 +89,7 @@ namespace ImportProducts
                         {
                             // Values fill columns left to right, and a short line leaves its
                             // remaining columns as DBNull. A line with more values than headers
-                            // throws, so reading stops there and only the rows before it are kept.
+                            // throws, so reading stops there and the caller gets the error.
                             dr[i] = sValue;
                             i++;
                         }
@@ -100,9 +100,9 @@ namespace ImportProducts
             }
             catch (Exception ex)
             {
-                // Read errors are only written to the console, so the caller gets whatever rows
-                // were loaded before the failure.
+                // Read errors are written to the console and passed on to the caller.
                 Console.WriteLine(ex.Message);
+                throw;
             }
             
             return dtProducts;

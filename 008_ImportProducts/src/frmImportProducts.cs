@@ -85,7 +85,16 @@ namespace ImportProducts
             // failure.
             bFileVerified = true;
             cImportProd = new csImportProducts();
-            cImportProd.FileLocation = sFile;
+            try
+            {
+                cImportProd.FileLocation = sFile;
+            }
+            catch (Exception ex)
+            {
+                // A file that cannot be read whole is refused.
+                bFileVerified = false;
+                MessageBox.Show(ex.Message);
+            }
             ugProductsSearch.DataSource = cImportProd.Products;
             lblNotify.Text = "Import Complete Starting Validation";
             this.Refresh();

@@ -112,6 +112,11 @@ namespace CSharpTests
                 Assert.Equal(Color.Yellow, CellColour(f, "ugProductsSearch", 1, 1));
                 Assert.Equal(Color.LightGreen, CellColour(f, "ugProductsSearch", 0, 2));
                 FinalizeImport(f);
+
+                using (TestDatabase.CloseMessageBoxes())
+                    f.FileLoc = ImportFile(ProductHeader + "P-501\tHammer\t12.5\t6\t3\t1\tTrue\tSteel\n");
+                Assert.Equal("Verification FAILED please check the fields in RED", Notice(f));
+                FinalizeImport(f);
             }
             Assert.Empty(SavedProducts("Product Number"));
         }
