@@ -5,9 +5,9 @@
 # service stand-in on 127.0.0.1.
 set -e
 cd "$(dirname "$0")"
-dotnet build 009_ElmeZanet/src/ElmeZanet.vbproj -nologo -v q
+dotnet build ElmeZanet/src/ElmeZanet.vbproj -nologo -v q
 dotnet build stubs/LicenceService/LicenceService.csproj -nologo -v q
-BIN=009_ElmeZanet/src/bin/Debug/net48
+BIN=ElmeZanet/src/bin/Debug/net48
 DATA=/usr/share/EvraTix    # %ProgramData%\EvraTix under Mono
 mkdir -p "$DATA/Data" "$DATA/Invoice Reports"
 cp "$BIN/Invoice Reports/"*.xml "$DATA/Invoice Reports/"
