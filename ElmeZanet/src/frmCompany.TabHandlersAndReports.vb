@@ -144,7 +144,7 @@ Partial Public Class frmCompany
     Private Sub tsbAddInvoice_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles tsbAddInvoice.Click
         AddNewInvoice()
     End Sub
-    Private Sub utcCustomers_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles utcDashboard.SelectedTabChanged
+    Private Sub utcDashboard_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles utcDashboard.SelectedTabChanged
         ' Cases match the tab captions exactly, so renaming a tab stops its initializer from
         ' running.
         Select Case utcDashboard.SelectedTab.Text.ToString
@@ -372,7 +372,7 @@ Partial Public Class frmCompany
 
     End Sub
 
-    Private Sub Label29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblQuoteAddress2.Click
+    Private Sub lblQuoteAddress2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblQuoteAddress2.Click
 
     End Sub
 
