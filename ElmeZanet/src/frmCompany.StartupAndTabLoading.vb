@@ -279,7 +279,7 @@ Partial Public Class frmCompany
             MessageBox.Show(cProdSearch.ErrorReturn)
             Exit Sub
         End If
-        ugProductResults.DataSource = cProdSearch.PoductSearch
+        ugProductResults.DataSource = cProdSearch.ProductSearch
 
     End Sub
 

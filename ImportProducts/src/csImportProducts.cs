@@ -116,7 +116,7 @@ namespace ImportProducts
             cProdSearch.SearchProducts();
 
             // Any match at all, even several, counts as existing.
-            if (cProdSearch.PoductSearch.Rows.Count >= 1)
+            if (cProdSearch.ProductSearch.Rows.Count >= 1)
             {
                 return true;
             }

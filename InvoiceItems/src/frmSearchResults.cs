@@ -89,7 +89,7 @@ namespace InvoiceItems
             cProdSearch.SearchOrderBy = "Product_Number";
             cProdSearch.SearchProducts();
 
-            ugProductResults.DataSource = cProdSearch.PoductSearch;
+            ugProductResults.DataSource = cProdSearch.ProductSearch;
         }
 
         private void ugProductResults_InitializeLayout(object sender, InitializeLayoutEventArgs e)

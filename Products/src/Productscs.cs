@@ -67,7 +67,7 @@ namespace Products {
 			set {sSearchOrderBy = value; }
 		}
 
-		public DataTable PoductSearch
+		public DataTable ProductSearch
 		{
 			get { return dtProductSearch;}
 		}

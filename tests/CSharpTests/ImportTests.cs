@@ -52,7 +52,7 @@ namespace CSharpTests
             search.SearchOrderBy = "Product_Number";
             search.Records = "All";
             search.SearchProducts();
-            return search.PoductSearch.Rows.Cast<DataRow>().Select(r => r[sColumn].ToString()).ToArray();
+            return search.ProductSearch.Rows.Cast<DataRow>().Select(r => r[sColumn].ToString()).ToArray();
         }
 
         private static string[] SavedCustomers()

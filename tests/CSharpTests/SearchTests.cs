@@ -77,23 +77,23 @@ namespace CSharpTests
             search.SearchOrderBy = "Product_Number";
             search.SearchProducts();
             Assert.Equal("", search.ErrorReturn);
-            Assert.Equal(new[] { "P-1", "P-2", "P-3" }, Names(search.PoductSearch, "Product Number"));
-            Assert.Equal("Hardware", search.PoductSearch.Rows[0]["Category"]);
+            Assert.Equal(new[] { "P-1", "P-2", "P-3" }, Names(search.ProductSearch, "Product Number"));
+            Assert.Equal("Hardware", search.ProductSearch.Rows[0]["Category"]);
 
             search.Active = true;
             search.SearchProducts();
-            Assert.Equal(new[] { "Bolt", "Fitting a Bolt" }, Names(search.PoductSearch, "Product Name"));
+            Assert.Equal(new[] { "Bolt", "Fitting a Bolt" }, Names(search.ProductSearch, "Product Name"));
 
             // One kind's box alone narrows to that kind; both boxes leave every kind.
             search.Product = true;
             search.SearchProducts();
-            Assert.Equal(new[] { "Bolt" }, Names(search.PoductSearch, "Product Name"));
+            Assert.Equal(new[] { "Bolt" }, Names(search.ProductSearch, "Product Name"));
             search.Service = true;
             search.SearchProducts();
-            Assert.Equal(new[] { "Bolt", "Fitting a Bolt" }, Names(search.PoductSearch, "Product Name"));
+            Assert.Equal(new[] { "Bolt", "Fitting a Bolt" }, Names(search.ProductSearch, "Product Name"));
             search.Product = false;
             search.SearchProducts();
-            Assert.Equal(new[] { "Fitting a Bolt" }, Names(search.PoductSearch, "Product Name"));
+            Assert.Equal(new[] { "Fitting a Bolt" }, Names(search.ProductSearch, "Product Name"));
         }
     }
 }
