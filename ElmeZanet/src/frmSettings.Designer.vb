@@ -171,7 +171,7 @@ Partial Class frmSettings
         Me.UltraGroupBox23 = New Infragistics.Win.Misc.UltraGroupBox
         Me.cboQuoteSearchType = New Infragistics.Win.UltraWinGrid.UltraCombo
         Me.Label29 = New System.Windows.Forms.Label
-        Me.cboQuoteSerchField = New Infragistics.Win.UltraWinGrid.UltraCombo
+        Me.cboQuoteSearchField = New Infragistics.Win.UltraWinGrid.UltraCombo
         Me.Label30 = New System.Windows.Forms.Label
         Me.UltraGroupBox22 = New Infragistics.Win.Misc.UltraGroupBox
         Me.cboInvoiceSearchType = New Infragistics.Win.UltraWinGrid.UltraCombo
@@ -181,7 +181,7 @@ Partial Class frmSettings
         Me.UltraGroupBox21 = New Infragistics.Win.Misc.UltraGroupBox
         Me.cboProductSearchType = New Infragistics.Win.UltraWinGrid.UltraCombo
         Me.Label25 = New System.Windows.Forms.Label
-        Me.cboProductSeachField = New Infragistics.Win.UltraWinGrid.UltraCombo
+        Me.cboProductSearchField = New Infragistics.Win.UltraWinGrid.UltraCombo
         Me.Label26 = New System.Windows.Forms.Label
         Me.UltraGroupBox20 = New Infragistics.Win.Misc.UltraGroupBox
         Me.cboCustomerSearchType = New Infragistics.Win.UltraWinGrid.UltraCombo
@@ -243,7 +243,7 @@ Partial Class frmSettings
         Me.Button2 = New System.Windows.Forms.Button
         Me.cboDefaultInvoicePrinter = New Infragistics.Win.UltraWinGrid.UltraCombo
         Me.Label59 = New System.Windows.Forms.Label
-        Me.cboDefaultEnveloeAddress = New Infragistics.Win.UltraWinGrid.UltraCombo
+        Me.cboDefaultEnvelopeAddress = New Infragistics.Win.UltraWinGrid.UltraCombo
         Me.Label56 = New System.Windows.Forms.Label
         Me.cboDefaultEnvelopePrinter = New Infragistics.Win.UltraWinGrid.UltraCombo
         Me.Label57 = New System.Windows.Forms.Label
@@ -264,7 +264,7 @@ Partial Class frmSettings
         Me.UltraGroupBox29 = New Infragistics.Win.Misc.UltraGroupBox
         Me.rbTaxNearest100 = New System.Windows.Forms.RadioButton
         Me.rbTaxRoundDown = New System.Windows.Forms.RadioButton
-        Me.rbTaxRoudUp = New System.Windows.Forms.RadioButton
+        Me.rbTaxRoundUp = New System.Windows.Forms.RadioButton
         Me.UltraGroupBox28 = New Infragistics.Win.Misc.UltraGroupBox
         Me.chkTaxProductsTaxRate2 = New System.Windows.Forms.CheckBox
         Me.chkTaxProductsTaxRate1 = New System.Windows.Forms.CheckBox
@@ -410,7 +410,7 @@ Partial Class frmSettings
         CType(Me.UltraGroupBox23, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraGroupBox23.SuspendLayout()
         CType(Me.cboQuoteSearchType, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cboQuoteSerchField, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cboQuoteSearchField, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UltraGroupBox22, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraGroupBox22.SuspendLayout()
         CType(Me.cboInvoiceSearchType, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -418,7 +418,7 @@ Partial Class frmSettings
         CType(Me.UltraGroupBox21, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraGroupBox21.SuspendLayout()
         CType(Me.cboProductSearchType, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cboProductSeachField, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cboProductSearchField, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.UltraGroupBox20, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraGroupBox20.SuspendLayout()
         CType(Me.cboCustomerSearchType, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -431,7 +431,7 @@ Partial Class frmSettings
         CType(Me.UltraGroupBox24, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.UltraGroupBox24.SuspendLayout()
         CType(Me.cboDefaultInvoicePrinter, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.cboDefaultEnveloeAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cboDefaultEnvelopeAddress, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboDefaultEnvelopePrinter, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboDefaultStatementPrinter, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.cboDefaultPaymentTerms, System.ComponentModel.ISupportInitialize).BeginInit()

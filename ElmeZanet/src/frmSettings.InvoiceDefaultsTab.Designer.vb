@@ -624,7 +624,7 @@ Partial Class frmSettings
         Me.UltraGroupBox24.Controls.Add(Me.Button2)
         Me.UltraGroupBox24.Controls.Add(Me.cboDefaultInvoicePrinter)
         Me.UltraGroupBox24.Controls.Add(Me.Label59)
-        Me.UltraGroupBox24.Controls.Add(Me.cboDefaultEnveloeAddress)
+        Me.UltraGroupBox24.Controls.Add(Me.cboDefaultEnvelopeAddress)
         Me.UltraGroupBox24.Controls.Add(Me.Label56)
         Me.UltraGroupBox24.Controls.Add(Me.cboDefaultEnvelopePrinter)
         Me.UltraGroupBox24.Controls.Add(Me.Label57)
@@ -744,21 +744,21 @@ Partial Class frmSettings
         Me.Label59.TabIndex = 101
         Me.Label59.Text = "Invoice Printer"
         '
-        'cboDefaultEnveloeAddress
+        'cboDefaultEnvelopeAddress
         '
-        Me.cboDefaultEnveloeAddress.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
-        Me.cboDefaultEnveloeAddress.CheckedListSettings.CheckStateMember = ""
-        Me.cboDefaultEnveloeAddress.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.cboDefaultEnvelopeAddress.BorderStyle = Infragistics.Win.UIElementBorderStyle.Solid
+        Me.cboDefaultEnvelopeAddress.CheckedListSettings.CheckStateMember = ""
+        Me.cboDefaultEnvelopeAddress.Cursor = System.Windows.Forms.Cursors.Hand
         Appearance223.BackColor = System.Drawing.Color.White
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Appearance = Appearance223
-        Me.cboDefaultEnveloeAddress.DisplayLayout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.AllowAddNew = Infragistics.Win.UltraWinGrid.AllowAddNew.No
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.False
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Appearance = Appearance223
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.AutoFitStyle = Infragistics.Win.UltraWinGrid.AutoFitStyle.ResizeAllColumns
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.AllowAddNew = Infragistics.Win.UltraWinGrid.AllowAddNew.No
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.False
         Appearance224.BackColor = System.Drawing.Color.Transparent
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.CardAreaAppearance = Appearance224
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.ColumnAutoSizeMode = Infragistics.Win.UltraWinGrid.ColumnAutoSizeMode.AllRowsInBand
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.CardAreaAppearance = Appearance224
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.CellClickAction = Infragistics.Win.UltraWinGrid.CellClickAction.RowSelect
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.ColumnAutoSizeMode = Infragistics.Win.UltraWinGrid.ColumnAutoSizeMode.AllRowsInBand
         Appearance225.BackColor = System.Drawing.Color.FromArgb(CType(CType(168, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(191, Byte), Integer))
         Appearance225.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(112, Byte), Integer), CType(CType(111, Byte), Integer), CType(CType(145, Byte), Integer))
         Appearance225.BackGradientStyle = Infragistics.Win.GradientStyle.Vertical
@@ -767,24 +767,24 @@ Partial Class frmSettings
         Appearance225.FontData.SizeInPoints = 10.0!
         Appearance225.ForeColor = System.Drawing.Color.White
         Appearance225.ThemedElementAlpha = Infragistics.Win.Alpha.Opaque
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.HeaderAppearance = Appearance225
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.HeaderClickAction = Infragistics.Win.UltraWinGrid.HeaderClickAction.SortMulti
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.HeaderAppearance = Appearance225
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.HeaderClickAction = Infragistics.Win.UltraWinGrid.HeaderClickAction.SortMulti
         Appearance226.BackColor = System.Drawing.Color.FromArgb(CType(CType(168, Byte), Integer), CType(CType(167, Byte), Integer), CType(CType(191, Byte), Integer))
         Appearance226.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(112, Byte), Integer), CType(CType(111, Byte), Integer), CType(CType(145, Byte), Integer))
         Appearance226.BackGradientStyle = Infragistics.Win.GradientStyle.Vertical
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.RowSelectorAppearance = Appearance226
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.RowSelectorAppearance = Appearance226
         Appearance227.BackColor = System.Drawing.Color.FromArgb(CType(CType(251, Byte), Integer), CType(CType(230, Byte), Integer), CType(CType(148, Byte), Integer))
         Appearance227.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(238, Byte), Integer), CType(CType(149, Byte), Integer), CType(CType(21, Byte), Integer))
         Appearance227.BackGradientStyle = Infragistics.Win.GradientStyle.Vertical
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.SelectedRowAppearance = Appearance227
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.SelectTypeCell = Infragistics.Win.UltraWinGrid.SelectType.None
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.SelectTypeCol = Infragistics.Win.UltraWinGrid.SelectType.None
-        Me.cboDefaultEnveloeAddress.DisplayLayout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
-        Me.cboDefaultEnveloeAddress.DisplayLayout.ScrollBounds = Infragistics.Win.UltraWinGrid.ScrollBounds.ScrollToLastItem
-        Me.cboDefaultEnveloeAddress.DisplayLayout.ScrollStyle = Infragistics.Win.UltraWinGrid.ScrollStyle.Immediate
-        Me.cboDefaultEnveloeAddress.DisplayLayout.TabNavigation = Infragistics.Win.UltraWinGrid.TabNavigation.NextControl
-        Me.cboDefaultEnveloeAddress.DisplayLayout.ViewStyle = Infragistics.Win.UltraWinGrid.ViewStyle.SingleBand
-        Me.cboDefaultEnveloeAddress.DisplayStyle = Infragistics.Win.EmbeddableElementDisplayStyle.OfficeXP
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.SelectedRowAppearance = Appearance227
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.SelectTypeCell = Infragistics.Win.UltraWinGrid.SelectType.None
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.SelectTypeCol = Infragistics.Win.UltraWinGrid.SelectType.None
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.Override.SelectTypeRow = Infragistics.Win.UltraWinGrid.SelectType.Single
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.ScrollBounds = Infragistics.Win.UltraWinGrid.ScrollBounds.ScrollToLastItem
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.ScrollStyle = Infragistics.Win.UltraWinGrid.ScrollStyle.Immediate
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.TabNavigation = Infragistics.Win.UltraWinGrid.TabNavigation.NextControl
+        Me.cboDefaultEnvelopeAddress.DisplayLayout.ViewStyle = Infragistics.Win.UltraWinGrid.ViewStyle.SingleBand
+        Me.cboDefaultEnvelopeAddress.DisplayStyle = Infragistics.Win.EmbeddableElementDisplayStyle.OfficeXP
     End Sub
 
 End Class

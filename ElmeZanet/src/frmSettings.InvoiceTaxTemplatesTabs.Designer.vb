@@ -55,11 +55,11 @@ Partial Public Class frmSettings
         Dim Appearance61 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance62 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance63 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
-        Me.cboDefaultEnveloeAddress.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cboDefaultEnveloeAddress.Location = New System.Drawing.Point(6, 435)
-        Me.cboDefaultEnveloeAddress.Name = "cboDefaultEnveloeAddress"
-        Me.cboDefaultEnveloeAddress.Size = New System.Drawing.Size(267, 23)
-        Me.cboDefaultEnveloeAddress.TabIndex = 100
+        Me.cboDefaultEnvelopeAddress.Font = New System.Drawing.Font("Microsoft Sans Serif", 10.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cboDefaultEnvelopeAddress.Location = New System.Drawing.Point(6, 435)
+        Me.cboDefaultEnvelopeAddress.Name = "cboDefaultEnvelopeAddress"
+        Me.cboDefaultEnvelopeAddress.Size = New System.Drawing.Size(267, 23)
+        Me.cboDefaultEnvelopeAddress.TabIndex = 100
         '
         'Label56
         '
@@ -420,7 +420,7 @@ Partial Public Class frmSettings
         Me.UltraGroupBox29.Appearance = Appearance54
         Me.UltraGroupBox29.Controls.Add(Me.rbTaxNearest100)
         Me.UltraGroupBox29.Controls.Add(Me.rbTaxRoundDown)
-        Me.UltraGroupBox29.Controls.Add(Me.rbTaxRoudUp)
+        Me.UltraGroupBox29.Controls.Add(Me.rbTaxRoundUp)
         Me.UltraGroupBox29.Location = New System.Drawing.Point(10, 351)
         Me.UltraGroupBox29.Name = "UltraGroupBox29"
         Me.UltraGroupBox29.Size = New System.Drawing.Size(710, 129)
@@ -450,16 +450,16 @@ Partial Public Class frmSettings
         Me.rbTaxRoundDown.Text = "Always round taxes and prices down"
         Me.rbTaxRoundDown.UseVisualStyleBackColor = True
         '
-        'rbTaxRoudUp
+        'rbTaxRoundUp
         '
-        Me.rbTaxRoudUp.AutoSize = True
-        Me.rbTaxRoudUp.Location = New System.Drawing.Point(11, 28)
-        Me.rbTaxRoudUp.Name = "rbTaxRoudUp"
-        Me.rbTaxRoudUp.Size = New System.Drawing.Size(183, 17)
-        Me.rbTaxRoudUp.TabIndex = 0
-        Me.rbTaxRoudUp.TabStop = True
-        Me.rbTaxRoudUp.Text = "Always round taxes and prices up"
-        Me.rbTaxRoudUp.UseVisualStyleBackColor = True
+        Me.rbTaxRoundUp.AutoSize = True
+        Me.rbTaxRoundUp.Location = New System.Drawing.Point(11, 28)
+        Me.rbTaxRoundUp.Name = "rbTaxRoundUp"
+        Me.rbTaxRoundUp.Size = New System.Drawing.Size(183, 17)
+        Me.rbTaxRoundUp.TabIndex = 0
+        Me.rbTaxRoundUp.TabStop = True
+        Me.rbTaxRoundUp.Text = "Always round taxes and prices up"
+        Me.rbTaxRoundUp.UseVisualStyleBackColor = True
         '
         'UltraGroupBox28
         '

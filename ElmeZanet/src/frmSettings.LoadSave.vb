@@ -33,16 +33,16 @@ Partial Public Class frmSettings
         cboCustomerSearchField.DataSource = cSearchField.SearchFields
         cSearchField.SearchTable = "'tblProducts'"
         cSearchField.SelectSearchSettingsAll()
-        cboProductSeachField.DataSource = cSearchField.SearchFields
+        cboProductSearchField.DataSource = cSearchField.SearchFields
         cSearchField.SearchTable = "'tblInvoices'"
         cSearchField.SelectSearchSettingsAll()
         cboInvoiceSearchField.DataSource = cSearchField.SearchFields
         ' The designer gives the other three search field combos these members, but not this one.
-        cboQuoteSerchField.DisplayMember = "DisplayAs"
-        cboQuoteSerchField.ValueMember = "SearchField"
+        cboQuoteSearchField.DisplayMember = "DisplayAs"
+        cboQuoteSearchField.ValueMember = "SearchField"
         cSearchField.SearchTable = "'tblQuotes'"
         cSearchField.SelectSearchSettingsAll()
-        cboQuoteSerchField.DataSource = cSearchField.SearchFields
+        cboQuoteSearchField.DataSource = cSearchField.SearchFields
 
         cboCustomerSearchType.DataSource = SearchTypes()
         cboProductSearchType.DataSource = SearchTypes()
@@ -124,11 +124,11 @@ Partial Public Class frmSettings
         ' Search Settings
         cboCustomerSearchField.Text = cSettings.C_Search_Field
         cboCustomerSearchType.Text = cSettings.C_Search_Type
-        cboProductSeachField.Text = cSettings.P_Search_Field
+        cboProductSearchField.Text = cSettings.P_Search_Field
         cboProductSearchType.Text = cSettings.P_Search_Type
         cboInvoiceSearchField.Text = cSettings.I_Search_Field
         cboInvoiceSearchType.Text = cSettings.I_Search_Type
-        cboQuoteSerchField.Text = cSettings.Q_Search_Field
+        cboQuoteSearchField.Text = cSettings.Q_Search_Field
         cboQuoteSearchType.Text = cSettings.Q_Search_Type
 
         ' Invoice Defaults
@@ -138,7 +138,7 @@ Partial Public Class frmSettings
         cboDefaultInvoicePrinter.Text = cSettings.Invoice_Printer
         cboDefaultStatementPrinter.Text = cSettings.Statement_Printer
         cboDefaultEnvelopePrinter.Text = cSettings.Envelope_Printer
-        cboDefaultEnveloeAddress.Text = cSettings.Envelope_Address
+        cboDefaultEnvelopeAddress.Text = cSettings.Envelope_Address
         chkPrintAfterPayment.Checked = cSettings.Invoice_Payment_Print
         chkEmailAfterPayment.Checked = cSettings.Invoice_Payment_Email
         chkLinkAddresses.Checked = cSettings.Link_Addresses
@@ -185,7 +185,7 @@ Partial Public Class frmSettings
             Case 1
                 rbTaxRoundDown.Checked = True
             Case 2
-                rbTaxRoudUp.Checked = True
+                rbTaxRoundUp.Checked = True
             Case Else
                 rbTaxNearest100.Checked = True
         End Select
@@ -273,11 +273,11 @@ Partial Public Class frmSettings
         ' Search Settings
         cSettings.C_Search_Field = cboCustomerSearchField.Text
         cSettings.C_Search_Type = cboCustomerSearchType.Text
-        cSettings.P_Search_Field = cboProductSeachField.Text
+        cSettings.P_Search_Field = cboProductSearchField.Text
         cSettings.P_Search_Type = cboProductSearchType.Text
         cSettings.I_Search_Field = cboInvoiceSearchField.Text
         cSettings.I_Search_Type = cboInvoiceSearchType.Text
-        cSettings.Q_Search_Field = cboQuoteSerchField.Text
+        cSettings.Q_Search_Field = cboQuoteSearchField.Text
         cSettings.Q_Search_Type = cboQuoteSearchType.Text
 
         ' Invoice Defaults
@@ -287,7 +287,7 @@ Partial Public Class frmSettings
         cSettings.Invoice_Printer = cboDefaultInvoicePrinter.Text
         cSettings.Statement_Printer = cboDefaultStatementPrinter.Text
         cSettings.Envelope_Printer = cboDefaultEnvelopePrinter.Text
-        cSettings.Envelope_Address = cboDefaultEnveloeAddress.Text
+        cSettings.Envelope_Address = cboDefaultEnvelopeAddress.Text
         cSettings.Invoice_Payment_Print = chkPrintAfterPayment.Checked
         cSettings.Invoice_Payment_Email = chkEmailAfterPayment.Checked
         cSettings.Link_Addresses = chkLinkAddresses.Checked
@@ -331,7 +331,7 @@ Partial Public Class frmSettings
         cSettings.Product_Tax_2_Default = chkTaxProductsTaxRate2.Checked
         If rbTaxRoundDown.Checked Then
             cSettings.Round_Setting = 1
-        ElseIf rbTaxRoudUp.Checked Then
+        ElseIf rbTaxRoundUp.Checked Then
             cSettings.Round_Setting = 2
         Else
             cSettings.Round_Setting = 0

@@ -65,7 +65,7 @@ Partial Public Class frmSettings
         e.Layout.Bands(0).ColHeadersVisible = False
     End Sub
 
-    Private Sub cboDefaultEnveloeAddress_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultEnveloeAddress.InitializeLayout
+    Private Sub cboDefaultEnvelopeAddress_InitializeLayout(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinGrid.InitializeLayoutEventArgs) Handles cboDefaultEnvelopeAddress.InitializeLayout
         e.Layout.Override.SelectTypeRow = SelectType.Single
         e.Layout.Override.CellClickAction = CellClickAction.RowSelect
         e.Layout.AutoFitStyle = AutoFitStyle.ResizeAllColumns

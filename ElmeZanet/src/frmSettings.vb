@@ -157,7 +157,7 @@ Partial Public Class frmSettings
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents cboQuoteSearchType As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Label29 As System.Windows.Forms.Label
-    Friend WithEvents cboQuoteSerchField As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cboQuoteSearchField As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents cboInvoiceSearchType As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Label27 As System.Windows.Forms.Label
@@ -165,7 +165,7 @@ Partial Public Class frmSettings
     Friend WithEvents Label28 As System.Windows.Forms.Label
     Friend WithEvents cboProductSearchType As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Label25 As System.Windows.Forms.Label
-    Friend WithEvents cboProductSeachField As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cboProductSearchField As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Label26 As System.Windows.Forms.Label
     Friend WithEvents txtDefaultInvoiceNote As System.Windows.Forms.TextBox
     Friend WithEvents Label31 As System.Windows.Forms.Label
@@ -218,7 +218,7 @@ Partial Public Class frmSettings
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents cboDefaultInvoicePrinter As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Label59 As System.Windows.Forms.Label
-    Friend WithEvents cboDefaultEnveloeAddress As Infragistics.Win.UltraWinGrid.UltraCombo
+    Friend WithEvents cboDefaultEnvelopeAddress As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Label56 As System.Windows.Forms.Label
     Friend WithEvents cboDefaultEnvelopePrinter As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Label57 As System.Windows.Forms.Label
@@ -265,7 +265,7 @@ Partial Public Class frmSettings
     ''' Handles clauses and other code bind to a field by its exact name, so renaming this or any
     ''' other field here means changing every reference at the same time.
     ''' </summary>
-    Friend WithEvents rbTaxRoudUp As System.Windows.Forms.RadioButton
+    Friend WithEvents rbTaxRoundUp As System.Windows.Forms.RadioButton
     Friend WithEvents cboCustomerSearchType As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents chkRandomQuoteNumbers As System.Windows.Forms.CheckBox
     Friend WithEvents UltraGroupBox5 As Infragistics.Win.Misc.UltraGroupBox
