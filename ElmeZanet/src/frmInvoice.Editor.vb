@@ -521,7 +521,7 @@ Partial Public Class frmInvoice
     ''' <summary>
     ''' Opens the invoice's customer, as the dashboard's EditCustomer does.
     ''' </summary>
-    Private Sub cmdTestEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTestEmail.Click
+    Private Sub cmdViewCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdViewCustomer.Click
         If Not CustomerPicked() Then Exit Sub
         cCust = New csCustomers
         cCust.Customer_ID = lCustomerID
@@ -540,7 +540,7 @@ Partial Public Class frmInvoice
     ''' <summary>
     ''' Shows the customer's statement, as the customer form's Print Customer Statement does.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdViewStatement_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdViewStatement.Click
         If Not CustomerPicked() Then Exit Sub
         Dim lcCustomer As New csCustomerStatement
         Dim lfrmPrintPreview As New frmPrintPreview

@@ -189,8 +189,8 @@ Partial Public Class frmInvoice
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtCustomer_Email As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents cmdTestEmail As System.Windows.Forms.Button
+    Friend WithEvents cmdViewStatement As System.Windows.Forms.Button
+    Friend WithEvents cmdViewCustomer As System.Windows.Forms.Button
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents txtPrintedOn As System.Windows.Forms.TextBox
     Friend WithEvents Label16 As System.Windows.Forms.Label

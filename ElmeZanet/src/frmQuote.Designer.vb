@@ -151,8 +151,8 @@ Partial Class frmQuote
         Me.txtEmailedOn = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.txtCustomer_Email = New System.Windows.Forms.TextBox
-        Me.Button1 = New System.Windows.Forms.Button
-        Me.cmdTestEmail = New System.Windows.Forms.Button
+        Me.cmdViewStatement = New System.Windows.Forms.Button
+        Me.cmdViewCustomer = New System.Windows.Forms.Button
         Me.ugAllCustomers = New Infragistics.Win.UltraWinGrid.UltraCombo
         Me.cboQuoteTemplate = New Infragistics.Win.UltraWinGrid.UltraCombo
         Me.Label1 = New System.Windows.Forms.Label
@@ -973,8 +973,8 @@ Partial Class frmQuote
         Me.utcCustomerInfo.Controls.Add(Me.txtEmailedOn)
         Me.utcCustomerInfo.Controls.Add(Me.Label2)
         Me.utcCustomerInfo.Controls.Add(Me.txtCustomer_Email)
-        Me.utcCustomerInfo.Controls.Add(Me.Button1)
-        Me.utcCustomerInfo.Controls.Add(Me.cmdTestEmail)
+        Me.utcCustomerInfo.Controls.Add(Me.cmdViewStatement)
+        Me.utcCustomerInfo.Controls.Add(Me.cmdViewCustomer)
         Me.utcCustomerInfo.Controls.Add(Me.ugAllCustomers)
         Me.utcCustomerInfo.Controls.Add(Me.cboQuoteTemplate)
         Me.utcCustomerInfo.Controls.Add(Me.Label1)
@@ -1051,25 +1051,25 @@ Partial Class frmQuote
         Me.txtCustomer_Email.Size = New System.Drawing.Size(304, 23)
         Me.txtCustomer_Email.TabIndex = 2
         '
-        'Button1
+        'cmdViewStatement
         '
-        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.Button1.Location = New System.Drawing.Point(180, 8)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(130, 35)
-        Me.Button1.TabIndex = 118
-        Me.Button1.Text = "View Statement"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmdViewStatement.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cmdViewStatement.Location = New System.Drawing.Point(180, 8)
+        Me.cmdViewStatement.Name = "cmdViewStatement"
+        Me.cmdViewStatement.Size = New System.Drawing.Size(130, 35)
+        Me.cmdViewStatement.TabIndex = 118
+        Me.cmdViewStatement.Text = "View Statement"
+        Me.cmdViewStatement.UseVisualStyleBackColor = True
         '
-        'cmdTestEmail
+        'cmdViewCustomer
         '
-        Me.cmdTestEmail.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.cmdTestEmail.Location = New System.Drawing.Point(6, 8)
-        Me.cmdTestEmail.Name = "cmdTestEmail"
-        Me.cmdTestEmail.Size = New System.Drawing.Size(130, 35)
-        Me.cmdTestEmail.TabIndex = 117
-        Me.cmdTestEmail.Text = "View Customer"
-        Me.cmdTestEmail.UseVisualStyleBackColor = True
+        Me.cmdViewCustomer.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.cmdViewCustomer.Location = New System.Drawing.Point(6, 8)
+        Me.cmdViewCustomer.Name = "cmdViewCustomer"
+        Me.cmdViewCustomer.Size = New System.Drawing.Size(130, 35)
+        Me.cmdViewCustomer.TabIndex = 117
+        Me.cmdViewCustomer.Text = "View Customer"
+        Me.cmdViewCustomer.UseVisualStyleBackColor = True
         '
         'ugAllCustomers
         '

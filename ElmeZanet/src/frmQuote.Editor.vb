@@ -213,7 +213,7 @@ Partial Public Class frmQuote
         End If
     End Sub
 
-    Private Sub cmdTestEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTestEmail.Click
+    Private Sub cmdViewCustomer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdViewCustomer.Click
         If ugAllCustomers.SelectedRow Is Nothing Then Exit Sub
         ' As on the dashboard, the window title is the duplicate check.
         If SelectForms(txtCustConName.Text & " - Customer Details") = True Then Exit Sub

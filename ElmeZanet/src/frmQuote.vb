@@ -57,8 +57,8 @@ Partial Public Class frmQuote
     Friend WithEvents txtEmailedOn As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents txtCustomer_Email As System.Windows.Forms.TextBox
-    Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents cmdTestEmail As System.Windows.Forms.Button
+    Friend WithEvents cmdViewStatement As System.Windows.Forms.Button
+    Friend WithEvents cmdViewCustomer As System.Windows.Forms.Button
     Friend WithEvents ugAllCustomers As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents cboQuoteTemplate As Infragistics.Win.UltraWinGrid.UltraCombo
     Friend WithEvents Label1 As System.Windows.Forms.Label
