@@ -260,7 +260,7 @@ Partial Class frmCompany
         Me.UltraGroupBox2.Controls.Add(Me.lbl90Days)
         Me.UltraGroupBox2.Controls.Add(Me.lbl60Days)
         Me.UltraGroupBox2.Controls.Add(Me.lbl30Days)
-        Me.UltraGroupBox2.Controls.Add(Me.Button3)
+        Me.UltraGroupBox2.Controls.Add(Me.cmdImportCustomers)
         Me.UltraGroupBox2.Controls.Add(Me.lblCustomerName)
         Me.UltraGroupBox2.Controls.Add(Me.lblCustomerFax)
         Me.UltraGroupBox2.Controls.Add(Me.Label9)
@@ -351,15 +351,15 @@ Partial Class frmCompany
         Me.lbl30Days.Size = New System.Drawing.Size(78, 20)
         Me.lbl30Days.TabIndex = 29
         '
-        'Button3
+        'cmdImportCustomers
         '
-        Me.Button3.Location = New System.Drawing.Point(112, 105)
-        Me.Button3.Name = "Button3"
-        Me.Button3.Size = New System.Drawing.Size(75, 23)
-        Me.Button3.TabIndex = 28
-        Me.Button3.Text = "Button3"
-        Me.Button3.UseVisualStyleBackColor = True
-        Me.Button3.Visible = False
+        Me.cmdImportCustomers.Location = New System.Drawing.Point(112, 105)
+        Me.cmdImportCustomers.Name = "cmdImportCustomers"
+        Me.cmdImportCustomers.Size = New System.Drawing.Size(75, 23)
+        Me.cmdImportCustomers.TabIndex = 28
+        Me.cmdImportCustomers.Text = "Button3"
+        Me.cmdImportCustomers.UseVisualStyleBackColor = True
+        Me.cmdImportCustomers.Visible = False
         '
         'lblCustomerName
         '

@@ -54,7 +54,7 @@ Partial Class frmCompany
         Me.lbl90Days = New Infragistics.Win.UltraWinEditors.UltraCurrencyEditor
         Me.lbl60Days = New Infragistics.Win.UltraWinEditors.UltraCurrencyEditor
         Me.lbl30Days = New Infragistics.Win.UltraWinEditors.UltraCurrencyEditor
-        Me.Button3 = New System.Windows.Forms.Button
+        Me.cmdImportCustomers = New System.Windows.Forms.Button
         Me.lblCustomerName = New System.Windows.Forms.Label
         Me.lblCustomerFax = New System.Windows.Forms.Label
         Me.Label9 = New System.Windows.Forms.Label

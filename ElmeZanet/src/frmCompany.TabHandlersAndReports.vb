@@ -362,7 +362,7 @@ Partial Public Class frmCompany
         Return strAddress
 
     End Function
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub cmdImportCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImportCustomers.Click
 
         ' The import form is opened modeless with no owner, so it stays open independently of this
         ' form.

@@ -99,7 +99,7 @@ Partial Public Class frmCompany
     Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents pnDashFill As System.Windows.Forms.Panel
     Friend WithEvents utpDashBoard As Infragistics.Win.Misc.UltraTilePanel
-    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents cmdImportCustomers As System.Windows.Forms.Button
     ''' <summary>
     ''' Despite the lbl prefix, these are UltraCurrencyEditor controls, not labels. Amounts belong
     ''' in the editor's numeric Value rather than its Text. This group holds the balance and one
