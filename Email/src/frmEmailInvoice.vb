@@ -62,7 +62,7 @@ Public Class frmEmailInvoice
         System.Diagnostics.Process.Start(txtEmailInvoiceAttachment.Text)
     End Sub
 
-    Private Sub tsbClostProducts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClostProducts.Click
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 

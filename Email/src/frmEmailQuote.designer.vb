@@ -34,7 +34,7 @@ Partial Class frmEmailQuote
         Me.tsFormMenu = New System.Windows.Forms.ToolStrip
         Me.tsbEdit = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator
-        Me.tsbClostProducts = New System.Windows.Forms.ToolStripButton
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton
         Me.pnMain = New System.Windows.Forms.Panel
         Me.txtEmailQuoteBody = New HTML_Editor.HTMLEditor
         Me.cmdPreviewQuote = New System.Windows.Forms.Button
@@ -110,7 +110,7 @@ Partial Class frmEmailQuote
         Me.tsFormMenu.Dock = System.Windows.Forms.DockStyle.Fill
         Me.tsFormMenu.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.tsFormMenu.ImageScalingSize = New System.Drawing.Size(48, 48)
-        Me.tsFormMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbEdit, Me.ToolStripSeparator2, Me.tsbClostProducts})
+        Me.tsFormMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbEdit, Me.ToolStripSeparator2, Me.tsbClose})
         Me.tsFormMenu.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.VerticalStackWithOverflow
         Me.tsFormMenu.Location = New System.Drawing.Point(0, 0)
         Me.tsFormMenu.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
@@ -135,17 +135,17 @@ Partial Class frmEmailQuote
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(92, 6)
         '
-        'tsbClostProducts
+        'tsbClose
         '
-        Me.tsbClostProducts.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
-        Me.tsbClostProducts.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.tsbClostProducts.Image = CType(resources.GetObject("tsbClostProducts.Image"), System.Drawing.Image)
-        Me.tsbClostProducts.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.tsbClostProducts.Name = "tsbClostProducts"
-        Me.tsbClostProducts.Size = New System.Drawing.Size(92, 52)
-        Me.tsbClostProducts.Text = "Close Product Information"
-        Me.tsbClostProducts.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.tsbClostProducts.ToolTipText = "Close Email Quote"
+        Me.tsbClose.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
+        Me.tsbClose.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.tsbClose.Image = CType(resources.GetObject("tsbClose.Image"), System.Drawing.Image)
+        Me.tsbClose.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Size = New System.Drawing.Size(92, 52)
+        Me.tsbClose.Text = "Close Product Information"
+        Me.tsbClose.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.tsbClose.ToolTipText = "Close Email Quote"
         '
         'pnMain
         '
@@ -307,7 +307,7 @@ Partial Class frmEmailQuote
     Friend WithEvents tsFormMenu As System.Windows.Forms.ToolStrip
     Friend WithEvents tsbEdit As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
-    Private WithEvents tsbClostProducts As System.Windows.Forms.ToolStripButton
+    Private WithEvents tsbClose As System.Windows.Forms.ToolStripButton
     Friend WithEvents pnMain As System.Windows.Forms.Panel
     Friend WithEvents txtEmailQuoteBody As HTML_Editor.HTMLEditor
     Friend WithEvents cmdPreviewQuote As System.Windows.Forms.Button

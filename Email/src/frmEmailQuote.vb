@@ -41,7 +41,7 @@ Public Class frmEmailQuote
         ' Opens the quote file with the program Windows associates with its type.
         Process.Start(txtEmailQuoteAttachment.Text)
     End Sub
-    Private Sub tsbClostProducts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClostProducts.Click
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
     Private Sub tsbEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEdit.Click

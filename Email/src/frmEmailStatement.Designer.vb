@@ -22,7 +22,7 @@ Partial Class frmEmailStatement
         Me.Header1 = New PureComponents.EntrySet.Controls.Header()
         Me.tsFormMenu = New System.Windows.Forms.ToolStrip()
         Me.tsbEdit = New System.Windows.Forms.ToolStripButton()
-        Me.tsbClostProducts = New System.Windows.Forms.ToolStripButton()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
         Me.pnMain = New System.Windows.Forms.Panel()
         Me.Label18 = New System.Windows.Forms.Label()
         Me.txtEmailStatementFrom = New System.Windows.Forms.TextBox()
@@ -49,7 +49,7 @@ Partial Class frmEmailStatement
         'tsFormMenu
         '
         Me.tsFormMenu.Dock = System.Windows.Forms.DockStyle.Right
-        Me.tsFormMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbEdit, Me.tsbClostProducts})
+        Me.tsFormMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbEdit, Me.tsbClose})
         Me.tsFormMenu.Name = "tsFormMenu"
         Me.tsFormMenu.Text = "ToolStrip1"
         '
@@ -58,10 +58,10 @@ Partial Class frmEmailStatement
         Me.tsbEdit.Name = "tsbEdit"
         Me.tsbEdit.Text = "Send Email"
         '
-        'tsbClostProducts
+        'tsbClose
         '
-        Me.tsbClostProducts.Name = "tsbClostProducts"
-        Me.tsbClostProducts.Text = "Close"
+        Me.tsbClose.Name = "tsbClose"
+        Me.tsbClose.Text = "Close"
         '
         'pnMain
         '
@@ -136,7 +136,7 @@ Partial Class frmEmailStatement
     Friend WithEvents Header1 As PureComponents.EntrySet.Controls.Header
     Friend WithEvents tsFormMenu As System.Windows.Forms.ToolStrip
     Friend WithEvents tsbEdit As System.Windows.Forms.ToolStripButton
-    Friend WithEvents tsbClostProducts As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbClose As System.Windows.Forms.ToolStripButton
     Friend WithEvents pnMain As System.Windows.Forms.Panel
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents txtEmailStatementFrom As System.Windows.Forms.TextBox

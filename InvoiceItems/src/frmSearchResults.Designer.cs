@@ -25,7 +25,7 @@ namespace InvoiceItems
         internal System.Windows.Forms.ToolStrip tsFormMenu;
         internal System.Windows.Forms.ToolStripButton tsbEdit;
         internal System.Windows.Forms.ToolStripSeparator ToolStripSeparator2;
-        private System.Windows.Forms.ToolStripButton tsbClostProducts;
+        private System.Windows.Forms.ToolStripButton tsbClose;
         internal Infragistics.Win.UltraWinGrid.UltraGrid ugProductResults;
 
         //NOTE: The following procedure is required by the Windows Form Designer
@@ -62,7 +62,7 @@ namespace InvoiceItems
             tsFormMenu = new System.Windows.Forms.ToolStrip();
             tsbEdit = new System.Windows.Forms.ToolStripButton();
             ToolStripSeparator2 = new System.Windows.Forms.ToolStripSeparator();
-            tsbClostProducts = new System.Windows.Forms.ToolStripButton();
+            tsbClose = new System.Windows.Forms.ToolStripButton();
             pnProductHeader.SuspendLayout();
             pnResults.SuspendLayout();
             ((System.ComponentModel.ISupportInitialize)(ugProductResults)).BeginInit();
@@ -224,7 +224,7 @@ namespace InvoiceItems
             tsFormMenu.Dock = System.Windows.Forms.DockStyle.Fill;
             tsFormMenu.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden;
             tsFormMenu.ImageScalingSize = new System.Drawing.Size(48, 48);
-            tsFormMenu.Items.AddRange(new System.Windows.Forms.ToolStripItem[] { tsbEdit, ToolStripSeparator2, tsbClostProducts });
+            tsFormMenu.Items.AddRange(new System.Windows.Forms.ToolStripItem[] { tsbEdit, ToolStripSeparator2, tsbClose });
             tsFormMenu.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.VerticalStackWithOverflow;
             tsFormMenu.Location = new System.Drawing.Point(3, 3);
             tsFormMenu.Margin = new System.Windows.Forms.Padding(5, 0, 5, 0);
@@ -250,18 +250,18 @@ namespace InvoiceItems
             ToolStripSeparator2.Name = "ToolStripSeparator2";
             ToolStripSeparator2.Size = new System.Drawing.Size(78, 6);
             //
-            //tsbClostProducts
+            //tsbClose
             //
-            tsbClostProducts.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right;
-            tsbClostProducts.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image;
-            tsbClostProducts.Image = (System.Drawing.Image)(resources.GetObject("tsbClostProducts.Image"));
-            tsbClostProducts.ImageTransparentColor = System.Drawing.Color.Magenta;
-            tsbClostProducts.Name = "tsbClostProducts";
-            tsbClostProducts.Size = new System.Drawing.Size(78, 52);
-            tsbClostProducts.Text = "Close Product Information";
-            tsbClostProducts.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText;
-            tsbClostProducts.ToolTipText = "Close Product Information";
-            tsbClostProducts.Click += new System.EventHandler(tsbClostProducts_Click);
+            tsbClose.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right;
+            tsbClose.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image;
+            tsbClose.Image = (System.Drawing.Image)(resources.GetObject("tsbClose.Image"));
+            tsbClose.ImageTransparentColor = System.Drawing.Color.Magenta;
+            tsbClose.Name = "tsbClose";
+            tsbClose.Size = new System.Drawing.Size(78, 52);
+            tsbClose.Text = "Close Product Information";
+            tsbClose.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText;
+            tsbClose.ToolTipText = "Close Product Information";
+            tsbClose.Click += new System.EventHandler(tsbClose_Click);
             //
             //frmSearchResults
             //

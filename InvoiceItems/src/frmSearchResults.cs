@@ -53,7 +53,7 @@ namespace InvoiceItems
             }
         }
 
-        private void tsbClostProducts_Click(object sender, EventArgs e)
+        private void tsbClose_Click(object sender, EventArgs e)
         {
             Close();
         }

@@ -57,7 +57,7 @@ namespace Products
             tsbDelete = new System.Windows.Forms.ToolStripButton();
             ToolStripSeparator3 = new System.Windows.Forms.ToolStripSeparator();
             tsbReload = new System.Windows.Forms.ToolStripButton();
-            tsbClostProducts = new System.Windows.Forms.ToolStripButton();
+            tsbClose = new System.Windows.Forms.ToolStripButton();
             Label40 = new System.Windows.Forms.Label();
             txtProductDescription = new System.Windows.Forms.TextBox();
             lblCompanyName = new System.Windows.Forms.Label();
@@ -157,7 +157,7 @@ namespace Products
             tsFormMenu.Dock = System.Windows.Forms.DockStyle.Fill;
             tsFormMenu.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden;
             tsFormMenu.ImageScalingSize = new System.Drawing.Size(48, 48);
-            tsFormMenu.Items.AddRange(new System.Windows.Forms.ToolStripItem[] { tsbEdit, ToolStripSeparator2, tsbDelete, ToolStripSeparator3, tsbReload, tsbClostProducts });
+            tsFormMenu.Items.AddRange(new System.Windows.Forms.ToolStripItem[] { tsbEdit, ToolStripSeparator2, tsbDelete, ToolStripSeparator3, tsbReload, tsbClose });
             tsFormMenu.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.VerticalStackWithOverflow;
             tsFormMenu.Location = new System.Drawing.Point(3, 3);
             tsFormMenu.Margin = new System.Windows.Forms.Padding(5, 0, 5, 0);
@@ -210,18 +210,18 @@ namespace Products
             tsbReload.ToolTipText = "Reload Product";
             tsbReload.Click += new System.EventHandler(this.tsbReload_Click);
             //
-            //tsbClostProducts
+            //tsbClose
             //
-            tsbClostProducts.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right;
-            tsbClostProducts.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image;
-            tsbClostProducts.Image = (System.Drawing.Image)(resources.GetObject("tsbClostProducts.Image"));
-            tsbClostProducts.ImageTransparentColor = System.Drawing.Color.Magenta;
-            tsbClostProducts.Name = "tsbClostProducts";
-            tsbClostProducts.Size = new System.Drawing.Size(90, 52);
-            tsbClostProducts.Text = "Close Product Information";
-            tsbClostProducts.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText;
-            tsbClostProducts.ToolTipText = "Close Product Information";
-            tsbClostProducts.Click += new System.EventHandler(this.tsbClostProducts_Click);
+            tsbClose.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right;
+            tsbClose.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image;
+            tsbClose.Image = (System.Drawing.Image)(resources.GetObject("tsbClose.Image"));
+            tsbClose.ImageTransparentColor = System.Drawing.Color.Magenta;
+            tsbClose.Name = "tsbClose";
+            tsbClose.Size = new System.Drawing.Size(90, 52);
+            tsbClose.Text = "Close Product Information";
+            tsbClose.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText;
+            tsbClose.ToolTipText = "Close Product Information";
+            tsbClose.Click += new System.EventHandler(this.tsbClose_Click);
             //
             //Label40
             //
@@ -752,6 +752,6 @@ namespace Products
         private Infragistics.Win.UltraWinEditors.UltraCurrencyEditor txtProductPrice;
         private Infragistics.Win.UltraWinEditors.UltraCurrencyEditor ultraCurrencyEditor1;
         private Infragistics.Win.UltraWinEditors.UltraCurrencyEditor txtProductCost;
-        private ToolStripButton tsbClostProducts;
+        private ToolStripButton tsbClose;
     }
 }

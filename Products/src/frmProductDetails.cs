@@ -340,7 +340,7 @@ namespace Products
 
         #endregion User Control Events
 
-        private void tsbClostProducts_Click(object sender, EventArgs e)
+        private void tsbClose_Click(object sender, EventArgs e)
         {
             this.Close();
         }
