@@ -161,6 +161,8 @@ namespace TaltaTia
             catch (Exception ErrorInfo)
             {
                 this.sErrorReturn = ErrorInfo.Message;
+                if (oConn != null)
+                    oConn.Close();
                 ErrorInfo = null;
             }
         } //UpdateDataVistaDB
@@ -246,6 +248,8 @@ namespace TaltaTia
             catch (Exception ErrorInfo)
             {
                 this.sErrorReturn = ErrorInfo.Message;
+                if (cmd != null && cmd.Connection != null)
+                    cmd.Connection.Close();
                 ErrorInfo = null;
             }
         } //ExecuteSelectSQL
@@ -404,6 +408,8 @@ namespace TaltaTia
             catch (Exception ErrorInfo)
             {
                 this.sErrorReturn = ErrorInfo.Message;
+                if (cmd != null && cmd.Connection != null)
+                    cmd.Connection.Close();
                 ErrorInfo = null;
             }
         } //ExecuteUpdateSQL
@@ -432,6 +438,8 @@ namespace TaltaTia
             catch (Exception ErrorInfo)
             {
                 this.sErrorReturn = ErrorInfo.Message;
+                if (oConn != null)
+                    oConn.Close();
                 ErrorInfo = null;
             }
         } //InsertDataVistaDB
