@@ -248,8 +248,8 @@ namespace TaltaTia
             catch (Exception ErrorInfo)
             {
                 this.sErrorReturn = ErrorInfo.Message;
-                if (cmd != null && cmd.Connection != null)
-                    cmd.Connection.Close();
+                if (oConn != null)
+                    oConn.Close();
                 ErrorInfo = null;
             }
         } //ExecuteSelectSQL
@@ -389,8 +389,8 @@ namespace TaltaTia
                 // Unlike the other methods this appends, so a message left by an earlier step in
                 // the insert sequence is kept ahead of this one.
                 this.sErrorReturn += ErrorInfo.Message;
-                if (cmd != null && cmd.Connection != null)
-                    cmd.Connection.Close();
+                if (oConn != null)
+                    oConn.Close();
                 ErrorInfo = null;
             }
         } //ExecuteInsertSQL
@@ -408,8 +408,8 @@ namespace TaltaTia
             catch (Exception ErrorInfo)
             {
                 this.sErrorReturn = ErrorInfo.Message;
-                if (cmd != null && cmd.Connection != null)
-                    cmd.Connection.Close();
+                if (oConn != null)
+                    oConn.Close();
                 ErrorInfo = null;
             }
         } //ExecuteUpdateSQL
