@@ -57,13 +57,13 @@ Public Class frmEmailQuote
             .NewEmail()
             .AddAttachment(txtEmailQuoteAttachment.Text)
             .SendEmail()
-            ' Any non-empty sError sends the whole message again through the fixed fallback host.
+            ' Any non-empty sError sends the whole message again through the configured server.
             ' Only the second attempt's result is shown.
             If .sError <> "" Then
                 Dim cEmail2 As New Email.csEmail
-                cEmail2.sHost = "mail.vendor.example"
-                cEmail2.sUserName = "sales@vendor.example"
-                cEmail2.sPassword = "YOUR_EMAIL_PASSWORD"
+                cEmail2.sHost = cSettings.Invoice_Email_Server
+                cEmail2.sUserName = cSettings.Email_Username
+                cEmail2.sPassword = cSettings.Email_Password
                 cEmail2.sEmailFrom = txtEmailQuoteFrom.Text
                 cEmail2.sEmailTo = txtEmailQuoteTo.Text
                 cEmail2.sSubject = txtEmailQuoteSubject.Text
