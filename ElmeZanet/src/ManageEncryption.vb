@@ -32,7 +32,7 @@ Class ManageEncryption
             sOutput = encoding.GetString(memStream.ToArray())
 
         Catch ex As System.Exception
-            sOutput = ex.Message
+            Throw
 
         End Try
 
@@ -64,7 +64,7 @@ Class ManageEncryption
             sOutput = Convert.ToBase64String(memStream.ToArray())
 
         Catch ex As System.Exception
-            sOutput = ex.Message
+            Throw
 
         End Try
 
