@@ -275,7 +275,7 @@ Partial Public Class frmCustomerDetail
         txtTax1.Text = cSettings.Tax_Rate.ToString
         txtTax2.Text = cSettings.Tax_Rate2.ToString
         'select the first customer category
-        cboCustomerCategory.Rows(0).Selected = True
+        If cboCustomerCategory.Rows.Count > 0 Then cboCustomerCategory.Rows(0).Selected = True
         chkShipSameBill.Checked = True
     End Sub
 
@@ -433,6 +433,7 @@ Partial Public Class frmCustomerDetail
         frmInvoice.InvoiceID = CInt(ugInvoices.Selected.Rows(0).Cells(0).Text.ToString)
         ' ShowDialog blocks, so the invoice list is reloaded only after the invoice form closes.
         frmInvoice.ShowDialog()
+        frmInvoice.Dispose()
 
         frmInvoice = Nothing
 
@@ -448,6 +449,7 @@ Partial Public Class frmCustomerDetail
         frmInvoice.CustomerID = lCustomerID
 
         frmInvoice.ShowDialog()
+        frmInvoice.Dispose()
         frmInvoice = Nothing
         LoadCustomerInvoices()
     End Sub
@@ -509,6 +511,7 @@ Partial Public Class frmCustomerDetail
             'update list
             LoadCustomerInvoices() : LoadCustomerPayments() : LoadCustomerQuotes()
             'destroy all objects
+            frmPayment.Dispose()
             frmPayment = Nothing
             cInvoice = Nothing
         Else
@@ -529,6 +532,7 @@ Partial Public Class frmCustomerDetail
         ' Only the payments list is reloaded here. The invoices list and the balance are left as
         ' they were.
         LoadCustomerPayments()
+        frmPayment.Dispose()
         frmPayment = Nothing
     End Sub
 
