@@ -186,8 +186,13 @@ Public Class frmLoading
         Dim cGlobal As New csGlobal
         ' The path is the connection text plus the file name. GetFileContents strips "Data Source
         ' = " and collapses "\\", so "Data Source = C:\\App\\" gives "C:\App\Create_Procs.vsql3".
-        Dim sFileContents As String = GetFileContents(cGlobal.Conn.ToString & sFileName)
+        Dim sErr As String = ""
+        Dim sFileContents As String = GetFileContents(cGlobal.Conn.ToString & sFileName, sErr)
         Dim cData As New csData
+        If sErr <> "" Then
+            MessageBox.Show(sErr)
+            Exit Sub
+        End If
 
         cData.ConnVistaDB = cGlobal.Conn.ToString
         cData.SQL = sFileContents
@@ -205,7 +210,7 @@ Public Class frmLoading
             Return strContents
         Catch e As Exception
             ErrInfo = e.Message
-            Return ErrInfo
+            Return ""
         End Try
 
     End Function
