@@ -17,6 +17,7 @@ Public Class frmMain
         If System.IO.File.Exists(System.AppDomain.CurrentDomain.BaseDirectory.ToString & "EvraTix.txt") = True Then
             If System.IO.File.Exists(System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\EvraTix.txt") = False Then
                 MessageBox.Show("EvraTix has detected an upgrade from version 2.90 or lower. EvraTix needs to close to complete the upgrade.")
+                System.IO.Directory.CreateDirectory(System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\EvraTix")
                 System.IO.File.Copy(System.AppDomain.CurrentDomain.BaseDirectory.ToString & "Data\PCInvXE.vdb3", System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\PCInvXE.vdb3", True)
                 System.IO.File.Copy(System.AppDomain.CurrentDomain.BaseDirectory.ToString & "EvraTix.txt", System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\EvraTix.txt", True)
                 System.IO.File.Copy(System.AppDomain.CurrentDomain.BaseDirectory.ToString & "invexp.txt", System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\EvraTix\invexp.txt", True)
