@@ -1959,7 +1959,7 @@ Partial Class frmQuote
         Me.UltraTabControl3.TabIndex = 1
         Me.UltraTabControl3.TabLayoutStyle = Infragistics.Win.UltraWinTabs.TabLayoutStyle.MultiRowAutoSize
         Me.UltraTabControl3.TabOrientation = Infragistics.Win.UltraWinTabs.TabOrientation.TopLeft
-        Appearance18.Image = "profile.png"
+        Appearance18.Image = My.Resources.Resources.profile
         UltraTab1.ActiveAppearance = Appearance18
         Appearance58.BackColor = System.Drawing.Color.White
         Appearance58.Image = My.Resources.Resources.profile
