@@ -173,8 +173,8 @@ Partial Public Class frmSettings
         If FileOpenDlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
             fileName = FileOpenDlg.FileName
             txtLogoLocation.Text = fileName
-            ' The check looks for ".vdb3" anywhere in the full path, not only at the end.
-            If fileName.Contains(".vdb3") Then
+            ' The check looks at the file's extension only, so it must be ".vdb3".
+            If Path.GetExtension(fileName) = ".vdb3" Then
                 ' File.Replace moves the chosen file over the live database and deletes it from
                 ' where it was picked. The old live database is kept under a backup name built
                 ' from mydate and unique, which were captured before the earlier BackupDatabase
