@@ -131,7 +131,6 @@ Module modTools
         dt.Rows.Add("Money Order")
         dt.Rows.Add("Other")
         dt.Rows.Add("Paypal")
-        dt.Rows.Add("Other")
         dt.Rows.Add("Visa")
 
         Return dt
