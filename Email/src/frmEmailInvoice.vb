@@ -79,12 +79,12 @@ Public Class frmEmailInvoice
         cEMAIL.AddAttachment(txtEmailInvoiceAttachment.Text)
         cEMAIL.SendEmail()
         ' A non-empty sError marks a failed send. The retry uses a fresh csEmail so the first
-        ' error does not carry over, and only the backup server's error is shown.
+        ' error does not carry over, and only the second attempt's error is shown.
         If cEMAIL.sError <> "" Then
             cEMAIL = New csEmail
-            cEMAIL.sHost = "mail.vendor.example"
-            cEMAIL.sUserName = "sales@vendor.example"
-            cEMAIL.sPassword = "<PASSWORD>"
+            cEMAIL.sHost = cSettings.Invoice_Email_Server
+            cEMAIL.sUserName = cSettings.Email_Username
+            cEMAIL.sPassword = cSettings.Email_Password
             cEMAIL.sEmailFrom = txtEmailInvoiceFrom.Text
             cEMAIL.sEmailTo = txtEmailInvoiceTo.Text
             cEMAIL.sSubject = txtEmailInvoiceSubject.Text
