@@ -142,6 +142,8 @@ Public Class SmtpListener
 
     Private ReadOnly oListener As New TcpListener(IPAddress.Loopback, 0)
     Public ReadOnly Messages As New List(Of String)
+    ''' <summary>Set to refuse the next message, as a busy server does; it is accepted again after that.</summary>
+    Public RefuseNext As Boolean
 
     Public Sub New()
         oListener.Start()
@@ -178,6 +180,9 @@ Public Class SmtpListener
                                 Messages.Add(sb.ToString())
                             End SyncLock
                             writer.WriteLine("250 queued")
+                        ElseIf RefuseNext AndAlso sLine.StartsWith("MAIL", StringComparison.OrdinalIgnoreCase) Then
+                            RefuseNext = False
+                            writer.WriteLine("451 try again later")
                         ElseIf sLine.StartsWith("QUIT", StringComparison.OrdinalIgnoreCase) Then
                             writer.WriteLine("221 bye")
                             Exit Do
