@@ -132,11 +132,11 @@ Partial Class frmQuote
         Me.ugItems1 = New Infragistics.Win.UltraWinGrid.UltraGrid
         Me.Panel6 = New System.Windows.Forms.Panel
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton
+        Me.tsbEditItem = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton
+        Me.tsbAddItem = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator
-        Me.ToolStripButton3 = New System.Windows.Forms.ToolStripButton
+        Me.tsbDeleteItem = New System.Windows.Forms.ToolStripButton
         Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator
         Me.UltraTabPageControl3 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl
         Me.UltraGrid3 = New Infragistics.Win.UltraWinGrid.UltraGrid
@@ -790,7 +790,7 @@ Partial Class frmQuote
         Me.ToolStrip1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(48, 48)
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripSeparator7, Me.ToolStripButton2, Me.ToolStripSeparator3, Me.ToolStripButton3, Me.ToolStripSeparator8})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbEditItem, Me.ToolStripSeparator7, Me.tsbAddItem, Me.ToolStripSeparator3, Me.tsbDeleteItem, Me.ToolStripSeparator8})
         Me.ToolStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.VerticalStackWithOverflow
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Margin = New System.Windows.Forms.Padding(5, 0, 5, 0)
@@ -800,45 +800,45 @@ Partial Class frmQuote
         Me.ToolStrip1.TabIndex = 3
         Me.ToolStrip1.Text = "ToolStrip1"
         '
-        'ToolStripButton1
+        'tsbEditItem
         '
-        Me.ToolStripButton1.Image = My.Resources.Resources.folder
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(73, 65)
-        Me.ToolStripButton1.Text = "Edit Item"
-        Me.ToolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.ToolStripButton1.ToolTipText = "Edit Item"
+        Me.tsbEditItem.Image = My.Resources.Resources.folder
+        Me.tsbEditItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbEditItem.Name = "tsbEditItem"
+        Me.tsbEditItem.Size = New System.Drawing.Size(73, 65)
+        Me.tsbEditItem.Text = "Edit Item"
+        Me.tsbEditItem.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.tsbEditItem.ToolTipText = "Edit Item"
         '
         'ToolStripSeparator7
         '
         Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
         Me.ToolStripSeparator7.Size = New System.Drawing.Size(73, 6)
         '
-        'ToolStripButton2
+        'tsbAddItem
         '
-        Me.ToolStripButton2.Image = My.Resources.Resources.folder_add
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(73, 65)
-        Me.ToolStripButton2.Text = "Add New Item"
-        Me.ToolStripButton2.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.ToolStripButton2.ToolTipText = "Add New Item"
+        Me.tsbAddItem.Image = My.Resources.Resources.folder_add
+        Me.tsbAddItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbAddItem.Name = "tsbAddItem"
+        Me.tsbAddItem.Size = New System.Drawing.Size(73, 65)
+        Me.tsbAddItem.Text = "Add New Item"
+        Me.tsbAddItem.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.tsbAddItem.ToolTipText = "Add New Item"
         '
         'ToolStripSeparator3
         '
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
         Me.ToolStripSeparator3.Size = New System.Drawing.Size(73, 6)
         '
-        'ToolStripButton3
+        'tsbDeleteItem
         '
-        Me.ToolStripButton3.Image = My.Resources.Resources.folder_remove
-        Me.ToolStripButton3.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton3.Name = "ToolStripButton3"
-        Me.ToolStripButton3.Size = New System.Drawing.Size(73, 65)
-        Me.ToolStripButton3.Text = "Delete Item"
-        Me.ToolStripButton3.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
-        Me.ToolStripButton3.ToolTipText = "Delete Item"
+        Me.tsbDeleteItem.Image = My.Resources.Resources.folder_remove
+        Me.tsbDeleteItem.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsbDeleteItem.Name = "tsbDeleteItem"
+        Me.tsbDeleteItem.Size = New System.Drawing.Size(73, 65)
+        Me.tsbDeleteItem.Text = "Delete Item"
+        Me.tsbDeleteItem.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        Me.tsbDeleteItem.ToolTipText = "Delete Item"
         '
         'ToolStripSeparator8
         '

@@ -24,7 +24,7 @@ Public Class QuoteEditorTests
     ''' <summary>Adds a line through Add New Item, filling the item form as a user would.</summary>
     Private Shared Sub AddItem(ByVal fQuote As frmQuote, ByVal sName As String, ByVal decQuantity As Decimal, ByVal decPrice As Decimal, ByVal bTaxable As Boolean)
         TestDatabase.AnswerItem(sName, decQuantity, decPrice, bTaxable)
-        fQuote.ToolStripButton2.PerformClick()
+        fQuote.tsbAddItem.PerformClick()
         TestDatabase.Rethrow()
     End Sub
 
