@@ -65,7 +65,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCompanyInfo.Click
+    Private Sub tsbCompanyInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCompanyInfo.Click
 
         Dim cf As New frmSettings
         cf.ShowDialog()
@@ -83,7 +83,7 @@ Public Class frmMain
 
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCustomers.Click
+    Private Sub tsbCustomers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCustomers.Click
         ' Tab keys must match the keys in utcDashboard exactly. These handlers rely on Load having
         ' created fmComp.
         Me.fmComp.utcDashboard.Tabs("Customers").Selected = True

@@ -333,7 +333,7 @@ Partial Public Class frmQuote
 
 #Region "Items"
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddItem.Click
+    Private Sub tsbAddItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAddItem.Click
         ' A line needs its quote, so a new quote is saved first.
         If lQuoteID = 0 Then SaveQuote()
         If lQuoteID = 0 Then Exit Sub
@@ -344,7 +344,7 @@ Partial Public Class frmQuote
         fItem.Dispose()
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEditItem.Click, ugItems1.DoubleClick
+    Private Sub tsbEditItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbEditItem.Click, ugItems1.DoubleClick
         If ugItems1.Selected.Rows.Count = 0 Then Exit Sub
 
         Dim cItem As New csQuoteItemsList
@@ -368,7 +368,7 @@ Partial Public Class frmQuote
         fItem.Dispose()
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDeleteItem.Click
+    Private Sub tsbDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbDeleteItem.Click
         If ugItems1.Selected.Rows.Count = 0 Then Exit Sub
 
         Dim cItem As New csQuoteItemsList
